@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OdBtnTest As System.Windows.Forms.Button
+    Friend WithEvents SolcTest As System.Windows.Forms.Button
+    Friend WithEvents SolbTest As System.Windows.Forms.Button
+    Friend WithEvents SolaTest As System.Windows.Forms.Button
+    Friend WithEvents OdLed As System.Windows.Forms.PictureBox
+    Friend WithEvents DnBtnLed As System.Windows.Forms.PictureBox
+    Friend WithEvents UpBtnLed As System.Windows.Forms.PictureBox
+    Friend WithEvents SolCled As System.Windows.Forms.PictureBox
+    Friend WithEvents SolBled As System.Windows.Forms.PictureBox
+    Friend WithEvents SolAled As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBoxGear As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxGear As System.Windows.Forms.TextBox
+    Friend WithEvents SolEled As System.Windows.Forms.PictureBox
+    Friend WithEvents SolETest As System.Windows.Forms.Button
+    Friend WithEvents SolEledOff As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox1stD As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxSol6th As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox6thD As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6thC As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox42 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox43 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxSol5th As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox5thD As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5thC As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxSol4th As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox4thD As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4thC As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxSol3rd As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox3rdD As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3rdC As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxSol2nd As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox2ndD As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2ndC As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxRPM5to6 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRpm5to6 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxRPM4to5 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRpm4to5 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxRPM3to4 As System.Windows.Forms.GroupBox
+End Class

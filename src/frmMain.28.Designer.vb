@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxSolDConfig As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxSolC As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolCConfig As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxSolB As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolBConfig As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxSolA As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSolAConfig As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxRevF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRevE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRevG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6thF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6thE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6thG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5thF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5thE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5thG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4thF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4thE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4thG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3rdF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3rdE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3rdG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2ndF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2ndE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2ndG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1stF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1stE As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1stG As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxDOx As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxInvertDO As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxInvertDo4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxInvertDo3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxInvertDO2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxInvertDO1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxDO4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxDO4 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxDO3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxDO3 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxDO2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxDO2 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBoxDO1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelCurrentEFG As System.Windows.Forms.Panel
+    Friend WithEvents PanelCurrentDO34 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLockPWM As System.Windows.Forms.Panel
+    Friend WithEvents GroupBoxCalibrateTPS As System.Windows.Forms.GroupBox
+    Friend WithEvents rawTPSLabel As System.Windows.Forms.Label
+    Friend WithEvents TPScal100Button As System.Windows.Forms.Button
+    Friend WithEvents TPScal0Button As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TBUpShiftDuty19 As System.Windows.Forms.TextBox
+    Friend WithEvents Label433 As System.Windows.Forms.Label
+    Friend WithEvents TBUpShiftDuty13 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label434 As System.Windows.Forms.Label
+    Friend WithEvents TBUpShiftDuty14 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label435 As System.Windows.Forms.Label
+    Friend WithEvents TBUpShiftDuty3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label436 As System.Windows.Forms.Label
+    Friend WithEvents TBUpShiftDuty8 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty2 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty10 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label437 As System.Windows.Forms.Label
+    Friend WithEvents TBUpShiftDuty7 As System.Windows.Forms.TextBox
+    Friend WithEvents TBUpShiftDuty1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label438 As System.Windows.Forms.Label
+    Friend WithEvents Label439 As System.Windows.Forms.Label
+    Friend WithEvents Label440 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label442 As System.Windows.Forms.Label
+    Friend WithEvents Label441 As System.Windows.Forms.Label
+    Friend WithEvents PBS56 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS34 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS23 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS65 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS54 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS43 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS32 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBS21 As System.Windows.Forms.PictureBox
+    Friend WithEvents TBShiftMapS18 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS14 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS17 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS10 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS19 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS16 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftMapS15 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS12 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TBShiftMapS3 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS4 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftMapS0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label382 As System.Windows.Forms.Label
+    Friend WithEvents Label386 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftDurPRND6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftDurPRND5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftDurPRND3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label415 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftDurPRND2 As System.Windows.Forms.TextBox
+    Friend WithEvents TBShiftDurPRND4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label416 As System.Windows.Forms.Label
+    Friend WithEvents TBShiftDurPRND1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label445 As System.Windows.Forms.Label
+    Friend WithEvents Label446 As System.Windows.Forms.Label
+    Friend WithEvents Label447 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRND6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label448 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRND5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label449 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRND3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label450 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRND2 As System.Windows.Forms.TextBox
+    Friend WithEvents TBBaseDutyPRND4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label451 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRND1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label452 As System.Windows.Forms.Label
+    Friend WithEvents Label453 As System.Windows.Forms.Label
+    Friend WithEvents Label454 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRN3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label455 As System.Windows.Forms.Label
+    Friend WithEvents TBBaseDutyPRN2 As System.Windows.Forms.TextBox
+    Friend WithEvents TBBaseDutyPRN1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label456 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxDIxConfig1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents RBfnUpBtnHigh As System.Windows.Forms.RadioButton
+    Friend WithEvents CbFnUpBtn As System.Windows.Forms.ComboBox
+    Friend WithEvents RBfnUpBtnLow As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox72 As System.Windows.Forms.GroupBox
+    Friend WithEvents RBfnMapHigh As System.Windows.Forms.RadioButton
+    Friend WithEvents CBfnMapSw As System.Windows.Forms.ComboBox
+    Friend WithEvents RBfnMapLow As System.Windows.Forms.RadioButton
+End Class

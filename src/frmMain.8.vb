@@ -1,0 +1,268 @@
+Imports System.Math
+Imports System.IO
+Imports System.ComponentModel
+Imports System.Threading
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControlOutputs As System.Windows.Forms.TabControl
+
+    Dim myPort As Array  'Comm Ports 
+    Dim validbaud As Boolean
+    Dim autobaud As Boolean
+    Dim USBConnected As Boolean
+    Dim file As System.IO.StreamWriter
+    Dim LoadedFile As Boolean
+    Dim LocalChanges As Boolean
+    Public connectedtype As Integer
+    Dim changed As Boolean
+    Dim ConfigLoaded As Boolean
+    Dim dataload As Integer
+    Dim x As Integer
+    ''' <summary>
+    ''' Clears LocalChanges first, so the save prompt below only appears if it is set again during
+    ''' this call, which can only happen while connected.
+    ''' </summary>
+    Sub usbDisConn() 'disconnect event handler
+        LocalChanges = False
+        If USBConnected = True Then
+            CompareLocalMap()
+        End If
+
+
+        If LocalChanges = True Then
+            Dim message, title, defaultValue As String
+            Dim style As MsgBoxStyle
+            Dim response As MsgBoxResult
+            message = "Current map changed, save map to file?" ' Set prompt.
+            style = MsgBoxStyle.YesNo  ' Set buttons.
+            title = "Close file" ' Set title.
+            response = MsgBox(message, style, title)
+            If response = MsgBoxResult.Yes Then
+                ' Runs the save button's Click handler before the map rows are zeroed below, so
+                ' the save still sees the current data.
+                BtnSaveMAP.PerformClick()
+
+            End If
+            LocalChanges = False
+        End If
+
+        RTBStatus.AppendText("File closed " & vbNewLine)
+        ' Zeroes rows 90 to 111, columns 0 to 29, which needs McuData sized to at least (111, 29).
+        ' The loop uses the class field x, so x is left at 112 afterwards.
+        For x = 90 To 111
+            For i = 0 To 29
+                McuData(x, i) = 0
+            Next
+        Next
+
+
+        ' The six-byte stop frame is &H2F followed by five zero bytes. It is sent framed as "<",
+        ' the frame, then ">", all before the port is closed.
+        Dim a(5) As Byte
+        a(0) = &H2F 'STop
+        a(1) = &H0
+        a(2) = &H0
+        a(3) = &H0
+        a(4) = &H0
+        a(5) = &H0
+
+        ' Each write checks IsOpen separately, so a port that is already closed skips every write
+        ' and the close without throwing.
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Write("<")
+        End If
+
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Write(a, 0, 6)
+        End If
+
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Write(">")
+        End If
+
+        RTBStatus.AppendText("Data stopped" & vbNewLine)
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Close()
+        End If
+
+        USBConnected = False
+        dataload = 0
+        ConfigLoaded = False
+
+        ' Connect is only re-enabled when at least one port is listed.
+        If cmbPort.Items.Count > 0 Then
+            btnConnect.Enabled = True
+        End If
+        BtnUploadMap.Enabled = False
+        ComboBoxBaud.Enabled = True
+        cmbPort.Enabled = True
+        btnDisconnect.Enabled = False
+        BTN_refresh_ports.Enabled = True
+        GreenStatusOff.Visible = True
+        GreenStatusOn.Visible = False
+        YellowStatusOn.Visible = False
+        PictureBoxConnecting.Visible = False
+        CheckBoxChanges.Enabled = False
+        status.Text = "USB Device Offline"
+        Timer1.Enabled = False
+        Timer4.Enabled = False
+        connectedtype = 0
+        ConnType.Text = "SMART Device Type = N/A"
+        ConnVer.Text = "SMART Device Firmware Version =  N/A"
+        LabelSerialNumber.Text = "N/A"
+        RTBStatus.AppendText("Disconnect" & vbNewLine)
+
+        ' Puts the baud selector back to AUTO when auto-baud was on but no valid rate was found.
+        If (autobaud = True And validbaud = False) Then
+            ComboBoxBaud.SelectedItem = "AUTO"
+        End If
+
+        ' Only without a loaded file are the device tabs removed and the connection state cleared.
+        ' With a file loaded, its tabs stay visible.
+        If LoadedFile = False Then
+            tabload()
+            dataload = 0
+            removeitems()
+
+        End If
+
+        AuxDev1.Text = "Device Type = Not Connected"
+        AuxDev1FRM.Text = "Device Firmware Version = N/A"
+        AuxDevType.Text = "Device Connection Type = N/A"
+
+
+    End Sub
+
+    Private Sub BTN_refresh_ports_Click(ByVal sender As System.Object, e As System.EventArgs) Handles BTN_refresh_ports.Click
+
+        ' UBound needs myPort to already hold an array. This loop clears the combo box once for
+        ' each previously found port.
+        For i = 0 To UBound(myPort)
+            cmbPort.Items.Clear()
+            cmbPort.Text = ""
+        Next
+
+        btnConnect.Enabled = False
+
+        ' This local x shadows the class field x used by usbDisConn.
+        Dim x As Integer
+
+        RTBStatus.AppendText("Refresh Ports..." & vbNewLine)
+        'obtain all com ports and add them to a list
+        myPort = IO.Ports.SerialPort.GetPortNames()
+
+        'load all port names in combo box
+
+
+        For x = 0 To UBound(myPort)
+            cmbPort.Items.Add(myPort(x))
+
+        Next
+
+        'auto select first item in the comboBox
+        If cmbPort.Items.Count > 0 Then
+            ' Selects the first port found. GetPortNames returns an empty array when there are no
+            ' ports, so the add loop is skipped and Connect stays disabled.
+            cmbPort.Text = CStr(cmbPort.Items.Item(0))
+            btnConnect.Enabled = True
+        End If
+
+
+    End Sub
+
+    Private Sub CheckBoxToolTips_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxToolTips.CheckedChanged
+
+        ' Active = False suppresses every tooltip owned by ToolTip1 without removing the tooltip
+        ' texts.
+        If CheckBoxToolTips.Checked = False Then
+            ToolTip1.Active = False
+        Else
+            ToolTip1.Active = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Only raised when the tab control's DrawMode is owner-drawn. The selected tab gets a
+    ''' DarkSeaGreen fill and its page ForeColor text, and the others get black text.
+    ''' </summary>
+    Private Sub TabControl1_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
+
+        Dim g As Graphics = e.Graphics
+        Dim t As TabPage = TabControl1.TabPages(e.Index)
+        Dim br As Brush
+        Dim sf As New StringFormat
+        ' Text box is moved 6 pixels down and made 6 pixels taller. For a 20-pixel-high tab at
+        ' Y=0, text is laid out from Y=6 to Y=32.
+        Dim r As New RectangleF(e.Bounds.X, e.Bounds.Y + 6, e.Bounds.Width, e.Bounds.Height + 6)
+        sf.Alignment = StringAlignment.Center
+        Dim s As String = t.Text
+        If TabControl1.SelectedIndex = e.Index Then
+            br = New SolidBrush(Color.DarkSeaGreen)
+            g.FillRectangle(br, e.Bounds)
+            br = New SolidBrush(t.ForeColor)
+            g.DrawString(s, TabControl1.Font, br, r, sf)
+
+        Else
+            br = New SolidBrush(Color.Transparent)
+            g.FillRectangle(br, e.Bounds)
+            br = New SolidBrush(Color.Black)
+            g.DrawString(s, TabControl1.Font, br, r, sf)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Has no Handles clause, so it only runs if attached with AddHandler.
+    ''' </summary>
+    Private Sub TabControlOutputs_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs)
+
+        Dim g As Graphics = e.Graphics
+        Dim t As TabPage = TabControlOutputs.TabPages(e.Index)
+        Dim br As Brush
+        Dim sf As New StringFormat
+        Dim r As New RectangleF(e.Bounds.X, e.Bounds.Y + 6, e.Bounds.Width, e.Bounds.Height + 6)
+        sf.Alignment = StringAlignment.Center
+        Dim s As String = t.Text
+        If TabControlOutputs.SelectedIndex = e.Index Then
+            br = New SolidBrush(Color.DarkSeaGreen)
+            g.FillRectangle(br, e.Bounds)
+            br = New SolidBrush(t.ForeColor)
+            g.DrawString(s, TabControlOutputs.Font, br, r, sf)
+
+        Else
+            br = New SolidBrush(Color.Transparent)
+            g.FillRectangle(br, e.Bounds)
+            br = New SolidBrush(Color.Black)
+            g.DrawString(s, TabControlOutputs.Font, br, r, sf)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Pages are removed, not disposed, so they can be added back later. Removing a page that is
+    ''' not in the collection does nothing, so the second TabPageUpShift removal has no effect.
+    ''' </summary>
+    Private Sub tabload()
+
+        TabControl1.TabPages.Remove(TabPageInput)
+        TabControl1.TabPages.Remove(TabPageShiftE)
+        TabControl1.TabPages.Remove(TabPageOutput)
+        TabControl1.TabPages.Remove(TabPageDiag)
+        TabControl1.TabPages.Remove(TabPageSoft)
+        TabControl1.TabPages.Remove(TabPageLock)
+        TabControl1.TabPages.Remove(TabPageAdv)
+        TabControl1.TabPages.Remove(TabPageUpShift)
+        TabControl1.TabPages.Remove(TabPageDnShift)
+        TabControl1.TabPages.Remove(TabPageInterface)
+        TabControl1.TabPages.Remove(TabPageWin)
+        TabControl1.TabPages.Remove(TabPageShiftS)
+        TabControl1.TabPages.Remove(TabPageIOs)
+        TabControl1.TabPages.Remove(TabPageUpShift)
+        TabControl1.TabPages.Remove(TabPageLog)
+        TabControl1.TabPages.Remove(TabPage7)
+        TabControl3.TabPages.Remove(TabPage9)
+    End Sub
+
+End Class

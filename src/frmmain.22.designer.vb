@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxPCSprnd As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelPCSprnd As System.Windows.Forms.Label
+    Friend WithEvents StallupInputLedOn As System.Windows.Forms.PictureBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents StallupDiagLEDOff As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox45 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxSoftManDnShift As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPRND As System.Windows.Forms.CheckBox
+    Friend WithEvents DO1LED As System.Windows.Forms.PictureBox
+    Friend WithEvents DO2LED As System.Windows.Forms.PictureBox
+    Friend WithEvents DO2LED2 As System.Windows.Forms.PictureBox
+    Friend WithEvents DO1LED2 As System.Windows.Forms.PictureBox
+    Friend WithEvents DO1test As System.Windows.Forms.Button
+    Friend WithEvents DO2test As System.Windows.Forms.Button
+    Friend WithEvents Win1MaxRPM As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Win1MaxAI2 As System.Windows.Forms.TextBox
+    Friend WithEvents Win1MinAI2 As System.Windows.Forms.TextBox
+    Friend WithEvents Win1MaxTPS As System.Windows.Forms.TextBox
+    Friend WithEvents Win1MinTPS As System.Windows.Forms.TextBox
+    Friend WithEvents Win1MaxMPH As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxWin1third As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin1second As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin1first As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin1Sixth As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin1fifth As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin1fourth As System.Windows.Forms.CheckBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Win2MaxAI2 As System.Windows.Forms.TextBox
+    Friend WithEvents Win2MinAI2 As System.Windows.Forms.TextBox
+    Friend WithEvents Win2MaxTPS As System.Windows.Forms.TextBox
+    Friend WithEvents Win2MinTPS As System.Windows.Forms.TextBox
+    Friend WithEvents Win2MaxMPH As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Win2MaxRPM As System.Windows.Forms.TextBox
+    Friend WithEvents Win2MinMPH As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Win2MinRPM As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxWin2sixth As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWin2fifth As System.Windows.Forms.CheckBox
+End Class
