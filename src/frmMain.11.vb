@@ -7,6 +7,144 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Dim DataSkip As Boolean
+    Dim textboxforwardgearsold As Integer
+    Dim textboxentrygearold As Integer
+    Dim textbox15old As Integer
+    Dim textbox11old As Integer
+    Dim audio As Boolean
+    Dim adaptivemaxold As Integer
+    Dim adaptiveminold As Integer
+    Dim OdShifter As Integer
+    Dim textboxodtpsold As Integer
+    Dim textboxodtpsdurold As Integer
+    Dim DnShiftEnable As Integer
+    Dim TCUtoRPM As Integer
+    Dim textboxtcutorpmold As Integer
+    Dim InvertDigitalA As Integer
+    Dim InvertDigitalB As Integer
+    Dim InvertDigitalC As Integer
+    Dim InvertOutputs As Integer
+    Dim LockSol As Integer
+    Dim PCS As Integer
+    Dim PcsSol As Integer
+    Dim textboxpprold As Integer
+    Dim textboxppmold As Integer
+    Dim TBInputShaftPPRold As Integer
+    Dim InputShaftPPR As Integer
+    Dim TBOutputShaftPPRold As Integer
+    Dim OutputShaftPPR As Integer
+    Dim SolADuty As Integer
+    Dim SolADutyOld As Integer
+    Dim SolBDuty As Integer
+    Dim SolBDutyOld As Integer
+    Dim SolCDuty As Integer
+    Dim SolCDutyOld As Integer
+    Dim DIxPullDown As Integer
+    Dim InvertSolOutputs As Integer
+    Dim lockupminmphold As Integer
+    Dim lockupmaxmphold As Integer
+    Dim lockupmintpsold As Integer
+    Dim lockupmaxtpsold As Integer
+    Dim LockupBrake As Integer
+    Dim lockupdebounceold As Integer
+    Dim Win1Enable As Integer
+    Dim win1minmphold As Integer
+    Dim win1maxmphold As Integer
+    Dim win1mintpsold As Integer
+    Dim win1maxtpsold As Integer
+    Dim winbrakeold As Integer
+    Dim WinBrakeByte As Integer
+    Dim win1minbrakeold As Integer
+    Dim win1maxbrakeold As Integer
+    Dim win2minbrakeold As Integer
+    Dim win2maxbrakeold As Integer
+    Dim win1minai2old As Integer
+    Dim win1maxai2old As Integer
+    Dim Win2Enable As Integer
+    Dim win2minmphold As Integer
+    Dim win2maxmphold As Integer
+    Dim win2mintpsold As Integer
+    Dim win2maxtpsold As Integer
+    Dim win2minai2old As Integer
+    Dim win2maxai2old As Integer
+    Dim stallminmphold As Integer
+    Dim stallmaxmphold As Integer
+    Dim stallmintpsold As Integer
+    Dim stallmaxtpsold As Integer
+    Dim MinACurrent As Integer
+    Dim MinBCurrent As Integer
+    Dim MinCCurrent As Integer
+    Dim MinDCurrent As Integer
+    Dim FnKickDownSw As Integer
+    Dim FnCruiseControlSw As Integer
+    Dim SolAConfigOld As Integer
+    Dim SolBConfigOld As Integer
+    Dim SolDDutyOld As Integer
+    Dim SolDDuty As Integer
+    Dim DO1DutyOld As Integer
+    Dim do3type As Integer
+    Dim do4type As Integer
+    Dim AI1TypeOld As Integer
+    Dim AI2TypeOld As Integer
+    Dim AI3TypeOld As Integer
+    Dim AI4TypeOld As Integer
+    Dim SolEConfigOld As Integer
+    Dim SolFConfigOld As Integer
+    Dim SolGConfigOld As Integer
+    Dim SolHConfigOld As Integer
+    Dim SolEDutyOld As Integer
+    Dim SolEDuty As Integer
+    Dim SolFDutyOld As Integer
+    Dim SolFDuty As Integer
+    Dim SolGDutyOld As Integer
+    Dim SolGDuty As Integer
+    Dim SolHDutyOld As Integer
+    Dim SolHDuty As Integer
+    Dim Do2DutyOld As Integer
+    Dim Do2Duty As Integer
+    Dim Do3DutyOld As Integer
+    Dim Do3Duty As Integer
+    Dim Do4DutyOld As Integer
+    Dim Do4Duty As Integer
+    Dim TextBoxDnShiftRPMold As Integer
+    Dim xAxisMin As Integer
+    Dim xAxisMax As Integer
+    Dim yAxisMin As Integer
+    Dim yAxisMax As Integer
+    Dim zAxisMin As Integer
+    Dim zAxisMax As Integer
+    Dim lockupminrpmold As Integer
+    Dim lockupmaxrpmold As Integer
+    Dim LockFreq As Integer
+    Dim SolDFreqOld As Integer
+    Dim DO1FreqOld As Integer
+    Dim stallminrpmold As Integer
+    Dim stallmaxrpmold As Integer
+    Dim win1minrpmold As Integer
+    Dim win1maxrpmold As Integer
+    Dim win2minrpmold As Integer
+    Dim win2maxrpmold As Integer
+    Dim RPM1to2 As Integer
+    Dim RPM2to3 As Integer
+    Dim RPM3to4 As Integer
+    Dim RPM4to5 As Integer
+    Dim RPM5to6 As Integer
+    Dim SolAFreq As Integer
+    Dim SolAFreqOld As Integer
+    Dim SolBFreq As Integer
+    Dim SolBFreqOld As Integer
+    Dim SolCFreq As Integer
+    Dim SolCFreqOld As Integer
+    Dim SolEFreq As Integer
+    Dim SolEFreqOld As Integer
+    Dim SolFFreq As Integer
+    Dim SolFFreqOld As Integer
+    Dim SolGFreq As Integer
+    Dim SolGFreqOld As Integer
+    Dim SolHFreq As Integer
+    Dim SolHFreqOld As Integer
+
     Private Sub ParseDataArray()
         Dim j As Integer
         ' When DataSkip is True, LocalData is used as it already stands and neither source is
@@ -579,5 +717,63 @@ Partial Public Class frmMain
 
 
     End Sub ' ParseDataArray
+
+    ''' <summary>
+    ''' Runs once the device's configuration has arrived: fills the settings and shows the online
+    ''' state.
+    ''' </summary>
+    Private Sub ConfigLoad()
+        If ConfigLoaded = True Then Exit Sub
+
+        ParseDataArray()
+        RefreshComboBox()
+        RefreshShiftMaps()
+
+        USBConnected = True
+        ConfigLoaded = True
+        DataStarted = True
+        connecting = False
+        FirstTime = False
+
+        status.Text = "USB Device Online"
+        RTBStatus.AppendText("Configuration loaded" & vbNewLine)
+        GreenStatusOn.Visible = True
+        YellowStatusOn.Visible = False
+        PictureBoxConnecting.Visible = False
+        Select Case connectedtype
+            Case 1 : ConnType.Text = "SMART Device Type = SMART 75 Shift Box"
+            Case 2 : ConnType.Text = "SMART Device Type = SMART 100.1 Shift Box"
+            Case 3 : ConnType.Text = "SMART Device Type = SMART 50.1 Shift Box"
+            Case 4 : ConnType.Text = "SMART Device Type = SMART 150 TCM"
+            Case 5 : ConnType.Text = "SMART Device Type = SMART 250 TCM"
+        End Select
+        CheckBoxChanges.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows the four shift maps in mph or km/h as StandardMeasure says, in the cells and the
+    ''' graphs.
+    ''' </summary>
+    Private Sub RefreshShiftMaps()
+        For j = 0 To 19
+            If StandardMeasure = True Then
+                ShiftMapE(j) = ShiftMapE_MPH(j)
+                ShiftMapED(j) = ShiftMapED_MPH(j)
+                ShiftMapS(j) = ShiftMapS_MPH(j)
+                ShiftMapSD(j) = ShiftMapSD_MPH(j)
+            Else
+                ShiftMapE(j) = ShiftMapE_KPH(j)
+                ShiftMapED(j) = ShiftMapED_KPH(j)
+                ShiftMapS(j) = ShiftMapS_KPH(j)
+                ShiftMapSD(j) = ShiftMapSD_KPH(j)
+            End If
+            Controls.Find("TBShiftMapE" & j, True)(0).Text = ShiftMapE(j)
+            Controls.Find("TBShiftMapED" & j, True)(0).Text = ShiftMapED(j)
+            Controls.Find("TBShiftMapS" & j, True)(0).Text = ShiftMapS(j)
+            Controls.Find("TBShiftMapSD" & j, True)(0).Text = ShiftMapSD(j)
+        Next
+        UpdateShiftMap()
+        UpdateShiftMapS()
+    End Sub
 
 End Class

@@ -1,6 +1,56 @@
 Partial Public Class frmMain
     Inherits Form
 
+    Dim SolCConfig As Integer
+    Dim SolDConfig As Integer
+    Dim upshifter As Integer
+    Dim LockupByte As Integer
+    Dim StallByte As Integer
+    Dim FirstSol As Integer
+    Dim SecondSol As Integer
+    Dim ThirdSol As Integer
+    Dim FourthSol As Integer
+    Dim FifthSol As Integer
+    Dim SixthSol As Integer
+    Dim ReverseSol As Integer
+    Dim protocol As Integer
+    Dim SolAConfig As Integer
+    Dim SolBConfig As Integer
+    Dim SolEConfig As Integer
+    Dim SolFConfig As Integer
+    Dim SolGConfig As Integer
+    Dim SolHConfig As Integer
+    Dim ai1type As Integer
+    Dim ai2type As Integer
+    Dim ai3type As Integer
+    Dim ai4type As Integer
+    Dim di1type As Integer
+    Dim di2type As Integer
+    Dim di3type As Integer
+    Dim di4type As Integer
+    Dim di5type As Integer
+    Dim di6type As Integer
+    Dim di7type As Integer
+    Dim di8type As Integer
+    Dim do1type As Integer
+    Dim do2type As Integer
+    Dim FnMph2 As Integer
+    Dim FnUpBtn As Integer
+    Dim FnDnBtn As Integer
+    Dim FnBrakeSw As Integer
+    Dim FnStallSw As Integer
+    Dim FnAutoSw As Integer
+    Dim FnMapSw As Integer
+    Dim FnWinterSw As Integer
+    Dim FnOverdriveSw As Integer
+    Dim FnParkSw As Integer
+    Dim FnReverseSw As Integer
+    Dim FnNeutralSw As Integer
+    Dim FnDriveSw As Integer
+    Dim Fn3rdSw As Integer
+    Dim Fn2ndSw As Integer
+    Dim FnLowSw As Integer
+
     ''' <summary>
     ''' Copies the stored configuration values into the settings controls. Each coded value goes
     ''' through a separate If for every code, so a value outside a table's range matches nothing and

@@ -19,6 +19,7 @@ Partial Public Class frmMain
     Private checkboxupshiftupdate As Integer
 
     Private MPH As Double
+    Dim tps As Integer
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick 'FRMDATA receivedData
         ' Polling stops while this tick runs so a slow read or parse cannot be overlapped by
@@ -231,6 +232,18 @@ Partial Public Class frmMain
         End If
 
         Label322.Text = dataload
+    End Sub
+
+    ''' <summary>
+    ''' Writes one line of the live values to the open log file and adds them to the log chart.
+    ''' </summary>
+    Private Sub Datalog()
+        file.WriteLine(Now.ToString("HH:mm:ss.fff") & "," & rpm & "," & MPH & "," & tps & "," & ai2 & "," & gear)
+        Dim n As Integer = Chart1.Series("RPM").Points.Count
+        Chart1.Series("RPM").Points.AddXY(n, rpm)
+        Chart1.Series("MPH").Points.AddXY(n, MPH)
+        Chart1.Series("TPS").Points.AddXY(n, tps)
+        Chart1.Series("AI2").Points.AddXY(n, ai2)
     End Sub
 
 #Region "Serial Port Communication"

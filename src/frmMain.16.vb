@@ -29,6 +29,22 @@ Partial Public Class frmMain
 
     Dim economy As Integer
 
+    ''' <summary>
+    ''' Background colour of a shift-map cell from colors: light green for low speeds through
+    ''' yellow to light red for high ones. Values outside 0 to 125 take the nearest end.
+    ''' </summary>
+    Private Sub TextBoxColor()
+        Dim c As Integer = Math.Max(0, Math.Min(125, colors))
+        If c <= 62 Then
+            color1 = 150 + c * 105 \ 62
+            color2 = 255
+        Else
+            color1 = 255
+            color2 = 255 - (c - 62) * 105 \ 63
+        End If
+        color3 = 150
+    End Sub
+
 
     ''' <summary>
     ''' Redraws the sport map on MapImageS. Solid curves come from ShiftMapS and dashed ones from

@@ -13,6 +13,7 @@ Partial Public Class frmMain
 
 	' New Trans on Codes
 	Private Const DutyMax As Integer = 100
+	Private Const DurMax As Integer = 255
 	' End of New Trans on Codes
 
 

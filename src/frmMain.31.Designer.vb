@@ -45,6 +45,7 @@ Partial Class frmMain
     Friend WithEvents Panel23 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
@@ -54,6 +55,46 @@ Partial Class frmMain
     Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBoxSolGPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents Label332 As System.Windows.Forms.Label
+    Friend WithEvents TbSolGDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label334 As System.Windows.Forms.Label
+    Friend WithEvents Label335 As System.Windows.Forms.Label
+    Friend WithEvents TbSolGFreq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxSolFPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents Label337 As System.Windows.Forms.Label
+    Friend WithEvents TbSolFDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label339 As System.Windows.Forms.Label
+    Friend WithEvents Label340 As System.Windows.Forms.Label
+    Friend WithEvents TbSolFFreq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxSolEPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+    Friend WithEvents TbSolEDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label344 As System.Windows.Forms.Label
+    Friend WithEvents Label345 As System.Windows.Forms.Label
+    Friend WithEvents TbSolEFreq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxSolHPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents Label347 As System.Windows.Forms.Label
+    Friend WithEvents TbSolHDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label349 As System.Windows.Forms.Label
+    Friend WithEvents Label350 As System.Windows.Forms.Label
+    Friend WithEvents TbSolHFreq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxDO1pwm As System.Windows.Forms.GroupBox
+    Friend WithEvents TbDO1Duty As System.Windows.Forms.TextBox
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents TbDO1Freq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxSolCPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents TbSolCDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label329 As System.Windows.Forms.Label
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents TbSolCFreq As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxSolBPwm As System.Windows.Forms.GroupBox
+    Friend WithEvents TbSolBDuty As System.Windows.Forms.TextBox
+    Friend WithEvents Label324 As System.Windows.Forms.Label
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label307 As System.Windows.Forms.Label
@@ -65,6 +106,107 @@ Partial Class frmMain
     Friend WithEvents Label311 As System.Windows.Forms.Label
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox21 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox22 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox23 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox24 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox25 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox26 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox47 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents TextBox76 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox41 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox58 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox59 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox83 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox84 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox85 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox86 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox49 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox87 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox88 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox89 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox90 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox91 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox92 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox93 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox50 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox94 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox95 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox96 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox97 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox98 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox99 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox100 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox51 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox101 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox102 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox103 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox104 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox105 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox106 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox107 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox52 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox108 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox109 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox110 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox111 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox112 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox113 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox114 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox53 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox115 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox116 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox117 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox118 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox119 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox120 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox121 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox55 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox122 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox123 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox124 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox125 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox126 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox127 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox128 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox56 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton54 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton74 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
     Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox37 As System.Windows.Forms.CheckBox
@@ -73,5 +215,9 @@ Partial Class frmMain
     Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBox16 As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
 End Class

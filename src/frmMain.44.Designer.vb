@@ -2,6 +2,8 @@ Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents CheckBox33 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox34 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox35 As System.Windows.Forms.CheckBox
     Friend WithEvents GBpres1 As System.Windows.Forms.GroupBox
     Friend WithEvents CbFnPres As System.Windows.Forms.ComboBox
     Friend WithEvents GBtemp As System.Windows.Forms.GroupBox

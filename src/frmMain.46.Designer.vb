@@ -45,6 +45,8 @@ Partial Class frmMain
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents DO4InputLed As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
     Friend WithEvents PanelDO1 As System.Windows.Forms.Panel
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents DO1InputLed As System.Windows.Forms.PictureBox

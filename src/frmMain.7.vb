@@ -15,6 +15,12 @@ Imports System.Drawing.Drawing2D
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Public HelpInt As Integer
+    Public supportedconnversion As Double
+    Dim UpdateDisplay As Boolean
+    Dim FirstTime As Boolean
+    Dim DataStarted As Boolean
+
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any error below jumps to is_error and ends the load, so a failure in an early step such
         ' as CheckForUpdates leaves every later step, including LoadTables, undone and the tables
@@ -373,6 +379,24 @@ is_error:
         tblBaseDutyPRN.Add(TBBaseDutyPRN3)
     End Sub
 
+    ''' <summary>
+    ''' Reads the update feed: its first line is the newest PC software version, its second the
+    ''' newest firmware version. Any failure only writes a status line.
+    ''' </summary>
+    Private Sub CheckForUpdates()
+        Try
+            Dim feed() As String = New System.Net.WebClient().DownloadString(My.Settings.UpdateFeedUrl).Split(New Char() {vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            supportedconnversion = Val(feed(1))
+            If Val(feed(0)) > version Then
+                UpdateIcon.Visible = True
+                BtnCheckForUpdates.Visible = True
+                RTBStatus.AppendText("PC software update available: version " & Val(feed(0)).ToString("n") & vbNewLine)
+            End If
+        Catch ex As Exception
+            RTBStatus.AppendText("Update check failed: " & ex.Message & vbNewLine)
+        End Try
+    End Sub
+
     Private Sub frmMain_SizeChanged(sender As Object, e As EventArgs) Handles Me.Resize
         ' Widths follow the group boxes with fixed margins, e.g. a 600 px wide GroupBoxDTCs gives
         ' RTBCodes 475 px.
@@ -407,7 +431,7 @@ is_error:
 
         ' Encoding.Default is the system ANSI code page, so characters above 127 are read and
         ' written according to the machine's locale.
-        SerialPort1.Encoding = Encoding.Default
+        SerialPort1.Encoding = System.Text.Encoding.Default
 
         ' 10000 ms, so a read waits up to 10 s before timing out.
         SerialPort1.ReadTimeout = 10000
@@ -451,7 +475,7 @@ is_error:
         SerialPort1.Parity = IO.Ports.Parity.None
         SerialPort1.StopBits = IO.Ports.StopBits.One
         SerialPort1.DataBits = 8
-        SerialPort1.Encoding = Encoding.Default
+        SerialPort1.Encoding = System.Text.Encoding.Default
         ' 100000 ms is a 100 s read timeout, ten times the 10 s set in btnConnect_Click.
         SerialPort1.ReadTimeout = 100000
         RTBStatus.AppendText("Try Baud 125000" + vbCrLf)

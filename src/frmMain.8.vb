@@ -20,6 +20,7 @@ Partial Public Class frmMain
     Dim ConfigLoaded As Boolean
     Dim dataload As Integer
     Dim x As Integer
+    Dim TabsLoaded As Boolean
     ''' <summary>
     ''' Clears LocalChanges first, so the save prompt below only appears if it is set again during
     ''' this call, which can only happen while connected.
@@ -263,6 +264,74 @@ Partial Public Class frmMain
         TabControl1.TabPages.Remove(TabPageLog)
         TabControl1.TabPages.Remove(TabPage7)
         TabControl3.TabPages.Remove(TabPage9)
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the device pages that tabload removed, in their designer order. TabPageMISC,
+    ''' which Load removes, stays out.
+    ''' </summary>
+    Private Sub tabload2()
+        tabload()
+        TabControl1.TabPages.AddRange(New TabPage() {TabPageInterface, TabPageDiag, TabPageDnShift, TabPageUpShift, TabPageAdv, TabPageLock, TabPageSoft, TabPageWin, TabPageInput, TabPageOutput, TabPageShiftE, TabPageShiftS, TabPageLog, TabPageIOs, TabPage7})
+        TabControl3.TabPages.Add(TabPage9)
+        TabsLoaded = True
+    End Sub
+
+    ' Command codes of the six-byte command frame, beside the stop code &H2F in usbDisConn.
+    Private Const RequestDataCode As Byte = &H52
+    Private Const MakePermanentCode As Byte = &H53
+
+    ''' <summary>
+    ''' Sends a command frame: "<", the code and five zero bytes, then ">".
+    ''' </summary>
+    Private Sub SendCommand(ByVal code As Byte)
+        Dim a(5) As Byte
+        a(0) = code
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Write("<")
+            SerialPort1.Write(a, 0, 6)
+            SerialPort1.Write(">")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Asks the device for its next frames.
+    ''' </summary>
+    Sub usbConn()
+        SendCommand(RequestDataCode)
+    End Sub
+
+    ''' <summary>
+    ''' After a value is sent, makes the device keep it when "Make changes permanent" is checked.
+    ''' </summary>
+    Private Sub AutoSave()
+        If CheckBoxChanges.Checked = True Then
+            SendCommand(MakePermanentCode)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets LocalChanges when a map cell differs from the copy taken when the map was loaded.
+    ''' </summary>
+    Private Sub CompareLocalMap()
+        For row = 90 To 111
+            For i = 0 To 29
+                If LocalData(row, i) <> LocalData2(row, i) Then LocalChanges = True
+            Next
+        Next
+    End Sub
+
+    Private Sub CloseFile()
+        LoadedFile = False
+        Array.Clear(FileData, 0, FileData.Length)
+        Timer6.Stop()
+        RTBStatus.AppendText("Map file closed" & vbNewLine)
+
+        If USBConnected = False Then
+            tabload()
+            dataload = 0
+            removeitems()
+        End If
     End Sub
 
 End Class

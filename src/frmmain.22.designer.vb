@@ -17,6 +17,7 @@ Partial Class frmMain
     Friend WithEvents DO2test As System.Windows.Forms.Button
     Friend WithEvents Win1MaxRPM As System.Windows.Forms.TextBox
     Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
     Friend WithEvents Label115 As System.Windows.Forms.Label
     Friend WithEvents Win1MaxAI2 As System.Windows.Forms.TextBox
     Friend WithEvents Win1MinAI2 As System.Windows.Forms.TextBox
@@ -44,6 +45,8 @@ Partial Class frmMain
     Friend WithEvents Win2MinMPH As System.Windows.Forms.TextBox
     Friend WithEvents Label121 As System.Windows.Forms.Label
     Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
     Friend WithEvents Win2MinRPM As System.Windows.Forms.TextBox
     Friend WithEvents CheckBoxWin2sixth As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxWin2fifth As System.Windows.Forms.CheckBox

@@ -127,5 +127,33 @@ Namespace My
                 Me("ToolTip") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/update.txt")>  _
+        Public Property UpdateFeedUrl() As String
+            Get
+                Return CType(Me("UpdateFeedUrl"),String)
+            End Get
+            Set
+                Me("UpdateFeedUrl") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.TelroNia.My.MySettings
+            Get
+                Return Global.TelroNia.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

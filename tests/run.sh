@@ -1,0 +1,27 @@
+#!/bin/bash
+# Installs what the build and the tests need, builds the program and its tests, and runs the tests
+# under Mono (under Xvfb when no display is set), with the device stand-in on a pseudo-terminal.
+cd "$(dirname "$0")/.." || exit 1
+need=""
+for p in mono-complete xvfb xauth socat gcc; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
+if [ -n "$need" ]; then
+    apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null || exit 1
+fi
+dotnet build -c Release -v q tests/TelroNia.Tests/TelroNia.Tests.vbproj || exit 1
+
+if [ -z "$DISPLAY" ]; then
+    Xvfb :91 -screen 0 1600x1000x24 >/dev/null 2>&1 &
+    xvfb=$!
+    export DISPLAY=:91
+    sleep 1
+fi
+export MONO_IOMAP=all
+packages=$(dotnet nuget locals global-packages --list | sed 's/^[^:]*: *//')
+timeout 1800 mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    tests/TelroNia.Tests/bin/Release/net48/TelroNia.Tests.dll -noappdomain | tee /tmp/telronia-tests.out
+rc=${PIPESTATUS[0]}
+[ -n "$xvfb" ] && kill $xvfb
+# The plain closing line: "N passed, N failed".
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/telronia-tests.out |
+    tail -1 | { read t e f s && echo "$((t - e - f - s)) passed, $((e + f)) failed"; }
+exit $rc
