@@ -215,10 +215,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    ''' <summary>
-    ''' Has no Handles clause, so it only runs if attached with AddHandler.
-    ''' </summary>
-    Private Sub TabControlOutputs_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub TabControlOutputs_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs) Handles TabControlOutputs.DrawItem
 
         Dim g As Graphics = e.Graphics
         Dim t As TabPage = TabControlOutputs.TabPages(e.Index)
