@@ -725,9 +725,7 @@ Partial Public Class frmMain
     Private Sub ConfigLoad()
         If ConfigLoaded = True Then Exit Sub
 
-        ParseDataArray()
-        RefreshComboBox()
-        RefreshShiftMaps()
+        ShowSettings()
 
         USBConnected = True
         ConfigLoaded = True
@@ -748,6 +746,23 @@ Partial Public Class frmMain
             Case 5 : ConnType.Text = "SMART Device Type = SMART 250 TCM"
         End Select
         CheckBoxChanges.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' True while the program itself fills the settings controls, so that their change events
+    ''' send nothing back.
+    ''' </summary>
+    Dim Filling As Boolean
+
+    ''' <summary>
+    ''' Fills the settings controls and the shift maps from the device's or the file's data.
+    ''' </summary>
+    Private Sub ShowSettings()
+        Filling = True
+        ParseDataArray()
+        RefreshComboBox()
+        RefreshShiftMaps()
+        Filling = False
     End Sub
 
     ''' <summary>

@@ -246,6 +246,80 @@ Partial Public Class frmMain
         Chart1.Series("AI2").Points.AddXY(n, ai2)
     End Sub
 
+#Region "Data log"
+    Private LogStart As Date
+
+    Private Sub BtnStartLogging_Click(sender As Object, e As EventArgs) Handles BtnStartLogging.Click
+        Dim dialog As New SaveFileDialog
+        dialog.Filter = "Data logs (*.csv)|*.csv"
+        If dialog.ShowDialog() = DialogResult.OK Then
+            StartLog(dialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the log file with its header line; Datalog then adds a line per live frame.
+    ''' </summary>
+    Sub StartLog(ByVal path As String)
+        file = New System.IO.StreamWriter(path)
+        file.WriteLine("Time,RPM,MPH,TPS,AI2,Gear")
+        For Each s In Chart1.Series
+            s.Points.Clear()
+        Next
+        logger = True
+        LogStart = Now
+        Timer3.Start()
+        DatalogLEDon.Visible = True
+        DatalogTMR.Visible = True
+        BtnStartLogging.Enabled = False
+        BtnStopLogging.Enabled = True
+        RTBStatus.AppendText("Datalog started " & path & vbNewLine)
+    End Sub
+
+    Private Sub BtnStopLogging_Click(sender As Object, e As EventArgs) Handles BtnStopLogging.Click
+        logger = False
+        file.Close()
+        Timer3.Stop()
+        DatalogLEDon.Visible = False
+        BtnStopLogging.Enabled = False
+        RTBStatus.AppendText("Datalog stopped" & vbNewLine)
+    End Sub
+
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
+        DatalogTMR.Text = (Now - LogStart).ToString("mm\:ss")
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Dim dialog As New OpenFileDialog
+        dialog.Filter = "Data logs (*.csv)|*.csv"
+        If dialog.ShowDialog() = DialogResult.OK Then
+            OpenLog(dialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plots the columns of a saved log in the chart on the log page, one point per line.
+    ''' </summary>
+    Sub OpenLog(ByVal path As String)
+        For Each s In Chart1.Series
+            s.Points.Clear()
+        Next
+        Dim lines() As String = System.IO.File.ReadAllLines(path)
+        For n = 1 To lines.Length - 1
+            Dim values() As String = lines(n).Split(","c)
+            If values.Length >= 5 Then
+                Chart1.Series("RPM").Points.AddXY(n - 1, Val(values(1)))
+                Chart1.Series("MPH").Points.AddXY(n - 1, Val(values(2)))
+                Chart1.Series("TPS").Points.AddXY(n - 1, Val(values(3)))
+                Chart1.Series("AI2").Points.AddXY(n - 1, Val(values(4)))
+            End If
+        Next
+        If Not TabControl1.TabPages.Contains(TabPageLog) Then TabControl1.TabPages.Add(TabPageLog)
+        TabControl1.SelectedTab = TabPageLog
+        RTBStatus.AppendText("Datalog opened " & path & vbNewLine)
+    End Sub
+#End Region
+
 #Region "Serial Port Communication"
     Function ReceiveSerialData() As String 'FRMDATA
         Try

@@ -465,8 +465,7 @@ Partial Public Class frmMain
 	End Sub
 
 	''' <summary>
-	''' Starts a row like cell 8, so Left does nothing, and its upper limit on Enter is DutyMax
-	''' instead of 250.
+	''' Starts a row like cell 8, so Left does nothing.
 	''' </summary>
 	Private Sub TextBox4to5a_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBShiftMapE12.KeyDown
 	   If e.KeyCode = Keys.Right Then
@@ -501,14 +500,13 @@ Partial Public Class frmMain
 		If e.KeyCode = Keys.Enter Then
 			e.SuppressKeyPress = True
 			If IsNumeric(TBShiftMapE12.Text) Then
-				' Enter clamps this cell to 1..DutyMax (100), but Page Up still steps up to 250,
-				' so any value above 100 reached by paging is cut to 100 on Enter.
+				' Enter clamps this cell to 1..250, the same range Page Up and Page Down step in.
 				If CDbl(TBShiftMapE12.Text) < 1 Then
 					TBShiftMapE12.Text = CStr(1)
 				End If
 				' New Trans on Codes
-				If CDbl(TBShiftMapE12.Text) > DutyMax Then
-					TBShiftMapE12.Text = CStr(DutyMax)
+				If CDbl(TBShiftMapE12.Text) > 250 Then
+					TBShiftMapE12.Text = CStr(250)
 				End If
 				' End of New Trans on Codes
 

@@ -193,9 +193,7 @@ Partial Public Class frmMain
             e.SuppressKeyPress = True
             If IsNumeric(TBShiftMapS12.Text) Then
                 If CDbl(TBShiftMapS12.Text) < 1 Then TBShiftMapS12.Text = 1
-                ' This cell is capped at DutyMax (100), although Page Up still steps it as high as
-                ' 250.
-                If CDbl(TBShiftMapS12.Text) > DutyMax Then TBShiftMapS12.Text = DutyMax
+                If CDbl(TBShiftMapS12.Text) > 250 Then TBShiftMapS12.Text = 250
             Else
                 If TBShiftMapS12.Text <> "" Then TBShiftMapS12.Text = 15
             End If

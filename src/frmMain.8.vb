@@ -292,6 +292,20 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Sends a settings write: "<", the row and column, the value's four bytes, then ">", and keeps
+    ''' the value in LocalData.
+    ''' </summary>
+    Private Sub SendSetting(ByVal row As Integer, ByVal column As Integer, ByVal value As Integer)
+        LocalData(row, column) = value
+        Dim address As Byte() = {row, column}
+        Dim data As Byte() = BitConverter.GetBytes(value)
+        If SerialPort1.IsOpen Then SerialPort1.Write("<")
+        If SerialPort1.IsOpen Then SerialPort1.Write(address, 0, address.Length)
+        If SerialPort1.IsOpen Then SerialPort1.Write(data, 0, data.Length)
+        If SerialPort1.IsOpen Then SerialPort1.Write(">")
+    End Sub
+
+    ''' <summary>
     ''' Asks the device for its next frames.
     ''' </summary>
     Sub usbConn()
@@ -330,5 +344,94 @@ Partial Public Class frmMain
             removeitems()
         End If
     End Sub
+
+#Region "Map files"
+    ' A .map file is text: 22 lines for rows 90 to 111, each the 30 values of columns 0 to 29
+    ' separated by commas.
+
+    Private Sub BtnSaveMAP_Click(sender As Object, e As EventArgs) Handles BtnSaveMAP.Click
+        Dim dialog As New SaveFileDialog
+        dialog.Filter = "Map files (*.map)|*.map"
+        If dialog.ShowDialog() = DialogResult.OK Then
+            SaveMap(dialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the current map to a file; afterwards the map counts as unchanged.
+    ''' </summary>
+    Sub SaveMap(ByVal path As String)
+        Dim lines(21) As String
+        For row = 90 To 111
+            Dim values(29) As String
+            For i = 0 To 29
+                values(i) = LocalData(row, i)
+                LocalData2(row, i) = LocalData(row, i)
+            Next
+            lines(row - 90) = String.Join(",", values)
+        Next
+        System.IO.File.WriteAllLines(path, lines)
+        RTBStatus.AppendText("Map saved to " & path & vbNewLine)
+    End Sub
+
+    Private Sub BtnOpenMap_Click(sender As Object, e As EventArgs) Handles BtnOpenMap.Click
+        Dim dialog As New OpenFileDialog
+        dialog.Filter = "Map files (*.map)|*.map"
+        If dialog.ShowDialog() = DialogResult.OK Then
+            Try
+                OpenMap(dialog.FileName)
+            Catch ex As Exception
+                MsgBox("Map file not loaded: " & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads a map file into FileData and shows it in the configuration pages. A missing, empty or
+    ''' malformed file throws before anything is changed.
+    ''' </summary>
+    Sub OpenMap(ByVal path As String)
+        Dim lines() As String = System.IO.File.ReadAllLines(path)
+        Dim data(21, 29) As Integer
+        If lines.Length <> 22 Then Throw New System.IO.InvalidDataException("a map file has 22 lines, this one has " & lines.Length)
+        For row = 0 To 21
+            Dim values() As String = lines(row).Split(","c)
+            If values.Length <> 30 Then Throw New System.IO.InvalidDataException("line " & (row + 1) & " does not hold 30 values")
+            For i = 0 To 29
+                If Not Integer.TryParse(values(i), data(row, i)) Then Throw New System.IO.InvalidDataException("line " & (row + 1) & " holds """ & values(i) & """")
+            Next
+        Next
+
+        For row = 0 To 21
+            For i = 0 To 29
+                FileData(row + 90, i) = data(row, i)
+            Next
+        Next
+        LoadedFile = True
+        LabelFileName.Text = "File Name = " & System.IO.Path.GetFileName(path)
+        RTBStatus.AppendText("Map file loaded " & path & vbNewLine)
+        tabload2()
+        ShowSettings()
+        Timer6.Start()
+    End Sub
+
+    Private Sub BtnCloseMapFile_Click(sender As Object, e As EventArgs) Handles BtnCloseMapFile.Click
+        CloseFile()
+    End Sub
+
+    ''' <summary>
+    ''' Sends every cell of the loaded map to the device as settings writes.
+    ''' </summary>
+    Private Sub BtnUploadMap_Click(sender As Object, e As EventArgs) Handles BtnUploadMap.Click
+        For row = 90 To 111
+            For i = 0 To 29
+                SendSetting(row, i, FileData(row, i))
+            Next
+        Next
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Map file uploaded" & vbNewLine)
+        AutoSave()
+    End Sub
+#End Region
 
 End Class
