@@ -203,6 +203,13 @@ Partial Public Class frmMain
             TableDnShiftDuty(j + 1) = LocalData(99, j)
             InTableDnShiftDuty(j + 1) = LocalData(99, j)
         Next
+        ' Box j of each 30-entry table (LoadTables) shows Table(j).
+        For j = 1 To tblUpShiftDur.Count
+            tblUpShiftDur(j).Text = TableUpShiftDur(j)
+            tblDnShiftDur(j).Text = TableDnShiftDur(j)
+            tblUpShiftDuty(j).Text = TableUpShiftDuty(j)
+            tblDnShiftDuty(j).Text = TableDnShiftDuty(j)
+        Next
 
         ' Row DutyMax holds general settings. Columns 0, 8, 18-21 and 26 are not read here.
         TransType = LocalData(DutyMax, 1)
@@ -759,6 +766,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ShowSettings()
         Filling = True
+        showitems()
         ParseDataArray()
         RefreshComboBox()
         RefreshShiftMaps()
@@ -786,6 +794,19 @@ Partial Public Class frmMain
             Controls.Find("TBShiftMapED" & j, True)(0).Text = ShiftMapED(j)
             Controls.Find("TBShiftMapS" & j, True)(0).Text = ShiftMapS(j)
             Controls.Find("TBShiftMapSD" & j, True)(0).Text = ShiftMapSD(j)
+            ' Cells 8 to 19 belong to the 3-4, 4-5 and 5-6 shifts, shown as the graphs draw them.
+            For Each map In New String() {"E", "ED", "S", "SD"}
+                Controls.Find("TBShiftMap" & map & j, True)(0).Visible = forwardgears > j \ 4 + 1
+            Next
+        Next
+        For Each c As Control In New Control() {PB34, PB43, PBS34, PBS43, Label44, Label77, Label162, Label170}
+            c.Visible = forwardgears > 3
+        Next
+        For Each c As Control In New Control() {PB45, PB54, PBS45, PBS54, Label85, Label83, Label161, Label169}
+            c.Visible = forwardgears > 4
+        Next
+        For Each c As Control In New Control() {PB56, PB65, PBS56, PBS65, Label89, Label87, Label160, Label163}
+            c.Visible = forwardgears > 5
         Next
         UpdateShiftMap()
         UpdateShiftMapS()

@@ -324,7 +324,9 @@ Partial Public Class frmMain
     Function ReceiveSerialData() As String 'FRMDATA
         Try
             Dim Incoming As String
-            ' ReadExisting returns whatever is buffered without waiting for a full packet.
+            ' ReadExisting returns whatever is buffered without waiting for a full packet. Mono's
+            ' waits for the read timeout when nothing is buffered, so an empty buffer reads as "".
+            If SerialPort1.BytesToRead = 0 Then Return ""
             Incoming = SerialPort1.ReadExisting()
             If Incoming Is Nothing Then
                 Return "nothing" & vbCrLf

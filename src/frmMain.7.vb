@@ -377,6 +377,14 @@ is_error:
         tblBaseDutyPRN.Add(TBBaseDutyPRN1)
         tblBaseDutyPRN.Add(TBBaseDutyPRN2)
         tblBaseDutyPRN.Add(TBBaseDutyPRN3)
+
+        ' Every table box sends on Enter and is bold while it differs from its table entry.
+        For Each tbl As Collection In {tblUpShiftDur, tblDnShiftDur, tblUpShiftDuty, tblDnShiftDuty, tblShiftDurPRND, tblBaseDuty, tblBaseDutyPRND, tblBaseDutyTemp, tblShiftDurTemp, tblBaseDutyVolt, tblBaseDutyPRN}
+            For Each box As TextBox In tbl
+                AddHandler box.KeyDown, AddressOf TableBox_KeyDown
+                AddHandler box.TextChanged, AddressOf TableBox_TextChanged
+            Next
+        Next
     End Sub
 
     ''' <summary>

@@ -1,6 +1,7 @@
 #!/bin/bash
 # Installs what the build and the tests need, builds the program and its tests, and runs the tests
-# under Mono (under Xvfb when no display is set), with the device stand-in on a pseudo-terminal.
+# under Mono (under Xvfb when no display is set), with their own device stand-in on a
+# pseudo-terminal (/dev/ttyUSB9, see stubs/device.sh) and the ioctl shim that lets Mono open it.
 cd "$(dirname "$0")/.." || exit 1
 need=""
 for p in mono-complete xvfb xauth socat gcc; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
@@ -16,10 +17,13 @@ if [ -z "$DISPLAY" ]; then
     sleep 1
 fi
 export MONO_IOMAP=all
+export DEVICE_PORT=/dev/ttyUSB9 DEVICE_SIDE=/tmp/devside-test DEVICE_LOG=/tmp/device-test.log DEVICE_PID=/tmp/device-test.pid
+stubs/device.sh start >/dev/null || exit 1
 packages=$(dotnet nuget locals global-packages --list | sed 's/^[^:]*: *//')
-timeout 1800 mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+LD_PRELOAD=$PWD/stubs/ttyshim.so timeout 1800 mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/TelroNia.Tests/bin/Release/net48/TelroNia.Tests.dll -noappdomain | tee /tmp/telronia-tests.out
 rc=${PIPESTATUS[0]}
+stubs/device.sh stop >/dev/null
 [ -n "$xvfb" ] && kill $xvfb
 # The plain closing line: "N passed, N failed".
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/telronia-tests.out |

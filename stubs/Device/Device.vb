@@ -15,8 +15,9 @@ Imports System.Threading
 '''   bootloader      "&lt;" &amp;H46 0 0 0 0 0 0 "&gt;"                                 9 bytes
 ''' Bytes outside frames (such as the &amp;H0F bytes after a reset) are logged and ignored.
 '''
-''' Device to host: a request in a session's first ConfigBatchesPerSession requests is answered
-''' with the version frame and the 20 tables; later requests get one round of live frames. The
+''' Device to host: a session's first request is answered with the version frame and the 20
+''' tables, ConfigBatchesPerSession times over (so that the program's count of configuration
+''' frames passes 80 and it loads them); later requests get one round of live frames. The
 ''' program sends a request after every accepted C and D frame, so a round brings two requests:
 ''' requests that come while a live round is still due (at most one per MinLiveGap) share that
 ''' round instead of each getting its own, which keeps the exchange from doubling every round.
@@ -180,9 +181,9 @@ Public NotInheritable Class Device
     Private Sub DataRequest()
         requests += 1
         If configBatchesCounted < ConfigBatchesPerSession Then
-            configBatchesCounted += 1
-            configBatchesQueued += 1
-            Log.Write($"request #{requests}: configuration batch {configBatchesCounted} of {ConfigBatchesPerSession} (session {session})")
+            configBatchesQueued += ConfigBatchesPerSession - configBatchesCounted
+            configBatchesCounted = ConfigBatchesPerSession
+            Log.Write($"request #{requests}: {ConfigBatchesPerSession} configuration batches (session {session})")
         Else
             liveRequests += 1
             If liveRequests = 1 OrElse liveRequests Mod LogEveryNthLiveRequest = 0 Then

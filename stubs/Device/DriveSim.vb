@@ -1,10 +1,11 @@
 ''' <summary>
 ''' A small simulated drive that the live frames report. Time drives it: a 60-second throttle
 ''' cycle (stand still, pull away, ease off, cruise, coast and brake, kick-down, light throttle),
-''' road speed from a plain force balance, the gear from the device's own shift maps (rows 92-95,
-''' economy and sport maps taking turns every cycle), engine and shaft speeds from gear ratios and
-''' converter slip, lockup from rows 100 and 102, and transmission temperature, line pressure,
-''' battery voltage and accelerations drifting with it.
+''' road speed from a plain force balance, the gear from the device's own shift maps (rows
+''' 92-95, economy and sport maps taking turns every cycle) and rpm shift points (row 110),
+''' engine and shaft speeds from gear ratios and converter slip, lockup from rows 100 and 102,
+''' and transmission temperature, line pressure, battery voltage and accelerations drifting with
+''' it.
 ''' Callers hold the device lock (Device.Gate), since it reads the live tables.
 ''' </summary>
 Public NotInheritable Class DriveSim
@@ -156,7 +157,9 @@ Public NotInheritable Class DriveSim
             shiftTimeLeft -= dt
             If shiftTimeLeft <= 0 Then Shifting = False
         Else
-            If Gear < ForwardGears AndAlso Mph > MapSpeed(upRow, Gear - 1, Tps) Then
+            ' Up-shift past the map speed, or past the gear's rpm shift point (row 110, 0 = none).
+            Dim rpmLimit = If(Gear <= 5, tables(110, Gear - 1), 0)
+            If Gear < ForwardGears AndAlso (Mph > MapSpeed(upRow, Gear - 1, Tps) OrElse (rpmLimit > 0 AndAlso EngineRpm > rpmLimit)) Then
                 StartShift(Gear + 1, 96, 98, Gear - 1)
             ElseIf Gear > 1 AndAlso Mph < MapSpeed(downRow, Gear - 2, Tps) Then
                 StartShift(Gear - 1, 97, 99, Gear - 2)
