@@ -767,6 +767,7 @@ Partial Public Class frmMain
     Private Sub ShowSettings()
         Filling = True
         showitems()
+        FillComboBoxes()
         ParseDataArray()
         RefreshComboBox()
         RefreshShiftMaps()

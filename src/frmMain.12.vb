@@ -856,5 +856,352 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' The texts of each kind of settings combo box in code order, as RefreshComboBox shows
+    ''' them: a text's place in its list is its code.
+    ''' </summary>
+    Dim SolConfigTexts() As String = {"None", "Shift Solenoid", "Lockup Solenoid", "PCS Solenoid", "Overdrive Off", "Torque Reduction", "Windowed #1", "Windowed #2", "Economy / Sport", "Auto / Manual", "Stallup Mode", "Digital Output"}
+    Dim DOTypeTexts() As String = {"None", "Overdrive Off", "Torque Reduction", "Windowed #1", "Windowed #2", "Economy / Sport", "Auto / Manual", "Stallup Mode"}
+    Dim AITypeTexts() As String = {"None", "Throttle Position", "Ratchet Shifter", "Shift Selector", "RAW Analog", "Digital Input DI5"}
+    Dim DITypeTexts() As String = {"None", "Up Button", "Down Button", "Brake Switch", "Stallup Switch", "Overdrive Off", "Auto / Manual", "Sport / Economy", "Reverse Switch", "AI-1 Switched State", "AI-2 Switched State", "AI-3 Switched State", "AI-4 Switched State", "DO-1 Switched State", "DO-2 Switched State", "DO-3 Switched State", "DO-4 Switched State"}
+    Dim FreqFunctionTexts() As String = {"None", "Frequency Input #1", "Frequency Input #2", "Frequency Input #3", "Frequency Input #4"}
+    Dim AnalogFunctionTexts() As String = {"None", "Analog Input #1", "Analog Input #2", "Analog Input #3", "Analog Input #4"}
+    Dim DigitalFunctionTexts() As String = {"None", "Digital Input #1", "Digital Input #2", "Digital Input #3", "Digital Input #4", "Digital Input #5", "Digital Input #6", "Digital Input #7", "Digital Input #8", "AI-1 Switched State", "AI-2 Switched State", "AI-3 Switched State", "AI-4 Switched State", "DO-1 Switched State", "DO-2 Switched State", "DO-3 Switched State", "DO-4 Switched State"}
+    Dim ProtocolTexts() As String = {"SMART Protocol 1.0", "SMART Protocol 2.0", "SMART Protocol 3.0", "SMART Protocol 4.0"}
+    Dim TransTypeTexts() As String = {"None", "Mitsu W4A33", "Toyota A340E", "Subaru 4EAT P1", "Custom"}
+
+    ''' <summary>
+    ''' Gives the settings combo boxes their lists again, which removeitems empties.
+    ''' </summary>
+    Private Sub FillComboBoxes()
+        For Each box In New ComboBox() {ComboBoxSolAConfig, ComboBoxSolBConfig, ComboBoxSolCConfig, ComboBoxSolDConfig, ComboBoxSolEConfig, ComboBoxSolFConfig, ComboBoxSolGConfig, ComboBoxSolHConfig}
+            If box.Items.Count = 0 Then box.Items.AddRange(SolConfigTexts)
+        Next
+        For Each box In New ComboBox() {ComboBoxDO1, ComboBoxDO2}
+            If box.Items.Count = 0 Then box.Items.AddRange(DOTypeTexts)
+        Next
+        For Each box In New ComboBox() {ComboBoxAI1, ComboBoxAI2, ComboBoxAI3, ComboBoxAI4}
+            If box.Items.Count = 0 Then box.Items.AddRange(AITypeTexts)
+        Next
+        For Each box In New ComboBox() {ComboBoxDI1, ComboBoxDI2, ComboBoxDI3, ComboBoxDI4, ComboBoxDI5}
+            If box.Items.Count = 0 Then box.Items.AddRange(DITypeTexts)
+        Next
+        For Each box In New ComboBox() {CBRPM, CBSpeed, CBInputRpm, CBOutputRPM, CBSpeed2}
+            If box.Items.Count = 0 Then box.Items.AddRange(FreqFunctionTexts)
+        Next
+        For Each box In New ComboBox() {CbFnTPS, CbFnPRND, CbFnTemp, CbFnPres}
+            If box.Items.Count = 0 Then box.Items.AddRange(AnalogFunctionTexts)
+        Next
+        For Each box In New ComboBox() {CbFnUpBtn, CBfnDnBtn, CBfnBrakeSw, CBfnAutoSw, CBfnMapSw, CBfnOverdriveSw, CBfnStallSw, CBfnParkSw, CBfnReverseSw, CBfnNeutralSw, CBfnDriveSw, CBfn3rdSw, CBfn2ndSw, CBfnLowSw, CBfnWinterSw}
+            If box.Items.Count = 0 Then box.Items.AddRange(DigitalFunctionTexts)
+        Next
+        If ComboBoxProtocol.Items.Count = 0 Then ComboBoxProtocol.Items.AddRange(ProtocolTexts)
+        If CBTransType.Items.Count = 0 Then CBTransType.Items.AddRange(TransTypeTexts)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the bit of the clicked box in LocalData(row, column) when it is checked, clears it
+    ''' when not, and sends the cell. boxes lists the cell's boxes from bit 1 up, in the order
+    ''' ParseDataArray and RefreshComboBox show them, so the box's place gives its bit. Bits that
+    ''' no box shows keep their stored value. Returns the cell as sent.
+    ''' </summary>
+    Private Function SendChoiceBit(ByVal row As Integer, ByVal column As Integer, ByVal box As CheckBox, ByVal boxes() As CheckBox, ByVal what As String) As Integer
+        Dim bit As Integer = 1 << Array.IndexOf(boxes, box)
+        If box.Checked = True Then
+            SendSetting(row, column, LocalData(row, column) Or bit)
+        Else
+            SendSetting(row, column, LocalData(row, column) And Not bit)
+        End If
+        changes = True
+        RTBStatus.AppendText("Data sent to device... " + what + vbNewLine)
+        AutoSave()
+        Return LocalData(row, column)
+    End Function
+
+    ''' <summary>
+    ''' The solenoids of each gear: one cell per gear in row 105, columns 19 (1st) to 24 (6th) and
+    ''' 25 (reverse), bit 1 solenoid A up to bit 128 solenoid H.
+    ''' </summary>
+    Private Sub FirstSol_Click(sender As Object, e As EventArgs) Handles CheckBox15.Click, CheckBox18.Click, CheckBox1stC.Click, CheckBox1stD.Click, CheckBox1stE.Click, CheckBox1stF.Click, CheckBox1stG.Click, CheckBox1stH.Click
+        If Filling = True Then Exit Sub
+        FirstSol = SendChoiceBit(105, 19, sender, {CheckBox15, CheckBox18, CheckBox1stC, CheckBox1stD, CheckBox1stE, CheckBox1stF, CheckBox1stG, CheckBox1stH}, "1st gear solenoids")
+    End Sub
+
+    Private Sub SecondSol_Click(sender As Object, e As EventArgs) Handles CheckBox16.Click, CheckBox14.Click, CheckBox2ndC.Click, CheckBox2ndD.Click, CheckBox2ndE.Click, CheckBox2ndF.Click, CheckBox2ndG.Click, CheckBox2ndH.Click
+        If Filling = True Then Exit Sub
+        SecondSol = SendChoiceBit(105, 20, sender, {CheckBox16, CheckBox14, CheckBox2ndC, CheckBox2ndD, CheckBox2ndE, CheckBox2ndF, CheckBox2ndG, CheckBox2ndH}, "2nd gear solenoids")
+    End Sub
+
+    Private Sub ThirdSol_Click(sender As Object, e As EventArgs) Handles CheckBox23.Click, CheckBox22.Click, CheckBox3rdC.Click, CheckBox3rdD.Click, CheckBox3rdE.Click, CheckBox3rdF.Click, CheckBox3rdG.Click, CheckBox3rdH.Click
+        If Filling = True Then Exit Sub
+        ThirdSol = SendChoiceBit(105, 21, sender, {CheckBox23, CheckBox22, CheckBox3rdC, CheckBox3rdD, CheckBox3rdE, CheckBox3rdF, CheckBox3rdG, CheckBox3rdH}, "3rd gear solenoids")
+    End Sub
+
+    Private Sub FourthSol_Click(sender As Object, e As EventArgs) Handles CheckBox27.Click, CheckBox26.Click, CheckBox4thC.Click, CheckBox4thD.Click, CheckBox4thE.Click, CheckBox4thF.Click, CheckBox4thG.Click, CheckBox4thH.Click
+        If Filling = True Then Exit Sub
+        FourthSol = SendChoiceBit(105, 22, sender, {CheckBox27, CheckBox26, CheckBox4thC, CheckBox4thD, CheckBox4thE, CheckBox4thF, CheckBox4thG, CheckBox4thH}, "4th gear solenoids")
+    End Sub
+
+    Private Sub FifthSol_Click(sender As Object, e As EventArgs) Handles CheckBox31.Click, CheckBox30.Click, CheckBox5thC.Click, CheckBox5thD.Click, CheckBox5thE.Click, CheckBox5thF.Click, CheckBox5thG.Click, CheckBox5thH.Click
+        If Filling = True Then Exit Sub
+        FifthSol = SendChoiceBit(105, 23, sender, {CheckBox31, CheckBox30, CheckBox5thC, CheckBox5thD, CheckBox5thE, CheckBox5thF, CheckBox5thG, CheckBox5thH}, "5th gear solenoids")
+    End Sub
+
+    Private Sub SixthSol_Click(sender As Object, e As EventArgs) Handles CheckBox43.Click, CheckBox42.Click, CheckBox6thC.Click, CheckBox6thD.Click, CheckBox6thE.Click, CheckBox6thF.Click, CheckBox6thG.Click, CheckBox6thH.Click
+        If Filling = True Then Exit Sub
+        SixthSol = SendChoiceBit(105, 24, sender, {CheckBox43, CheckBox42, CheckBox6thC, CheckBox6thD, CheckBox6thE, CheckBox6thF, CheckBox6thG, CheckBox6thH}, "6th gear solenoids")
+    End Sub
+
+    Private Sub ReverseSol_Click(sender As Object, e As EventArgs) Handles CheckBox61.Click, CheckBox60.Click, CheckBoxRevC.Click, CheckBoxRevD.Click, CheckBoxRevE.Click, CheckBoxRevF.Click, CheckBoxRevG.Click, CheckBoxRevH.Click
+        If Filling = True Then Exit Sub
+        ReverseSol = SendChoiceBit(105, 25, sender, {CheckBox61, CheckBox60, CheckBoxRevC, CheckBoxRevD, CheckBoxRevE, CheckBoxRevF, CheckBoxRevG, CheckBoxRevH}, "Reverse gear solenoids")
+    End Sub
+
+    ''' <summary>
+    ''' RPM up-shifter (row DutyMax, column 15): bit 1 the up-shifter, bits 2 to 32 the 1-2 to 5-6
+    ''' shifts.
+    ''' </summary>
+    Private Sub UpShifter_Click(sender As Object, e As EventArgs) Handles CheckBox44.Click, CheckBox6.Click, CheckBox5.Click, CheckBox4.Click, CheckBox3.Click, CheckBox2.Click
+        If Filling = True Then Exit Sub
+        upshifter = SendChoiceBit(DutyMax, 15, sender, {CheckBox44, CheckBox6, CheckBox5, CheckBox4, CheckBox3, CheckBox2}, "RPM up-shift")
+    End Sub
+
+    ''' <summary>
+    ''' Lockup (row DutyMax, column 27): bit 1 lockup on, bits 2 to 64 lockup in 1st to 6th gear.
+    ''' </summary>
+    Private Sub LockupByte_Click(sender As Object, e As EventArgs) Handles CheckLockup.Click, CheckLockup1.Click, CheckLockup2.Click, CheckLockup3.Click, CheckLockup4.Click, CheckLockup5.Click, CheckLockup6.Click
+        If Filling = True Then Exit Sub
+        LockupByte = SendChoiceBit(DutyMax, 27, sender, {CheckLockup, CheckLockup1, CheckLockup2, CheckLockup3, CheckLockup4, CheckLockup5, CheckLockup6}, "Lockup")
+    End Sub
+
+    ''' <summary>
+    ''' Stall-up mode (row 102, column 21): enable 1, brake 2, input 4, hold 2nd 8.
+    ''' </summary>
+    Private Sub StallByte_Click(sender As Object, e As EventArgs) Handles CheckBoxStallEnable.Click, CheckBoxStallBrake.Click, CheckBoxStallInput.Click, CheckBoxStall2ND.Click
+        If Filling = True Then Exit Sub
+        StallByte = SendChoiceBit(102, 21, sender, {CheckBoxStallEnable, CheckBoxStallBrake, CheckBoxStallInput, CheckBoxStall2ND}, "Stall up mode")
+    End Sub
+
+    ''' <summary>
+    ''' Inverted outputs DO1-DO4 (row DutyMax, column 25), pull-downs DI1-DI8 (row 101, column 16)
+    ''' and inverted solenoids A-D (row 101, column 17), bit 1 for the first box.
+    ''' </summary>
+    Private Sub InvertOutputs_Click(sender As Object, e As EventArgs) Handles CheckBoxInvertDO1.Click, CheckBoxInvertDO2.Click, CheckBoxInvertDo3.Click, CheckBoxInvertDo4.Click
+        If Filling = True Then Exit Sub
+        InvertOutputs = SendChoiceBit(DutyMax, 25, sender, {CheckBoxInvertDO1, CheckBoxInvertDO2, CheckBoxInvertDo3, CheckBoxInvertDo4}, "Invert outputs")
+    End Sub
+
+    Private Sub DIxPullDown_Click(sender As Object, e As EventArgs) Handles CbDI1PullDown.Click, CbDI2PullDown.Click, CbDI3PullDown.Click, CbDI4PullDown.Click, CbDI5PullDown.Click, CbDI6PullDown.Click, CbDI7PullDown.Click, CbDI8PullDown.Click
+        If Filling = True Then Exit Sub
+        DIxPullDown = SendChoiceBit(101, 16, sender, {CbDI1PullDown, CbDI2PullDown, CbDI3PullDown, CbDI4PullDown, CbDI5PullDown, CbDI6PullDown, CbDI7PullDown, CbDI8PullDown}, "Digital input pull downs")
+    End Sub
+
+    Private Sub InvertSolOutputs_Click(sender As Object, e As EventArgs) Handles CheckBoxInvertSolA.Click, CheckBoxInvertSolB.Click, CheckBoxInvertSolC.Click, CheckBoxInvertSolD.Click
+        If Filling = True Then Exit Sub
+        InvertSolOutputs = SendChoiceBit(101, 17, sender, {CheckBoxInvertSolA, CheckBoxInvertSolB, CheckBoxInvertSolC, CheckBoxInvertSolD}, "Invert solenoid outputs")
+    End Sub
+
+    ''' <summary>
+    ''' Boxes that show a whole cell (nonzero is checked) send 1 when checked and 0 when not.
+    ''' </summary>
+    Private Sub OnOffChoice_Click(sender As Object, e As EventArgs) Handles CheckBoxAudio.Click, CheckBoxOdShifter.Click, CheckBoxEnableDnShiftPro.Click, CheckBoxSoft.Click, CheckLockupBrake.Click, CheckBoxWin1Enable.Click, CheckBoxWin2Enable.Click
+        If Filling = True Then Exit Sub
+        Dim value As Integer = 0
+        If sender.Checked = True Then value = 1
+        Select Case True
+            Case sender Is CheckBoxAudio : audio = sender.Checked : SendSetting(DutyMax, 7, value)
+            Case sender Is CheckBoxOdShifter : OdShifter = value : SendSetting(DutyMax, 11, value)
+            Case sender Is CheckBoxEnableDnShiftPro : DnShiftEnable = value : SendSetting(DutyMax, 14, value)
+            Case sender Is CheckBoxSoft : PCS = value : SendSetting(DutyMax, 29, value)
+            Case sender Is CheckLockupBrake : LockupBrake = value : SendSetting(102, 4, value)
+            Case sender Is CheckBoxWin1Enable : Win1Enable = value : SendSetting(102, 6, value)
+            Case sender Is CheckBoxWin2Enable : Win2Enable = value : SendSetting(102, 14, value)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Solenoid A-H role, the code whose text RefreshComboBox shows: A-D in row 105 columns 26-29,
+    ''' E-H in row 106 columns 15-18. A text with no code sends nothing.
+    ''' </summary>
+    Private Sub SolConfig_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxSolAConfig.SelectedIndexChanged, ComboBoxSolBConfig.SelectedIndexChanged, ComboBoxSolCConfig.SelectedIndexChanged, ComboBoxSolDConfig.SelectedIndexChanged, ComboBoxSolEConfig.SelectedIndexChanged, ComboBoxSolFConfig.SelectedIndexChanged, ComboBoxSolGConfig.SelectedIndexChanged, ComboBoxSolHConfig.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(SolConfigTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is ComboBoxSolAConfig : SolAConfig = code : SendSetting(105, 26, code)
+            Case sender Is ComboBoxSolBConfig : SolBConfig = code : SendSetting(105, 27, code)
+            Case sender Is ComboBoxSolCConfig : SolCConfig = code : SendSetting(105, 28, code)
+            Case sender Is ComboBoxSolDConfig : SolDConfig = code : SendSetting(105, 29, code)
+            Case sender Is ComboBoxSolEConfig : SolEConfig = code : SendSetting(106, 15, code)
+            Case sender Is ComboBoxSolFConfig : SolFConfig = code : SendSetting(106, 16, code)
+            Case sender Is ComboBoxSolGConfig : SolGConfig = code : SendSetting(106, 17, code)
+            Case sender Is ComboBoxSolHConfig : SolHConfig = code : SendSetting(106, 18, code)
+        End Select
+        ' As in RefreshComboBox: solenoid C as lockup enables CheckLockup, D as PCS CheckBoxSoft.
+        If SolCConfig = 2 Then CheckLockup.Enabled = True
+        If SolDConfig = 3 Then CheckBoxSoft.Enabled = True
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Solenoid config " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Output DO1/DO2 function (row 106, columns 2-3), analog input AI1-AI4 type (columns 11-14)
+    ''' and digital input DI1-DI5 type (columns 6-10).
+    ''' </summary>
+    Private Sub DOType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxDO1.SelectedIndexChanged, ComboBoxDO2.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(DOTypeTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is ComboBoxDO1 : do1type = code : SendSetting(106, 2, code)
+            Case sender Is ComboBoxDO2 : do2type = code : SendSetting(106, 3, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Output function " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    Private Sub AIType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAI1.SelectedIndexChanged, ComboBoxAI2.SelectedIndexChanged, ComboBoxAI3.SelectedIndexChanged, ComboBoxAI4.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(AITypeTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is ComboBoxAI1 : ai1type = code : SendSetting(106, 11, code)
+            Case sender Is ComboBoxAI2 : ai2type = code : SendSetting(106, 12, code)
+            Case sender Is ComboBoxAI3 : ai3type = code : SendSetting(106, 13, code)
+            Case sender Is ComboBoxAI4 : ai4type = code : SendSetting(106, 14, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Analog input type " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    Private Sub DIType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxDI1.SelectedIndexChanged, ComboBoxDI2.SelectedIndexChanged, ComboBoxDI3.SelectedIndexChanged, ComboBoxDI4.SelectedIndexChanged, ComboBoxDI5.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(DITypeTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is ComboBoxDI1 : di1type = code : SendSetting(106, 6, code)
+            Case sender Is ComboBoxDI2 : di2type = code : SendSetting(106, 7, code)
+            Case sender Is ComboBoxDI3 : di3type = code : SendSetting(106, 8, code)
+            Case sender Is ComboBoxDI4 : di4type = code : SendSetting(106, 9, code)
+            Case sender Is ComboBoxDI5 : di5type = code : SendSetting(106, 10, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Digital input type " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Input functions in row 104: frequency inputs for rpm, speed, input rpm, output rpm and
+    ''' speed 2 (columns 0-4), analog inputs for TPS, PRND, temperature and pressure (columns 5-8),
+    ''' digital inputs for the buttons and switches (columns 12-26).
+    ''' </summary>
+    Private Sub FreqFunction_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBRPM.SelectedIndexChanged, CBSpeed.SelectedIndexChanged, CBInputRpm.SelectedIndexChanged, CBOutputRPM.SelectedIndexChanged, CBSpeed2.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(FreqFunctionTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is CBRPM : FnRpm = code : SendSetting(104, 0, code)
+            Case sender Is CBSpeed : FnMph = code : SendSetting(104, 1, code)
+            Case sender Is CBInputRpm : FnInputRpm = code : SendSetting(104, 2, code)
+            Case sender Is CBOutputRPM : FnOutputRpm = code : SendSetting(104, 3, code)
+            Case sender Is CBSpeed2 : FnMph2 = code : SendSetting(104, 4, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Frequency input function " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    Private Sub AnalogFunction_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbFnTPS.SelectedIndexChanged, CbFnPRND.SelectedIndexChanged, CbFnTemp.SelectedIndexChanged, CbFnPres.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(AnalogFunctionTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is CbFnTPS : FnTps = code : SendSetting(104, 5, code)
+            Case sender Is CbFnPRND : FnPrnd = code : SendSetting(104, 6, code)
+            Case sender Is CbFnTemp : FnTemp = code : SendSetting(104, 7, code)
+            Case sender Is CbFnPres : FnPres = code : SendSetting(104, 8, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Analog input function " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    Private Sub DigitalFunction_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CbFnUpBtn.SelectedIndexChanged, CBfnDnBtn.SelectedIndexChanged, CBfnBrakeSw.SelectedIndexChanged, CBfnAutoSw.SelectedIndexChanged, CBfnMapSw.SelectedIndexChanged, CBfnOverdriveSw.SelectedIndexChanged, CBfnStallSw.SelectedIndexChanged, CBfnParkSw.SelectedIndexChanged, CBfnReverseSw.SelectedIndexChanged, CBfnNeutralSw.SelectedIndexChanged, CBfnDriveSw.SelectedIndexChanged, CBfn3rdSw.SelectedIndexChanged, CBfn2ndSw.SelectedIndexChanged, CBfnLowSw.SelectedIndexChanged, CBfnWinterSw.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(DigitalFunctionTexts, CStr(sender.Text))
+        If code < 0 Then Exit Sub
+        Select Case True
+            Case sender Is CbFnUpBtn : FnUpBtn = code : SendSetting(104, 12, code)
+            Case sender Is CBfnDnBtn : FnDnBtn = code : SendSetting(104, 13, code)
+            Case sender Is CBfnBrakeSw : FnBrakeSw = code : SendSetting(104, 14, code)
+            Case sender Is CBfnAutoSw : FnAutoSw = code : SendSetting(104, 15, code)
+            Case sender Is CBfnMapSw : FnMapSw = code : SendSetting(104, 16, code)
+            Case sender Is CBfnOverdriveSw : FnOverdriveSw = code : SendSetting(104, 17, code)
+            Case sender Is CBfnStallSw : FnStallSw = code : SendSetting(104, 18, code)
+            Case sender Is CBfnParkSw : FnParkSw = code : SendSetting(104, 19, code)
+            Case sender Is CBfnReverseSw : FnReverseSw = code : SendSetting(104, 20, code)
+            Case sender Is CBfnNeutralSw : FnNeutralSw = code : SendSetting(104, 21, code)
+            Case sender Is CBfnDriveSw : FnDriveSw = code : SendSetting(104, 22, code)
+            Case sender Is CBfn3rdSw : Fn3rdSw = code : SendSetting(104, 23, code)
+            Case sender Is CBfn2ndSw : Fn2ndSw = code : SendSetting(104, 24, code)
+            Case sender Is CBfnLowSw : FnLowSw = code : SendSetting(104, 25, code)
+            Case sender Is CBfnWinterSw : FnWinterSw = code : SendSetting(104, 26, code)
+        End Select
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Digital input function " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Display protocol (row DutyMax, column 6) and transmission type (column 1).
+    ''' </summary>
+    Private Sub ComboBoxProtocol_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxProtocol.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(ProtocolTexts, ComboBoxProtocol.Text)
+        If code < 0 Then Exit Sub
+        protocol = code
+        SendSetting(DutyMax, 6, code)
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Display protocol " + ComboBoxProtocol.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    Private Sub CBTransType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBTransType.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        Dim code As Integer = Array.IndexOf(TransTypeTexts, CBTransType.Text)
+        If code < 0 Then Exit Sub
+        TransType = code
+        SendSetting(DutyMax, 1, code)
+        changes = True
+        RTBStatus.AppendText("Data sent to device... Transmission type " + CBTransType.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Standard shows the shift maps in mph, Metric in km/h. Nothing is sent; the maps are
+    ''' refilled and redrawn in the chosen unit.
+    ''' </summary>
+    Private Sub ComboBoxUnits_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxUnits.SelectedIndexChanged
+        If Filling = True Then Exit Sub
+        If ComboBoxUnits.Text = "Standard" Then
+            StandardMeasure = True
+        Else
+            StandardMeasure = False
+        End If
+        ' The map cells are on the form only while the device pages are (tabload2); otherwise the
+        ' next ShowSettings shows them in the new unit.
+        If TabsLoaded = True Then
+            Filling = True
+            RefreshShiftMaps()
+            Filling = False
+        End If
+    End Sub
+
 
 End Class

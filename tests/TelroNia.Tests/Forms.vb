@@ -27,6 +27,11 @@ Module Forms
         control.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>Clicks a control, as the mouse does.</summary>
+    Sub Click(control As Control)
+        control.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Lets timers and queued events of the forms run for a while.</summary>
     Sub Pump(milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)

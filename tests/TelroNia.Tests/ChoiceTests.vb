@@ -1,0 +1,53 @@
+''' <summary>
+''' The settings check boxes and combo boxes send each choice to the device stand-in.
+''' </summary>
+<Collection("forms")>
+Public Class ChoiceTests
+
+    <Fact>
+    Public Sub FillingTheControlsFromTheDeviceSendsNothing()
+        Dim since = Mark()
+        Dim form = Connect()
+        Pump(500)
+        Assert.DoesNotContain("settings write", ReadLog().Substring(since))
+        Disconnect(form)
+    End Sub
+
+    <Fact>
+    Public Sub ACheckBoxSetsItsBitOfTheSharedCell()
+        Dim form = Connect()
+        Dim since = Mark()
+        Dim lockup = CType(Field(form, "LocalData"), Integer(,))(100, 27)
+        Click(form.CheckLockup3)
+        Assert.True(Logged("settings write: row 100, column 27, value " & (lockup Xor 8) & " (", since))
+        Click(form.CheckLockup3)
+        Assert.True(Logged("settings write: row 100, column 27, value " & lockup & " (", since))
+        Disconnect(form)
+    End Sub
+
+    <Fact>
+    Public Sub AComboBoxSendsTheCodeOfItsText()
+        Dim form = Connect()
+        Dim since = Mark()
+        form.ComboBoxSolCConfig.SelectedItem = "Torque Reduction"
+        Assert.True(Logged("settings write: row 105, column 28, value 5 (", since))
+        form.ComboBoxSolCConfig.SelectedItem = "Lockup Solenoid"
+        Assert.True(Logged("settings write: row 105, column 28, value 2 (", since))
+        Disconnect(form)
+        form = Connect()
+        Assert.Equal("Lockup Solenoid", form.ComboBoxSolCConfig.Text)
+        Disconnect(form)
+    End Sub
+
+    <Fact>
+    Public Sub TheUnitsSwitchShowsTheMapsInKmh()
+        Dim form = Connect()
+        Dim mph = CType(Field(form, "McuData"), Integer(,))(92, 3)
+        form.ComboBoxUnits.SelectedItem = "Metric"
+        Assert.Equal(CStr(CInt(mph * 1.609)), form.TBShiftMapE3.Text)
+        form.ComboBoxUnits.SelectedItem = "Standard"
+        Assert.Equal(CStr(mph), form.TBShiftMapE3.Text)
+        Disconnect(form)
+    End Sub
+
+End Class
