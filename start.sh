@@ -7,6 +7,9 @@ here=$PWD
 exe=src/bin/Release/net48/TelroNia.exe
 [ -f "$exe" ] || dotnet build -c Release -v q src/TelroNia.vbproj || exit 1
 stubs/device.sh status >/dev/null 2>&1 || stubs/device.sh || exit 1
+# The update feed stand-in (stubs/updatefeed.sh), left running like the device stand-in; without
+# it the program only says that its update check failed.
+stubs/updatefeed.sh >/dev/null || true
 if [ -z "$DISPLAY" ]; then
     Xvfb :99 -screen 0 1600x1000x24 >/dev/null 2>&1 &
     export DISPLAY=:99

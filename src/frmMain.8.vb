@@ -277,13 +277,22 @@ Partial Public Class frmMain
     ' Command codes of the six-byte command frame, beside the stop code &H2F in usbDisConn.
     Private Const RequestDataCode As Byte = &H52
     Private Const MakePermanentCode As Byte = &H53
+    ' The byte after the code says which output, point or axis.
+    Private Const OutputTestCode As Byte = &H54
+    Private Const TpsCalibrateCode As Byte = &H50
+    Private Const AccelCalibrateCode As Byte = &H41
+    Private Const ClearCodesCode As Byte = &H43
+    Private Const RestoreDefaultsCode As Byte = &H44
+    Private Const UpdateModeCode As Byte = &H4D
 
     ''' <summary>
     ''' Sends a command frame: "<", the code and five zero bytes, then ">".
+    ''' An argument, when given, takes the place of the first zero byte.
     ''' </summary>
-    Private Sub SendCommand(ByVal code As Byte)
+    Private Sub SendCommand(ByVal code As Byte, Optional ByVal argument As Byte = 0)
         Dim a(5) As Byte
         a(0) = code
+        a(1) = argument
         If SerialPort1.IsOpen = True Then
             SerialPort1.Write("<")
             SerialPort1.Write(a, 0, 6)
@@ -336,6 +345,7 @@ Partial Public Class frmMain
         LoadedFile = False
         Array.Clear(FileData, 0, FileData.Length)
         Timer6.Stop()
+        LabelFileName.Text = "File Name = N/A"
         RTBStatus.AppendText("Map file closed" & vbNewLine)
 
         If USBConnected = False Then

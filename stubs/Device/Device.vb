@@ -12,6 +12,9 @@ Imports System.Threading
 '''   settings write  "&lt;" row(90-111) column value(Int32, little-endian) "&gt;"   8 bytes
 '''   command         "&lt;" code 0 0 0 0 0 "&gt;"                                    8 bytes
 '''                   &amp;H2F stop, &amp;H49 reset, &amp;H52 data request, &amp;H53 make permanent
+'''                   with an argument in the byte after the code (see Dispatch):
+'''                   &amp;H54 output test, &amp;H50 TPS calibration, &amp;H41 accelerometer
+'''                   calibration, &amp;H43 clear codes, &amp;H44 restore defaults, &amp;H4D update mode
 '''   bootloader      "&lt;" &amp;H46 0 0 0 0 0 0 "&gt;"                                 9 bytes
 ''' Bytes outside frames (such as the &amp;H0F bytes after a reset) are logged and ignored.
 '''
@@ -36,6 +39,17 @@ Public NotInheritable Class Device
     Private Const CmdReset As Byte = &H49
     Private Const CmdRequest As Byte = &H52
     Private Const CmdMakePermanent As Byte = &H53
+    Private Const CmdOutputTest As Byte = &H54
+    Private Const CmdTpsCalibrate As Byte = &H50
+    Private Const CmdAccelCalibrate As Byte = &H41
+    Private Const CmdClearCodes As Byte = &H43
+    Private Const CmdRestoreDefaults As Byte = &H44
+    Private Const CmdUpdateMode As Byte = &H4D
+
+    ''' <summary>The output test's outputs by argument: 1-7 solenoids, 8-11 DO1-DO4, 12-15 buttons.</summary>
+    Public Shared ReadOnly OutputNames As String() =
+        {"", "solenoid A", "solenoid B", "solenoid C", "solenoid D", "solenoid E", "solenoid F", "solenoid G",
+         "DO1", "DO2", "DO3", "DO4", "economy button", "overdrive button", "up button", "down button"}
 
     ''' <summary>Guards every field below, the tables, the simulation and the frame builder.</summary>
     Private ReadOnly Gate As New Object()
@@ -54,6 +68,7 @@ Public NotInheritable Class Device
     Private requests As Long
     Private liveRequests As Long
     Private liveRounds As Long
+    Private versionPending As Boolean          ' the next live round starts with the version frame
 
     ' Frame parser state.
     Private Enum ParseState
@@ -154,6 +169,41 @@ Public NotInheritable Class Device
             Case CmdMakePermanent
                 tables.CopyLiveToSaved()
                 Log.Write("make-permanent received: live tables copied to the saved set")
+            Case CmdOutputTest
+                Dim output As Integer = body(1)
+                If output < 1 OrElse output >= OutputNames.Length Then
+                    Log.Write($"output test ignored: no output {output}")
+                Else
+                    sim.AdvanceTo(clock.Elapsed.TotalSeconds)
+                    frames.TestUntil(output) = sim.Seconds + Frames.TestSeconds
+                    Log.Write($"output test: {OutputNames(output)} (output {output}) on for {Frames.TestSeconds:0} s")
+                End If
+            Case CmdTpsCalibrate
+                sim.AdvanceTo(clock.Elapsed.TotalSeconds)
+                Dim column = If(body(1) = 0, 11, 12)
+                Dim old = tables(101, column)
+                tables(101, column) = sim.RawTps
+                Log.Write($"TPS calibration: {If(body(1) = 0, 0, 100)} % point (row 101, column {column}) = raw {tables(101, column)} (was {old}) at {sim.Tps:0} % throttle")
+            Case CmdAccelCalibrate
+                sim.AdvanceTo(clock.Elapsed.TotalSeconds)
+                If body(1) = 0 Then
+                    frames.LevelAccelerometer()
+                ElseIf body(1) <= 6 Then
+                    frames.AccelOffset((body(1) - 1) \ 2) += If(body(1) Mod 2 = 1, -Frames.AccelStep, Frames.AccelStep)
+                End If
+                Log.Write($"accelerometer {If(body(1) = 0, "calibrated", "nudge " & body(1))}: offsets X {frames.AccelOffset(0)}, Y {frames.AccelOffset(1)}, Z {frames.AccelOffset(2)}")
+            Case CmdClearCodes
+                Log.Write($"clear codes received: {frames.Codes.Count} code(s) cleared")
+                frames.Codes.Clear()
+            Case CmdRestoreDefaults
+                tables.RestoreDefaults()
+                Array.Clear(frames.AccelOffset, 0, 3)
+                configBatchesCounted = 0
+                Log.Write("restore defaults received: live tables back to the defaults, accelerometer offsets cleared; the next request gets the configuration batches again")
+            Case CmdUpdateMode
+                frames.UpdateMode = body(1) <> 0
+                versionPending = True
+                Log.Write($"update mode {If(frames.UpdateMode, "set", "cleared")}; the next live round starts with the version frame")
             Case Else
                 Log.Write($"unknown command 0x{code:X2} ignored (frame < {Log.Hex(body)} >)")
         End Select
@@ -263,6 +313,11 @@ Public NotInheritable Class Device
     Private Function LiveRound() As Byte()
         sim.AdvanceTo(clock.Elapsed.TotalSeconds)
         Using ms As New MemoryStream()
+            If versionPending Then
+                versionPending = False
+                Dim v = Frames.Wire(frames.Version())
+                ms.Write(v, 0, v.Length)
+            End If
             For Each payload In frames.LiveRound()
                 Dim b = Frames.Wire(payload)
                 ms.Write(b, 0, b.Length)

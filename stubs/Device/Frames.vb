@@ -21,6 +21,18 @@ Public NotInheritable Class Frames
     Private ReadOnly maxCurrentMa(6) As Integer
     Private maxBattery As Double
 
+    ' What the host's commands set (Device.vb): outputs on test, the stored fault codes, the
+    ' accelerometer offsets and the update mode flag.
+    Public Const TestSeconds As Double = 3.0
+    Public Const AccelStep As Integer = 10                       ' counts per nudge, 0.06 g
+    Public Shared ReadOnly AccelBias As Integer() = {25, -20, 12} ' how far off the uncalibrated sensor reads, counts
+    ''' <summary>Sim time until which output 1-15 (Device.OutputNames) stays on for its test.</summary>
+    Public ReadOnly TestUntil(15) As Double
+    ''' <summary>Stored fault codes, by parseData's numbers (1 = P0121, 16 = P0753).</summary>
+    Public ReadOnly Codes As New List(Of Integer) From {1, 16}
+    Public ReadOnly AccelOffset(2) As Integer
+    Public Property UpdateMode As Boolean
+
     Public Sub New(tables As Tables, sim As DriveSim)
         Me.tables = tables
         Me.sim = sim
@@ -74,7 +86,7 @@ Public NotInheritable Class Frames
         sb.Append(Fmt.Num(FirmwareHundredths, 3))
         sb.Append("0"c)
         sb.Append(Fmt.Num(SerialNumber, 5))
-        sb.Append(Fmt.Num(0, 3))
+        sb.Append(Fmt.Num(Bit(UpdateMode, 1), 3))
         Return sb.ToString().PadRight(43, "0"c)
     End Function
 
@@ -89,6 +101,7 @@ Public NotInheritable Class Frames
     End Function
 
     Private Function SolenoidOn(index As Integer) As Boolean
+        If index < 7 AndAlso Testing(index + 1) Then Return True   ' solenoids A-G are outputs 1-7 of the output test
         Select Case SolenoidRole(index)
             Case 1
                 Dim gear = Math.Max(1, Math.Min(6, sim.Gear))
@@ -157,6 +170,40 @@ Public NotInheritable Class Frames
     End Function
 
     ' ---------------------------------------------------------------------------------------
+    ' Output tests and accelerometer calibration.
+    ' ---------------------------------------------------------------------------------------
+
+    Public Function Testing(output As Integer) As Boolean
+        Return sim.Seconds < TestUntil(output)
+    End Function
+
+    ''' <summary>R frame test bits: bit 0 while any output is on test, bit 1 for output first, bit 2 for the next, ...</summary>
+    Private Function TestBits(first As Integer, count As Integer) As Integer
+        Dim bits = 0
+        For i = 1 To TestUntil.Length - 1
+            If Testing(i) Then bits = 1
+        Next
+        For i = 0 To count - 1
+            If Testing(first + i) Then bits = bits Or (2 << i)
+        Next
+        Return bits
+    End Function
+
+    ''' <summary>Reading of axis 0-2 (X, Y, Z) for an acceleration in g, bias and offset added.</summary>
+    Private Function Accel(axis As Integer, g As Double) As Integer
+        Return Math.Max(0, Math.Min(1000, DriveSim.AccelRaw(g) + AccelBias(axis) + AccelOffset(axis)))
+    End Function
+
+    ''' <summary>Sets the offsets so that the readings now show level: X and Y 0 g, Z 1 g.</summary>
+    Public Sub LevelAccelerometer()
+        Dim reading = {sim.LongitudinalG, sim.LateralG, 1.0}
+        Dim level = {DriveSim.AccelRaw(0.0), DriveSim.AccelRaw(0.0), DriveSim.AccelRaw(1.0)}
+        For axis = 0 To 2
+            AccelOffset(axis) = level(axis) - DriveSim.AccelRaw(reading(axis)) - AccelBias(axis)
+        Next
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------
     ' Live frames.
     ' ---------------------------------------------------------------------------------------
 
@@ -177,15 +224,15 @@ Public NotInheritable Class Frames
         sb.Append(Fmt.Num(Bit(SolenoidOn(0), 1), 3))
         sb.Append(Fmt.Num(Bit(SolenoidOn(1), 1), 3))
         sb.Append(Fmt.Num(Bit(SolenoidOn(2), 1), 3))
-        sb.Append(Fmt.Num(0, 3))
-        sb.Append(Fmt.Num(0, 3))
-        sb.Append(Fmt.Num(0, 3))
+        sb.Append(Fmt.Num(Bit(Testing(14), 1), 3))
+        sb.Append(Fmt.Num(Bit(Testing(15), 1), 3))
+        sb.Append(Fmt.Num(Bit(Testing(13), 1), 3))
         sb.Append(Fmt.Num(sim.Gear, 3))
         sb.Append(Fmt.Num(TempF(sim.TransTempC), 4))
         sb.Append(Fmt.Num(sim.Tps, 3))
         sb.Append(Fmt.Num(sim.EngineRpm, 5))
         sb.Append(Fmt.Num(sim.OutputRpm, 5))
-        sb.Append(Fmt.Num(Bit(sim.Economy, 1), 3))
+        sb.Append(Fmt.Num(Bit(sim.Economy OrElse Testing(12), 1), 3))
         sb.Append(Fmt.Num(100, 3))
         sb.Append(Fmt.Num(sim.Mph, 3))
         sb.Append(Fmt.Num(SolenoidWithRole(2), 3))
@@ -237,6 +284,7 @@ Public NotInheritable Class Frames
     Public Function FrameK() As String
         Dim status = 2 Or 8 Or Bit(Not sim.Economy, 4) Or Bit(sim.Braking, 16)
         Dim modes = Bit(tables(100, 11) <> 0, 4) Or Bit(sim.Economy, 8) Or Bit(Not sim.Economy, 16)
+        modes = modes Or Bit(Testing(8), 1) Or Bit(Testing(9), 2) Or Bit(Testing(12), 8)   ' DO1, DO2 and the economy button on test
         Dim windows = Bit(InWindow(tables(102, 6) <> 0, tables(102, 7), tables(102, 8), tables(102, 9), tables(102, 10)), 1) Or
                       Bit(InWindow(tables(102, 14) <> 0, tables(102, 15), tables(102, 16), tables(102, 17), tables(102, 18)), 2) Or
                       Bit(InWindow((tables(102, 21) And 1) <> 0, tables(102, 22), tables(102, 23), tables(102, 24), tables(102, 25)), 4)
@@ -244,9 +292,9 @@ Public NotInheritable Class Frames
         Dim slip As Double = 0
         If sim.EngineRpm > 1 Then slip = (sim.EngineRpm - sim.InputRpm) / sim.EngineRpm * 10000.0
         Dim sb As New StringBuilder("K")
-        sb.Append(Fmt.Num(0, 2))
+        sb.Append(Fmt.Num(Codes.Count, 2))
         For i = 1 To 9
-            sb.Append(Fmt.Num(0, 3))
+            sb.Append(Fmt.Num(If(i <= Codes.Count, Codes(i - 1), 0), 3))
         Next
         sb.Append(Fmt.Num(status, 3))
         sb.Append(Fmt.Num(modes, 3))
@@ -290,14 +338,14 @@ Public NotInheritable Class Frames
         Dim sb As New StringBuilder("R")
         sb.Append(Fmt.Num(0, 4))
         sb.Append(Fmt.Num(sim.BatteryVolts * 100.0, 4))
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(gx), 4))
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(gy), 4))
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(gz), 4))
+        sb.Append(Fmt.Num(Accel(0, gx), 4))
+        sb.Append(Fmt.Num(Accel(1, gy), 4))
+        sb.Append(Fmt.Num(Accel(2, gz), 4))
         sb.Append(Fmt.Num(2048 + gx * 410, 4))
         sb.Append(Fmt.Num(2048 + gy * 410, 4))
         sb.Append(Fmt.Num(2048 + gz * 410, 4))
-        sb.Append(Fmt.Num(0, 3))
-        sb.Append(Fmt.Num(0, 3))
+        sb.Append(Fmt.Num(TestBits(1, 7), 3))
+        sb.Append(Fmt.Num(TestBits(8, 4), 3))
         sb.Append(Fmt.Num(Bit(sim.Lockup, 1), 3))
         sb.Append(Fmt.Num(0, 3))
         sb.Append(Fmt.Num(sim.InputRpm, 5))
@@ -364,9 +412,9 @@ Public NotInheritable Class Frames
         sb.Append(Fmt.Num(Bit(SolenoidOn(5), 1), 3))
         sb.Append(Fmt.Num(Bit(SolenoidOn(6), 1), 3))
         sb.Append("000000")
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(sim.LongitudinalG), 4))
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(sim.LateralG), 4))
-        sb.Append(Fmt.Num(DriveSim.AccelRaw(1.0), 4))
+        sb.Append(Fmt.Num(Accel(0, sim.LongitudinalG), 4))
+        sb.Append(Fmt.Num(Accel(1, sim.LateralG), 4))
+        sb.Append(Fmt.Num(Accel(2, 1.0), 4))
         sb.Append("00000")
         Return Exactly(sb.ToString(), 33)
     End Function

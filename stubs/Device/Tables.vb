@@ -35,6 +35,11 @@ Public NotInheritable Class Tables
         End Set
     End Property
 
+    ''' <summary>Puts the live set back to the defaults (the restore-defaults command, &amp;H44).</summary>
+    Public Sub RestoreDefaults()
+        LoadDefaults()
+    End Sub
+
     Public Sub CopyLiveToSaved()
         Array.Copy(live, saved, live.Length)
     End Sub

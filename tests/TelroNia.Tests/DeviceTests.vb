@@ -111,6 +111,21 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub TheOutputsTabHeadersAreDrawnByTheForm()
+        Dim form = Forms.Main()
+        form.Show()
+        Invoke(form, "tabload2")
+        form.TabControl1.SelectedTab = form.TabPageOutput
+        Pump(300)
+        Dim header = form.TabControlOutputs.GetTabRect(0)
+        Using picture As New Bitmap(form.TabControlOutputs.Width, form.TabControlOutputs.Height)
+            form.TabControlOutputs.DrawToBitmap(picture, New Rectangle(0, 0, picture.Width, picture.Height))
+            Assert.Equal(Color.DarkSeaGreen.ToArgb(), picture.GetPixel(header.X + 4, header.Y + 4).ToArgb())
+        End Using
+        Invoke(form, "tabload")
+    End Sub
+
+    <Fact>
     Public Sub ParseDataKeepsAPartialFrameDropsAStrayEndAndIgnoresAnUnknownLength()
         Dim form = Forms.Main()
         Dim mcu = CType(Field(form, "McuData"), Integer(,))
