@@ -5,7 +5,7 @@
 cd "$(dirname "$0")" || exit 1
 here=$PWD
 exe=src/bin/Release/net48/TelroNia.exe
-[ -f "$exe" ] || dotnet build -c Release -v q src/TelroNia.vbproj || exit 1
+dotnet build -c Release -v q -clp:ErrorsOnly src/TelroNia.vbproj || exit 1
 stubs/device.sh status >/dev/null 2>&1 || stubs/device.sh || exit 1
 # The update feed stand-in (stubs/updatefeed.sh), left running like the device stand-in; without
 # it the program only says that its update check failed.

@@ -405,6 +405,10 @@ is_error:
         End Try
     End Sub
 
+    Private Sub BtnCheckForUpdates_Click(sender As Object, e As EventArgs) Handles BtnCheckForUpdates.Click
+        CheckForUpdates()
+    End Sub
+
     Private Sub frmMain_SizeChanged(sender As Object, e As EventArgs) Handles Me.Resize
         ' Widths follow the group boxes with fixed margins, e.g. a 600 px wide GroupBoxDTCs gives
         ' RTBCodes 475 px.
