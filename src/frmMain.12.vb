@@ -113,6 +113,19 @@ Partial Public Class frmMain
         ' Win2Enable variable. Nonzero means checked in both.
         CheckBoxWin1Enable.Checked = LocalData(102, 6) <> 0
         CheckBoxWin2Enable.Checked = Win2Enable <> 0
+        ' Bits 2 to 64 of the same cells select gears 1 to 6, as the "L" settings message shows.
+        CheckBoxWin1first.Checked = (Win1Enable And 2) <> 0
+        CheckBoxWin1second.Checked = (Win1Enable And 4) <> 0
+        CheckBoxWin1third.Checked = (Win1Enable And 8) <> 0
+        CheckBoxWin1fourth.Checked = (Win1Enable And 16) <> 0
+        CheckBoxWin1fifth.Checked = (Win1Enable And 32) <> 0
+        CheckBoxWin1Sixth.Checked = (Win1Enable And 64) <> 0
+        CheckBoxWin2first.Checked = (Win2Enable And 2) <> 0
+        CheckBoxWin2second.Checked = (Win2Enable And 4) <> 0
+        CheckBoxWin2third.Checked = (Win2Enable And 8) <> 0
+        CheckBoxWin2Fourth.Checked = (Win2Enable And 16) <> 0
+        CheckBoxWin2fifth.Checked = (Win2Enable And 32) <> 0
+        CheckBoxWin2sixth.Checked = (Win2Enable And 64) <> 0
         ' Only bits 1, 2, 4 and 8 of StallByte are shown; higher bits are ignored here. For
         ' example, StallByte = 9 checks CheckBoxStallEnable and CheckBoxStall2ND.
         CheckBoxStallEnable.Checked = (StallByte And 1) <> 0
@@ -1002,9 +1015,23 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Windows 1 and 2 (row 102, columns 6 and 14): bit 1 enables the window, bits 2 to 64 its
+    ''' gears 1 to 6.
+    ''' </summary>
+    Private Sub Win1Enable_Click(sender As Object, e As EventArgs) Handles CheckBoxWin1Enable.Click, CheckBoxWin1first.Click, CheckBoxWin1second.Click, CheckBoxWin1third.Click, CheckBoxWin1fourth.Click, CheckBoxWin1fifth.Click, CheckBoxWin1Sixth.Click
+        If Filling = True Then Exit Sub
+        Win1Enable = SendChoiceBit(102, 6, sender, {CheckBoxWin1Enable, CheckBoxWin1first, CheckBoxWin1second, CheckBoxWin1third, CheckBoxWin1fourth, CheckBoxWin1fifth, CheckBoxWin1Sixth}, "Window 1")
+    End Sub
+
+    Private Sub Win2Enable_Click(sender As Object, e As EventArgs) Handles CheckBoxWin2Enable.Click, CheckBoxWin2first.Click, CheckBoxWin2second.Click, CheckBoxWin2third.Click, CheckBoxWin2Fourth.Click, CheckBoxWin2fifth.Click, CheckBoxWin2sixth.Click
+        If Filling = True Then Exit Sub
+        Win2Enable = SendChoiceBit(102, 14, sender, {CheckBoxWin2Enable, CheckBoxWin2first, CheckBoxWin2second, CheckBoxWin2third, CheckBoxWin2Fourth, CheckBoxWin2fifth, CheckBoxWin2sixth}, "Window 2")
+    End Sub
+
+    ''' <summary>
     ''' Boxes that show a whole cell (nonzero is checked) send 1 when checked and 0 when not.
     ''' </summary>
-    Private Sub OnOffChoice_Click(sender As Object, e As EventArgs) Handles CheckBoxAudio.Click, CheckBoxOdShifter.Click, CheckBoxEnableDnShiftPro.Click, CheckBoxSoft.Click, CheckLockupBrake.Click, CheckBoxWin1Enable.Click, CheckBoxWin2Enable.Click
+    Private Sub OnOffChoice_Click(sender As Object, e As EventArgs) Handles CheckBoxAudio.Click, CheckBoxOdShifter.Click, CheckBoxEnableDnShiftPro.Click, CheckBoxSoft.Click, CheckLockupBrake.Click
         If Filling = True Then Exit Sub
         Dim value As Integer = 0
         If sender.Checked = True Then value = 1
@@ -1014,8 +1041,6 @@ Partial Public Class frmMain
             Case sender Is CheckBoxEnableDnShiftPro : DnShiftEnable = value : SendSetting(DutyMax, 14, value)
             Case sender Is CheckBoxSoft : PCS = value : SendSetting(DutyMax, 29, value)
             Case sender Is CheckLockupBrake : LockupBrake = value : SendSetting(102, 4, value)
-            Case sender Is CheckBoxWin1Enable : Win1Enable = value : SendSetting(102, 6, value)
-            Case sender Is CheckBoxWin2Enable : Win2Enable = value : SendSetting(102, 14, value)
         End Select
         changes = True
         RTBStatus.AppendText("Data sent to device... " + sender.Text + vbNewLine)
