@@ -234,6 +234,9 @@ Partial Public Class frmMain
         Label322.Text = dataload
     End Sub
 
+#Region "Data log"
+    Private LogStart As Date
+
     ''' <summary>
     ''' Writes one line of the live values to the open log file and adds them to the log chart.
     ''' </summary>
@@ -245,9 +248,6 @@ Partial Public Class frmMain
         Chart1.Series("TPS").Points.AddXY(n, tps)
         Chart1.Series("AI2").Points.AddXY(n, ai2)
     End Sub
-
-#Region "Data log"
-    Private LogStart As Date
 
     Private Sub BtnStartLogging_Click(sender As Object, e As EventArgs) Handles BtnStartLogging.Click
         Dim dialog As New SaveFileDialog
