@@ -248,6 +248,10 @@ Partial Public Class frmMain
         InvertDigitalA = LocalData(DutyMax, 22)
         InvertDigitalB = LocalData(DutyMax, 23)
         InvertDigitalC = LocalData(DutyMax, 24)
+        ' Each input's High button shows its bit of InvertDigitalA or B, in the order that
+        ' InvertDigitalA_CheckedChanged and InvertDigitalB_CheckedChanged build them.
+        ShowInputLevels(InvertDigitalA, {RBfnUpBtnHigh, RBfnDnBtnHigh, RBfnBrakeHigh, RBfnStallHigh, RBfnAutoHigh, RBfnMapHigh, RBfnWinterHigh, RBfnOverdriveHigh}, {RBfnUpBtnLow, RBfnDnBtnLow, RBfnBrakeLow, RBfnStallLow, RBfnAutoLow, RBfnMapLow, RBfnWinterLow, RBfnOverdriveLow})
+        ShowInputLevels(InvertDigitalB, {RBfnParkHigh, RBfnReverseHigh, RBfnNeutralHigh, RBfnDriveHigh, RBfn3rdHigh, RBfn2ndHigh, RBfnLowHigh}, {RBfnParkLow, RBfnReverseLow, RBfnNeutralLow, RBfnDriveLow, RBfn3rdLow, RBfn2ndLow, RBfnLowLow})
         InvertOutputs = LocalData(DutyMax, 25)
         ' InvertOutputs bits 0-3 map to DO1..DO4. A nonzero And result checks the box.
         CheckBoxInvertDO1.Checked = InvertOutputs And (2 ^ 0)
@@ -726,6 +730,16 @@ Partial Public Class frmMain
     End Sub ' ParseDataArray
 
     ''' <summary>
+    ''' Checks the High button of input i when bit i of mask is set, its Low button when not.
+    ''' </summary>
+    Private Sub ShowInputLevels(ByVal mask As Integer, ByVal high() As RadioButton, ByVal low() As RadioButton)
+        For i = 0 To high.Length - 1
+            high(i).Checked = (mask And (1 << i)) <> 0
+            low(i).Checked = Not high(i).Checked
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Runs once the device's configuration has arrived: fills the settings and shows the online
     ''' state.
     ''' </summary>
@@ -745,15 +759,23 @@ Partial Public Class frmMain
         GreenStatusOn.Visible = True
         YellowStatusOn.Visible = False
         PictureBoxConnecting.Visible = False
-        Select Case connectedtype
-            Case 1 : ConnType.Text = "SMART Device Type = SMART 75 Shift Box"
-            Case 2 : ConnType.Text = "SMART Device Type = SMART 100.1 Shift Box"
-            Case 3 : ConnType.Text = "SMART Device Type = SMART 50.1 Shift Box"
-            Case 4 : ConnType.Text = "SMART Device Type = SMART 150 TCM"
-            Case 5 : ConnType.Text = "SMART Device Type = SMART 250 TCM"
-        End Select
+        ConnType.Text = "SMART Device Type = " & DeviceTypeName(connectedtype)
         CheckBoxChanges.Enabled = True
     End Sub
+
+    ''' <summary>
+    ''' The name of a device type, as the connection page and the loaded map file show it.
+    ''' </summary>
+    Private Function DeviceTypeName(ByVal type As Integer) As String
+        Select Case type
+            Case 1 : Return "SMART 75 Shift Box"
+            Case 2 : Return "SMART 100.1 Shift Box"
+            Case 3 : Return "SMART 50.1 Shift Box"
+            Case 4 : Return "SMART 150 TCM"
+            Case 5 : Return "SMART 250 TCM"
+            Case Else : Return "N/A"
+        End Select
+    End Function
 
     ''' <summary>
     ''' True while the program itself fills the settings controls, so that their change events
@@ -776,21 +798,16 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Shows the four shift maps in mph or km/h as StandardMeasure says, in the cells and the
-    ''' graphs.
+    ''' graphs, from LocalData rows 92-95, where the map cells keep each value they send (in mph).
     ''' </summary>
     Private Sub RefreshShiftMaps()
+        Dim unit As Double = 1.609
+        If StandardMeasure = True Then unit = 1
         For j = 0 To 19
-            If StandardMeasure = True Then
-                ShiftMapE(j) = ShiftMapE_MPH(j)
-                ShiftMapED(j) = ShiftMapED_MPH(j)
-                ShiftMapS(j) = ShiftMapS_MPH(j)
-                ShiftMapSD(j) = ShiftMapSD_MPH(j)
-            Else
-                ShiftMapE(j) = ShiftMapE_KPH(j)
-                ShiftMapED(j) = ShiftMapED_KPH(j)
-                ShiftMapS(j) = ShiftMapS_KPH(j)
-                ShiftMapSD(j) = ShiftMapSD_KPH(j)
-            End If
+            ShiftMapE(j) = LocalData(92, j) * unit
+            ShiftMapED(j) = LocalData(93, j) * unit
+            ShiftMapS(j) = LocalData(94, j) * unit
+            ShiftMapSD(j) = LocalData(95, j) * unit
             Controls.Find("TBShiftMapE" & j, True)(0).Text = ShiftMapE(j)
             Controls.Find("TBShiftMapED" & j, True)(0).Text = ShiftMapED(j)
             Controls.Find("TBShiftMapS" & j, True)(0).Text = ShiftMapS(j)

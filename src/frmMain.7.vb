@@ -41,6 +41,7 @@ Partial Public Class frmMain
 
         'ToolTips
         ToolTip1.Active = True
+        CheckBoxToolTips.Checked = My.Settings.ToolTip
 
         tabload()
         removeitems()

@@ -346,6 +346,9 @@ Partial Public Class frmMain
         Array.Clear(FileData, 0, FileData.Length)
         Timer6.Stop()
         LabelFileName.Text = "File Name = N/A"
+        LabelFileVersion.Text = "File Version = N/A"
+        LabelFileDevice.Text = "File Device Type = N/A"
+        LabelFileFirmwareVersion.Text = "File Firmware Version = N/A"
         RTBStatus.AppendText("Map file closed" & vbNewLine)
 
         If USBConnected = False Then
@@ -356,8 +359,9 @@ Partial Public Class frmMain
     End Sub
 
 #Region "Map files"
-    ' A .map file is text: 22 lines for rows 90 to 111, each the 30 values of columns 0 to 29
-    ' separated by commas.
+    ' A .map file is text: a first line with the program's version, the device type and its
+    ' firmware version it was saved from, then 22 lines for rows 90 to 111, each the 30 values of
+    ' columns 0 to 29, all separated by commas.
 
     Private Sub BtnSaveMAP_Click(sender As Object, e As EventArgs) Handles BtnSaveMAP.Click
         Dim dialog As New SaveFileDialog
@@ -371,14 +375,15 @@ Partial Public Class frmMain
     ''' Writes the current map to a file; afterwards the map counts as unchanged.
     ''' </summary>
     Sub SaveMap(ByVal path As String)
-        Dim lines(21) As String
+        Dim lines(22) As String
+        lines(0) = String.Join(",", Str(version).Trim(), connectedtype, Str(connversion).Trim())
         For row = 90 To 111
             Dim values(29) As String
             For i = 0 To 29
                 values(i) = LocalData(row, i)
                 LocalData2(row, i) = LocalData(row, i)
             Next
-            lines(row - 90) = String.Join(",", values)
+            lines(row - 89) = String.Join(",", values)
         Next
         System.IO.File.WriteAllLines(path, lines)
         RTBStatus.AppendText("Map saved to " & path & vbNewLine)
@@ -403,12 +408,14 @@ Partial Public Class frmMain
     Sub OpenMap(ByVal path As String)
         Dim lines() As String = System.IO.File.ReadAllLines(path)
         Dim data(21, 29) As Integer
-        If lines.Length <> 22 Then Throw New System.IO.InvalidDataException("a map file has 22 lines, this one has " & lines.Length)
+        If lines.Length <> 23 Then Throw New System.IO.InvalidDataException("a map file has 23 lines, this one has " & lines.Length)
+        Dim saved() As String = lines(0).Split(","c)
+        If saved.Length <> 3 OrElse Not IsNumeric(saved(0)) OrElse Not IsNumeric(saved(1)) OrElse Not IsNumeric(saved(2)) Then Throw New System.IO.InvalidDataException("line 1 does not hold the version, device type and firmware version")
         For row = 0 To 21
-            Dim values() As String = lines(row).Split(","c)
-            If values.Length <> 30 Then Throw New System.IO.InvalidDataException("line " & (row + 1) & " does not hold 30 values")
+            Dim values() As String = lines(row + 1).Split(","c)
+            If values.Length <> 30 Then Throw New System.IO.InvalidDataException("line " & (row + 2) & " does not hold 30 values")
             For i = 0 To 29
-                If Not Integer.TryParse(values(i), data(row, i)) Then Throw New System.IO.InvalidDataException("line " & (row + 1) & " holds """ & values(i) & """")
+                If Not Integer.TryParse(values(i), data(row, i)) Then Throw New System.IO.InvalidDataException("line " & (row + 2) & " holds """ & values(i) & """")
             Next
         Next
 
@@ -419,6 +426,9 @@ Partial Public Class frmMain
         Next
         LoadedFile = True
         LabelFileName.Text = "File Name = " & System.IO.Path.GetFileName(path)
+        LabelFileVersion.Text = "File Version = " & Val(saved(0)).ToString("n")
+        LabelFileDevice.Text = "File Device Type = " & DeviceTypeName(Val(saved(1)))
+        LabelFileFirmwareVersion.Text = "File Firmware Version = " & Val(saved(2)).ToString("n")
         RTBStatus.AppendText("Map file loaded " & path & vbNewLine)
         tabload2()
         ShowSettings()

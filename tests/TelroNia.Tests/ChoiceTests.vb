@@ -22,6 +22,18 @@ Public Class ChoiceTests
         Assert.True(Logged("settings write: row 100, column 27, value " & (lockup Xor 8) & " (", since))
         Click(form.CheckLockup3)
         Assert.True(Logged("settings write: row 100, column 27, value " & lockup & " (", since))
+
+        ' The input inversion buttons show the device's bits again after a reconnect.
+        form.TabControl1.SelectedTab = form.TabPageInput
+        Click(form.RBfnBrakeHigh)
+        Assert.True(Logged("settings write: row 100, column 22, value 4 (", since))
+        Disconnect(form)
+        form = Connect()
+        Assert.True(form.RBfnBrakeHigh.Checked)
+        Assert.True(form.RBfnUpBtnLow.Checked)
+        form.TabControl1.SelectedTab = form.TabPageInput
+        Click(form.RBfnBrakeLow)
+        Assert.True(Logged("settings write: row 100, column 22, value 0 (", since))
         Disconnect(form)
     End Sub
 
@@ -47,6 +59,16 @@ Public Class ChoiceTests
         Assert.Equal(CStr(CInt(mph * 1.609)), form.TBShiftMapE3.Text)
         form.ComboBoxUnits.SelectedItem = "Standard"
         Assert.Equal(CStr(mph), form.TBShiftMapE3.Text)
+
+        ' After a cell is sent, the switch shows the value sent.
+        form.TBShiftMapE3.Text = "100"
+        Key(form.TBShiftMapE3, Keys.Enter)
+        form.ComboBoxUnits.SelectedItem = "Metric"
+        Assert.Equal("161", form.TBShiftMapE3.Text)
+        form.ComboBoxUnits.SelectedItem = "Standard"
+        Assert.Equal("100", form.TBShiftMapE3.Text)
+        form.TBShiftMapE3.Text = CStr(mph)
+        Key(form.TBShiftMapE3, Keys.Enter)
         Disconnect(form)
     End Sub
 

@@ -14,7 +14,7 @@ Public Class MapAndLogTests
         Dim path = IO.Path.GetTempFileName()
         local(92, 3) = 77
         form.SaveMap(path)
-        Assert.Equal(22, File.ReadAllLines(path).Length)
+        Assert.Equal(23, File.ReadAllLines(path).Length)
         Assert.Equal(77, CType(Field(form, "LocalData2"), Integer(,))(92, 3))
 
         local(92, 3) = 1
@@ -35,7 +35,7 @@ Public Class MapAndLogTests
         Dim form = Forms.Main()
         Dim empty = Path.GetTempFileName()
         Dim malformed = Path.GetTempFileName()
-        File.WriteAllLines(malformed, Enumerable.Repeat(String.Join(",", Enumerable.Repeat("1", 29)) & ",x", 22))
+        File.WriteAllLines(malformed, {"1.00,4,2.15"}.Concat(Enumerable.Repeat(String.Join(",", Enumerable.Repeat("1", 29)) & ",x", 22)))
         Dim fileData = CType(Field(form, "FileData"), Integer(,))
         fileData(95, 0) = 9
 
@@ -53,6 +53,9 @@ Public Class MapAndLogTests
         CType(Field(form, "LocalData"), Integer(,))(93, 2) = 47
         form.SaveMap(path)
         form.OpenMap(path)
+        Assert.Equal("File Version = " & form.version.ToString("n"), form.LabelFileVersion.Text)
+        Assert.Equal("File Device Type = SMART 150 TCM", form.LabelFileDevice.Text)
+        Assert.Equal("File Firmware Version = 2.15", form.LabelFileFirmwareVersion.Text)
         form.TabControl1.SelectedTab = form.TabPageConn
         Pump(400)
         Dim since = Mark()
@@ -60,6 +63,7 @@ Public Class MapAndLogTests
         Assert.True(Logged("settings write: row 93, column 2, value 47 (", since))
         Assert.True(Logged("settings write: row 111, column 29,", since))
         form.BtnCloseMapFile.PerformClick()
+        Assert.Equal("File Version = N/A", form.LabelFileVersion.Text)
         Disconnect(form)
     End Sub
 
