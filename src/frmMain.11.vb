@@ -211,7 +211,8 @@ Partial Public Class frmMain
             tblDnShiftDuty(j).Text = TableDnShiftDuty(j)
         Next
 
-        ' Row DutyMax holds general settings. Columns 0, 8, 18-21 and 26 are not read here.
+        ' Row DutyMax holds general settings. Columns 0, 8 and 18-21 are not read here: they keep
+        ' options that the live frames report back (frmMain.12.vb).
         TransType = LocalData(DutyMax, 1)
         textboxforwardgearsold = LocalData(DutyMax, 2)
         ForWardGears = textboxforwardgearsold
@@ -258,10 +259,18 @@ Partial Public Class frmMain
         CheckBoxInvertDO2.Checked = InvertOutputs And (2 ^ 1)
         CheckBoxInvertDo3.Checked = InvertOutputs And (2 ^ 2)
         CheckBoxInvertDo4.Checked = InvertOutputs And (2 ^ 3)
+        ' The hold button functions, 0 Overdrive Off or 1 Auto/Manual Mode.
+        UpBtnFnOld = LocalData(DutyMax, HoldUpColumn)
+        If UpBtnFnOld = 0 Then RadioButton85.Checked = True
+        If UpBtnFnOld = 1 Then RadioButton86.Checked = True
+        DnBtnFnOld = LocalData(HoldDnRow, HoldDnColumn)
+        If DnBtnFnOld = 0 Then RadioButton88.Checked = True
+        If DnBtnFnOld = 1 Then RadioButton87.Checked = True
         LockupByte = LocalData(DutyMax, 27)
         LockSol = LocalData(DutyMax, 28)
         PCS = LocalData(DutyMax, 29)
-        CheckBoxSoft.Checked = PCS
+        ' Bit 0 is soft shift on; bits 1-5 are its options, shown from the live frames.
+        CheckBoxSoft.Checked = PCS And 1
         ' Row 101 column 0 sets PcsSol, separately from the PCS flag in row DutyMax column 29.
         PcsSol = LocalData(101, 0)
         textboxpprold = LocalData(101, 1)
@@ -532,7 +541,8 @@ Partial Public Class frmMain
         InTableBaseDutyTemp(6) = LocalData(103, 29)
         TBBaseDutyTemp6.Text = LocalData(103, 29)
 
-        ' Row 104 holds input function assignments. Columns 9-11 and 29 are not read here.
+        ' Row 104 holds input function assignments. Columns 9-11 are not read here, and column 29
+        ' is the hold down button's function, read with the hold up button's above.
         FnRpm = LocalData(104, 0)
         FnMph = LocalData(104, 1)
         FnInputRpm = LocalData(104, 2)

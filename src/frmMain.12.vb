@@ -893,7 +893,7 @@ Partial Public Class frmMain
         For Each box In New ComboBox() {ComboBoxDO1, ComboBoxDO2}
             If box.Items.Count = 0 Then box.Items.AddRange(DOTypeTexts)
         Next
-        For Each box In New ComboBox() {ComboBoxAI1, ComboBoxAI2, ComboBoxAI3, ComboBoxAI4}
+        For Each box In New ComboBox() {ComboBoxAI1, ComboBoxAI2, ComboBoxAI3, ComboBoxAI4, ComboBox14}
             If box.Items.Count = 0 Then box.Items.AddRange(AITypeTexts)
         Next
         For Each box In New ComboBox() {ComboBoxDI1, ComboBoxDI2, ComboBoxDI3, ComboBoxDI4, ComboBoxDI5}
@@ -1029,9 +1029,26 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Cells that keep the options the live frames report back (the K frame's status and mode
+    ''' bits, the R frame's test bit) and the hold button functions (the U and M frames), which
+    ''' the settings rows have no cells of their own for: columns of row DutyMax that
+    ''' ParseDataArray did not read, and row 104 column 29.
+    ''' </summary>
+    Private Const TcuShifterColumn As Integer = 0
+    Private Const PrndDisplayColumn As Integer = 8
+    Private Const IgnoreLimpColumn As Integer = 18
+    Private Const EcoLedColumn As Integer = 19
+    Private Const AdaptiveColumn As Integer = 20
+    Private Const ManualTestColumn As Integer = 21
+    Private Const HoldUpColumn As Integer = 26
+    Private Const HoldDnRow As Integer = 104
+    Private Const HoldDnColumn As Integer = 29
+
+    ''' <summary>
     ''' Boxes that show a whole cell (nonzero is checked) send 1 when checked and 0 when not.
     ''' </summary>
-    Private Sub OnOffChoice_Click(sender As Object, e As EventArgs) Handles CheckBoxAudio.Click, CheckBoxOdShifter.Click, CheckBoxEnableDnShiftPro.Click, CheckBoxSoft.Click, CheckLockupBrake.Click
+    Private Sub OnOffChoice_Click(sender As Object, e As EventArgs) Handles CheckBoxAudio.Click, CheckBoxOdShifter.Click, CheckBoxEnableDnShiftPro.Click, CheckLockupBrake.Click,
+            CheckBox36.Click, CheckBox48.Click, CheckBoxPRND.Click, CheckBoxLimp.Click, CheckBoxEco.Click, CheckBoxAdaptive.Click, CheckBoxTestOutData1.Click
         If Filling = True Then Exit Sub
         Dim value As Integer = 0
         If sender.Checked = True Then value = 1
@@ -1039,11 +1056,52 @@ Partial Public Class frmMain
             Case sender Is CheckBoxAudio : audio = sender.Checked : SendSetting(DutyMax, 7, value)
             Case sender Is CheckBoxOdShifter : OdShifter = value : SendSetting(DutyMax, 11, value)
             Case sender Is CheckBoxEnableDnShiftPro : DnShiftEnable = value : SendSetting(DutyMax, 14, value)
-            Case sender Is CheckBoxSoft : PCS = value : SendSetting(DutyMax, 29, value)
             Case sender Is CheckLockupBrake : LockupBrake = value : SendSetting(102, 4, value)
+            Case sender Is CheckBox36, sender Is CheckBox48
+                ' Both boxes show the same option, bit 0 of the K frame's status field.
+                CheckBox36.Checked = sender.Checked
+                CheckBox48.Checked = sender.Checked
+                SendSetting(DutyMax, TcuShifterColumn, value)
+            Case sender Is CheckBoxPRND : SendSetting(DutyMax, PrndDisplayColumn, value)
+            Case sender Is CheckBoxLimp : SendSetting(DutyMax, IgnoreLimpColumn, value)
+            Case sender Is CheckBoxEco : SendSetting(DutyMax, EcoLedColumn, value)
+            Case sender Is CheckBoxAdaptive : SendSetting(DutyMax, AdaptiveColumn, value)
+            Case sender Is CheckBoxTestOutData1 : SendSetting(DutyMax, ManualTestColumn, value)
         End Select
         changes = True
         RTBStatus.AppendText("Data sent to device... " + sender.Text + vbNewLine)
+        AutoSave()
+    End Sub
+
+    ''' <summary>
+    ''' Pressure control options (row DutyMax, column 29), as bits 0-5 of the K frame's pressure
+    ''' control field show them: soft shift on, auto downshifts, auto upshifts, PRND changes,
+    ''' manual downshifts, manual upshifts.
+    ''' </summary>
+    Private Sub PcsOptions_Click(sender As Object, e As EventArgs) Handles CheckBoxSoft.Click, CheckBoxSoftDownShift.Click, CheckBox32.Click, CheckBoxPCSprnd.Click, CheckBoxSoftManDnShift.Click, CheckBox45.Click
+        If Filling = True Then Exit Sub
+        PCS = SendChoiceBit(DutyMax, 29, sender, {CheckBoxSoft, CheckBoxSoftDownShift, CheckBox32, CheckBoxPCSprnd, CheckBoxSoftManDnShift, CheckBox45}, sender.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Hold up and hold down button functions: 0 Overdrive Off, 1 Auto/Manual Mode. A choice that
+    ''' its ...Old value already holds (set by the program from the device) sends nothing.
+    ''' </summary>
+    Private Sub HoldButton_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton85.CheckedChanged, RadioButton86.CheckedChanged, RadioButton87.CheckedChanged, RadioButton88.CheckedChanged
+        If Filling = True OrElse sender.Checked = False Then Exit Sub
+        Dim code As Integer = 0
+        If sender Is RadioButton86 OrElse sender Is RadioButton87 Then code = 1
+        If sender Is RadioButton85 OrElse sender Is RadioButton86 Then
+            If code = UpBtnFnOld Then Exit Sub
+            UpBtnFnOld = code
+            SendSetting(DutyMax, HoldUpColumn, code)
+        Else
+            If code = DnBtnFnOld Then Exit Sub
+            DnBtnFnOld = code
+            SendSetting(HoldDnRow, HoldDnColumn, code)
+        End If
+        changes = True
+        RTBStatus.AppendText("Data sent to device... " + sender.Parent.Text + " " + sender.Text + vbNewLine)
         AutoSave()
     End Sub
 
@@ -1090,12 +1148,12 @@ Partial Public Class frmMain
         AutoSave()
     End Sub
 
-    Private Sub AIType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAI1.SelectedIndexChanged, ComboBoxAI2.SelectedIndexChanged, ComboBoxAI3.SelectedIndexChanged, ComboBoxAI4.SelectedIndexChanged
+    Private Sub AIType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAI1.SelectedIndexChanged, ComboBoxAI2.SelectedIndexChanged, ComboBoxAI3.SelectedIndexChanged, ComboBoxAI4.SelectedIndexChanged, ComboBox14.SelectedIndexChanged
         If Filling = True Then Exit Sub
         Dim code As Integer = Array.IndexOf(AITypeTexts, CStr(sender.Text))
         If code < 0 Then Exit Sub
         Select Case True
-            Case sender Is ComboBoxAI1 : ai1type = code : SendSetting(106, 11, code)
+            Case sender Is ComboBoxAI1, sender Is ComboBox14 : ai1type = code : SendSetting(106, 11, code)
             Case sender Is ComboBoxAI2 : ai2type = code : SendSetting(106, 12, code)
             Case sender Is ComboBoxAI3 : ai3type = code : SendSetting(106, 13, code)
             Case sender Is ComboBoxAI4 : ai4type = code : SendSetting(106, 14, code)

@@ -510,42 +510,27 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The color comes from the raw value, not half of it as in the shift map cells, and
+    ''' The color of TB1-TB5 comes from the raw value, not half of it as in the shift map cells, and
     ''' non-numeric text shows light gray. CInt rounds half to even, so 2.5 becomes 2.
     ''' </summary>
-    Private Sub TB1Color_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB1.TextChanged
-        If IsNumeric(TB1.Text) Then
-            colors = CInt(TB1.Text)
+    Private Sub TB1Color_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB1.TextChanged, TB2.TextChanged, TB3.TextChanged, TB4.TextChanged, TB5.TextChanged
+        If IsNumeric(sender.Text) Then
+            colors = CInt(sender.Text)
             Call TextBoxColor()
-            TB1.BackColor = Color.FromArgb(color1, color2, color3)
+            sender.BackColor = Color.FromArgb(color1, color2, color3)
         Else
-            TB1.BackColor = Color.FromArgb(220, 220, 220)
+            sender.BackColor = Color.FromArgb(220, 220, 220)
         End If
     End Sub
 
     ''' <summary>
-    ''' Same rule as TB1: raw value for the color, gray when not numeric.
+    ''' PageUp and PageDown step the number of TB1-TB5 by one within 0 to 250, as in the shift map
+    ''' cells, and TextChanged shows its new color.
     ''' </summary>
-    Private Sub TB2Color_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB2.TextChanged
-        If IsNumeric(TB2.Text) Then
-            colors = CInt(TB2.Text)
-            Call TextBoxColor()
-            TB2.BackColor = Color.FromArgb(color1, color2, color3)
-        Else
-            TB2.BackColor = Color.FromArgb(220, 220, 220)
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Same rule as TB1: raw value for the color, gray when not numeric.
-    ''' </summary>
-    Private Sub TB3Color_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB3.TextChanged
-        If IsNumeric(TB3.Text) Then
-            colors = CInt(TB3.Text)
-            Call TextBoxColor()
-            TB3.BackColor = Color.FromArgb(color1, color2, color3)
-        Else
-            TB3.BackColor = Color.FromArgb(220, 220, 220)
-        End If
+    Private Sub TB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB1.KeyDown, TB2.KeyDown, TB3.KeyDown, TB4.KeyDown, TB5.KeyDown
+        If Not IsNumeric(sender.Text) Then Exit Sub
+        Dim current As Integer = CInt(sender.Text)
+        If e.KeyCode = Keys.PageUp And current < 250 Then sender.Text = CStr(current + 1)
+        If e.KeyCode = Keys.PageDown And current > 0 Then sender.Text = CStr(current - 1)
     End Sub
 End Class

@@ -572,6 +572,33 @@ is_error:
 
     End Sub
 
+    ''' <summary>
+    ''' F1 opens the help window at the section of the page shown: 1 Connect, 2 Interface,
+    ''' 3 Downshift, 4 Up-Shifter, 5 Advanced, 6 Lockup, 7 I/O, 8 Solenoids, 9 Shift Map,
+    ''' 10 Digital Input. A page without a section opens nothing.
+    ''' </summary>
+    Private Sub frmMain_HelpRequested(sender As Object, hlpevent As HelpEventArgs) Handles Me.HelpRequested
+        Dim pages() As TabPage = {TabPageConn, TabPageInterface, TabPageDnShift, TabPageUpShift, TabPageAdv, TabPageLock, TabPageIOs, TabPageOutput, TabPageShiftE, TabPageInput}
+        HelpInt = Array.IndexOf(pages, TabControl1.SelectedTab) + 1
+        If TabControl1.SelectedTab Is TabPageShiftS Then HelpInt = 9
+        hlpevent.Handled = True
+        If HelpInt = 0 Then Exit Sub
+        help.Close()
+        help.Show()
+    End Sub
+
+    ''' <summary>
+    ''' F1 raises HelpRequested wherever the focus is on the form; Windows does that for the
+    ''' focused control, but Mono sends no help message for the key.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.F1 Then
+            OnHelpRequested(New HelpEventArgs(MousePosition))
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         usbDisConn()

@@ -175,8 +175,14 @@ Public NotInheritable Class Device
                     Log.Write($"output test ignored: no output {output}")
                 Else
                     sim.AdvanceTo(clock.Elapsed.TotalSeconds)
-                    frames.TestUntil(output) = sim.Seconds + Frames.TestSeconds
-                    Log.Write($"output test: {OutputNames(output)} (output {output}) on for {Frames.TestSeconds:0} s")
+                    If tables(100, 21) = 0 Then
+                        frames.TestUntil(output) = sim.Seconds + Frames.TestSeconds
+                        Log.Write($"output test: {OutputNames(output)} (output {output}) on for {Frames.TestSeconds:0} s")
+                    Else
+                        ' Manual test output mode (row 100, column 21): each press turns the output on or off.
+                        frames.TestUntil(output) = If(frames.Testing(output), 0, Double.MaxValue)
+                        Log.Write($"output test: {OutputNames(output)} (output {output}) {If(frames.Testing(output), "on", "off")} until pressed again (manual test output mode)")
+                    End If
                 End If
             Case CmdTpsCalibrate
                 sim.AdvanceTo(clock.Elapsed.TotalSeconds)

@@ -177,12 +177,9 @@ Public NotInheritable Class Frames
         Return sim.Seconds < TestUntil(output)
     End Function
 
-    ''' <summary>R frame test bits: bit 0 while any output is on test, bit 1 for output first, bit 2 for the next, ...</summary>
+    ''' <summary>R frame test bits: bit 0 the manual test output mode option (row 100, column 21), bit 1 for output first, bit 2 for the next, ...</summary>
     Private Function TestBits(first As Integer, count As Integer) As Integer
-        Dim bits = 0
-        For i = 1 To TestUntil.Length - 1
-            If Testing(i) Then bits = 1
-        Next
+        Dim bits = Bit(tables(100, 21) <> 0, 1)
         For i = 0 To count - 1
             If Testing(first + i) Then bits = bits Or (2 << i)
         Next
@@ -276,19 +273,21 @@ Public NotInheritable Class Frames
     End Function
 
     ''' <summary>
-    ''' K, 60: fault code count (1, 2) and nine code slots (3 .. 27), status bits (30: TCU active,
-    ''' map input, auto, brake), mode bits (33: overdrive shifter, economy, sport map), window and
-    ''' stall-up bits (36), pressure control bits (39), lockup bits (42), ratio in hundredths
-    ''' (45, 5), converter slip in hundredths of a percent (50, 5), trailer (55).
+    ''' K, 60: fault code count (1, 2) and nine code slots (3 .. 27), status bits (30: TCU shifter
+    ''' option, TCU active, map input, auto, brake, PRND display option, ignore limp option), mode
+    ''' bits (33: DO1, DO2, overdrive shifter, ECO LED option, sport map, adaptive option), window
+    ''' and stall-up bits (36), pressure control bits (39), lockup bits (42), ratio in hundredths
+    ''' (45, 5), converter slip in hundredths of a percent (50, 5), trailer (55). The options are
+    ''' the cells of row 100 that the program keeps them in: 0, 8, 18, 19, 20.
     ''' </summary>
     Public Function FrameK() As String
-        Dim status = 2 Or 8 Or Bit(Not sim.Economy, 4) Or Bit(sim.Braking, 16)
-        Dim modes = Bit(tables(100, 11) <> 0, 4) Or Bit(sim.Economy, 8) Or Bit(Not sim.Economy, 16)
-        modes = modes Or Bit(Testing(8), 1) Or Bit(Testing(9), 2) Or Bit(Testing(12), 8)   ' DO1, DO2 and the economy button on test
+        Dim status = Bit(tables(100, 0) <> 0, 1) Or 2 Or 8 Or Bit(Not sim.Economy, 4) Or Bit(sim.Braking, 16) Or Bit(tables(100, 8) <> 0, 32) Or Bit(tables(100, 18) <> 0, 128)
+        Dim modes = Bit(tables(100, 11) <> 0, 4) Or Bit(tables(100, 19) <> 0, 8) Or Bit(Not sim.Economy, 16) Or Bit(tables(100, 20) <> 0, 32)
+        modes = modes Or Bit(Testing(8), 1) Or Bit(Testing(9), 2)   ' DO1 and DO2 on test
         Dim windows = Bit(InWindow(tables(102, 6) <> 0, tables(102, 7), tables(102, 8), tables(102, 9), tables(102, 10)), 1) Or
                       Bit(InWindow(tables(102, 14) <> 0, tables(102, 15), tables(102, 16), tables(102, 17), tables(102, 18)), 2) Or
                       Bit(InWindow((tables(102, 21) And 1) <> 0, tables(102, 22), tables(102, 23), tables(102, 24), tables(102, 25)), 4)
-        Dim pcs = Bit(tables(100, 29) <> 0, 1)
+        Dim pcs = tables(100, 29) And 63   ' soft shift on and its five options
         Dim slip As Double = 0
         If sim.EngineRpm > 1 Then slip = (sim.EngineRpm - sim.InputRpm) / sim.EngineRpm * 10000.0
         Dim sb As New StringBuilder("K")

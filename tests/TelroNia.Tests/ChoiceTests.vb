@@ -52,6 +52,35 @@ Public Class ChoiceTests
     End Sub
 
     <Fact>
+    Public Sub AnOptionTheLiveFramesReportStaysAsClicked()
+        Dim form = Connect()
+        Dim since = Mark()
+        Click(form.CheckBoxLimp)
+        Assert.True(Logged("settings write: row 100, column 18, value 1 (", since))
+        Pump(600)
+        Assert.True(form.CheckBoxLimp.Checked)
+        Click(form.CheckBoxLimp)
+        Assert.True(Logged("settings write: row 100, column 18, value 0 (", since))
+        Pump(600)
+        Assert.False(form.CheckBoxLimp.Checked)
+        Disconnect(form)
+    End Sub
+
+    <Fact>
+    Public Sub AHoldButtonChoiceIsSentAndShownAfterReconnecting()
+        Dim form = Connect()
+        Dim since = Mark()
+        form.RadioButton87.Checked = True
+        Assert.True(Logged("settings write: row 104, column 29, value 1 (", since))
+        Disconnect(form)
+        form = Connect()
+        Assert.True(form.RadioButton87.Checked)
+        form.RadioButton88.Checked = True
+        Assert.True(Logged("settings write: row 104, column 29, value 0 (", since))
+        Disconnect(form)
+    End Sub
+
+    <Fact>
     Public Sub TheUnitsSwitchShowsTheMapsInKmh()
         Dim form = Connect()
         Dim mph = CType(Field(form, "McuData"), Integer(,))(92, 3)

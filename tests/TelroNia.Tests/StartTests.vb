@@ -21,4 +21,16 @@ Public Class StartTests
         splash.Close()
     End Sub
 
+    <Fact>
+    Public Sub F1OpensTheHelpOfThePageShown()
+        Dim form = Connect()
+        form.TabControl1.SelectedTab = form.TabPageLock
+        form.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, New Object() {New Message(), Keys.F1})
+        Dim help = TelroNia.My.MyProject.Forms.help
+        Assert.True(help.Visible)
+        Assert.StartsWith(" Lockup help here:", help.RichTextBox1.Text)
+        help.Close()
+        Disconnect(form)
+    End Sub
+
 End Class
