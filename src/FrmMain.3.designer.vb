@@ -707,7 +707,7 @@ Partial Class frmMain
         Me.RTBStatus.Location = New System.Drawing.Point(25, 25)
         Me.RTBStatus.Name = "RTBStatus"
         Me.RTBStatus.ReadOnly = True
-        Me.RTBStatus.Size = New System.Drawing.Size(1000, DutyMax)
+        Me.RTBStatus.Size = New System.Drawing.Size(1000, 100)
         Me.RTBStatus.TabIndex = 89
         Me.RTBStatus.Text = ""
         '
