@@ -28,7 +28,7 @@ Partial Public Class frmMain
         receivedData = ReceiveSerialData()
         ' Both letters only have to appear somewhere in this read. Otherwise parseData is skipped
         ' and the read is lost, because the next tick overwrites receivedData.
-        If receivedData.Contains("S") And receivedData.Contains("E") Then 'check for a full data packet
+        If Not receivedData.StartsWith("Error:") And receivedData.Contains("S") And receivedData.Contains("E") Then 'check for a full data packet
             validbaud = True
             parseData()        'updates screen with current data
         End If
@@ -53,13 +53,12 @@ Partial Public Class frmMain
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick 'Update position on "3D" table
         If CheckBoxPointer.Checked = True Then
             ' The pointer is hidden only when the box is unchecked; while checked but the page is
-            ' not focused, it keeps its last position and visibility.
-            If TabPageShiftE.Focus = True Then 'Only show when on page 1
+            ' not shown, it keeps its last position and visibility.
+            If TabPageShiftE.Visible = True Then 'Only show when on page 1
                 Dim myRPM As Integer
                 Dim myMPH As Integer
 
-                ' Focus() is a method call, not a property read: it tries to move focus to the tab
-                ' page and returns whether that worked.
+                ' Visible is a property read: it is True only while the tab page is the one shown.
                 myRPM = (269 - (TPSpointer * 2.5))
 
                 ' Speed maps to the X pixel. For example, MPH = 20 gives 66 + 20 * 3.75 = 141.
@@ -72,7 +71,7 @@ Partial Public Class frmMain
         End If
 
         If CheckBoxPointer2.Checked = True Then
-            If TabPageShiftS.Focus = True Then 'Only show when on page 2
+            If TabPageShiftS.Visible = True Then 'Only show when on page 2
                 Dim myRPM As Integer
                 Dim myMPH As Integer
 
@@ -193,6 +192,8 @@ Partial Public Class frmMain
         ' Upload is switched on only when a connection and a loaded file are both present.
         If USBConnected = True And LoadedFile = True Then
             BtnUploadMap.Enabled = True
+        Else
+            BtnUploadMap.Enabled = False
         End If
 
         If LoadedFile = True Then
