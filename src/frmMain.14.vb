@@ -210,8 +210,9 @@ Partial Public Class frmMain
                     ' frame.
                     receivedData = Mid(receivedData, EndP + 1)
 
-                    ' Only OverflowException is handled here. Fields assigned before the exception
-                    ' was raised stay applied, so a message can update the form partly.
+                    ' OverflowException and InvalidCastException are handled here. Fields assigned
+                    ' before the exception was raised stay applied, so a message can update the
+                    ' form partly.
                     Try
                         ' Cleared for every framed message before its type, length or checksum is
                         ' checked. A payload that is later ignored still clears it.
@@ -1276,10 +1277,10 @@ Partial Public Class frmMain
                                 ' maximum of window 1, then window 2.
                                 mybyte = Val(processingdata.Substring(32, 3))
 
-                                If mybyte And 1 Then win1minbrakeold = 1
-                                If mybyte And 2 Then win1maxbrakeold = 1
-                                If mybyte And 4 Then win2minbrakeold = 1
-                                If mybyte And 8 Then win2maxbrakeold = 1
+                                If mybyte And 1 Then win1minbrakeold = 1 Else win1minbrakeold = 0
+                                If mybyte And 2 Then win1maxbrakeold = 1 Else win1maxbrakeold = 0
+                                If mybyte And 4 Then win2minbrakeold = 1 Else win2minbrakeold = 0
+                                If mybyte And 8 Then win2maxbrakeold = 1 Else win2maxbrakeold = 0
 
                                 Win1MinBrake.Text = win1minbrakeold
                                 Win1MaxBrake.Text = win1maxbrakeold
@@ -3231,10 +3232,9 @@ Partial Public Class frmMain
                                 IO3_LED.Visible = mybyte And 4
                                 IO4_LED.Visible = mybyte And 8
                                 IO5_LED.Visible = mybyte And 16
-                                IO5_LED.Visible = mybyte And 32
-                                IO6_LED.Visible = mybyte And 64
-                                IO7_LED.Visible = mybyte And 128
-                                IO8_LED.Visible = mybyte And 256
+                                IO6_LED.Visible = mybyte And 32
+                                IO7_LED.Visible = mybyte And 64
+                                IO8_LED.Visible = mybyte And 128
 
 
                                 ' Input and output shaft speeds. Their bars are pinned at Maximum,
@@ -3364,9 +3364,9 @@ Partial Public Class frmMain
 
                         'read diagnostics directly
 
-                        If processingdata.Chars(0) = "T" Then
-                            ' No length check here. The last field ends at index 41, so the
-                            ' message needs at least 42 characters.
+                        If processingdata.Chars(0) = "T" AndAlso processingdata.Length >= 42 Then
+                            ' The last field ends at index 41, so the message needs at least 42
+                            ' characters; shorter ones are skipped.
                             LabelTicks.Text = Val(processingdata.Substring(1, 5)) & "ms"
 
                             LabelSecs.Text = "Result= " & Val(processingdata.Substring(6, 3))
@@ -3427,6 +3427,10 @@ Partial Public Class frmMain
                         RTBStatus.AppendText("DATA = " & processingdata & vbNewLine)
 
                         processingdata = 0
+
+                    Catch e As InvalidCastException
+                        RTBStatus.AppendText("Serial port data error - Invalid Cast Exception" & vbNewLine)
+                        RTBStatus.AppendText("DATA = " & processingdata & vbNewLine)
 
                     End Try
 
