@@ -199,10 +199,19 @@ Partial Public Class frmMain
 
         Dim drawFont As New Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold)
 
-        ' Only the chart bitmap is cleared here. The legend bitmaps are drawn over without
-        ' clearing, so a swatch drawn on an earlier call stays visible if forwardgears later
-        ' drops.
+        ' The chart bitmap and the legend bitmaps are cleared here, so a swatch drawn on an
+        ' earlier call does not stay visible if forwardgears later drops.
         myGraphics.Clear(ShiftMap2.BackColor)
+        E21Graphics.Clear(PB21.BackColor)
+        E32Graphics.Clear(PB32.BackColor)
+        E43Graphics.Clear(PB43.BackColor)
+        E54Graphics.Clear(PB54.BackColor)
+        E65Graphics.Clear(PB65.BackColor)
+        E12Graphics.Clear(PB12.BackColor)
+        E23Graphics.Clear(PB23.BackColor)
+        E34Graphics.Clear(PB34.BackColor)
+        E45Graphics.Clear(PB45.BackColor)
+        E56Graphics.Clear(PB56.BackColor)
 
         myGraphics.DrawLine(System.Drawing.Pens.White, 25, 265, ShiftMap2.Width - 10, 265)
         myGraphics.DrawLine(System.Drawing.Pens.White, 30, 275, 30, 10)
@@ -553,6 +562,19 @@ Partial Public Class frmMain
         PB34.Image = E34
         PB45.Image = E45
         PB56.Image = E56
+
+        drawFont.Dispose()
+        myGraphics.Dispose()
+        E21Graphics.Dispose()
+        E32Graphics.Dispose()
+        E43Graphics.Dispose()
+        E54Graphics.Dispose()
+        E65Graphics.Dispose()
+        E12Graphics.Dispose()
+        E23Graphics.Dispose()
+        E34Graphics.Dispose()
+        E45Graphics.Dispose()
+        E56Graphics.Dispose()
 
 
     End Sub
