@@ -380,6 +380,19 @@ Partial Public Class frmMain
         PBS34.Image = S34
         PBS45.Image = S45
         PBS56.Image = S56
+
+        g.Dispose()
+        g21.Dispose()
+        g32.Dispose()
+        g43.Dispose()
+        g54.Dispose()
+        g65.Dispose()
+        g12.Dispose()
+        g23.Dispose()
+        g34.Dispose()
+        g45.Dispose()
+        g56.Dispose()
+        StrFont.Dispose()
     End Sub
 
 
@@ -433,9 +446,10 @@ Partial Public Class frmMain
                     TBShiftMapE0.Text = 5
                 End If
             End If
-            ' Integer.TryParse writes straight into ShiftMapE(0). Text it cannot parse, such as an
-            ' empty box or "12.5", leaves 0 there and skips the send below.
-            If Integer.TryParse(TBShiftMapE0.Text, ShiftMapE(0)) Then 'convert text to integer and place in proper shiftmap slot
+            ' Integer.TryParse writes into a local. Text it cannot parse, such as an empty box or
+            ' "12.5", leaves ShiftMapE(0) as it was and skips the send below.
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE0.Text, parsed) Then 'convert text to integer and place in proper shiftmap slot
                 Dim i As Integer = TBShiftMapE0.Text
                 If Not StandardMeasure Then
                     ' Assigning the quotient to an Integer rounds to the nearest whole number: 100
@@ -535,7 +549,8 @@ Partial Public Class frmMain
                     TBShiftMapE1.Text = 5
                 End If
             End If
-            If Integer.TryParse(TBShiftMapE1.Text, ShiftMapE(1)) Then 'convert text to integer and place in proper shiftmap slot
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE1.Text, parsed) Then 'convert text to integer and place in proper shiftmap slot
                 Dim i As Integer = TBShiftMapE1.Text
                 If Not StandardMeasure Then
                     i = i / 1.609 'convert kilometers to miles
