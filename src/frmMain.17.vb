@@ -47,10 +47,10 @@ Partial Public Class frmMain
                 ' it is and then fails TryParse below.
                 TBShiftMapE2.Text = 5
             End If
-            ' TryParse writes straight into ShiftMapE(2) and sets it to 0 when it fails. That
-            ' happens for empty text, or for a fraction such as "12.5", which passes IsNumeric and
-            ' the clamp but is not an integer. In either case nothing is stored or sent.
-            If Integer.TryParse(TBShiftMapE2.Text, ShiftMapE(2)) Then
+            ' TryParse fails for empty text, or for a fraction such as "12.5", which passes
+            ' IsNumeric and the clamp but is not an integer. In either case nothing is stored or sent.
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE2.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE2.Text)
                 ' Assigning the Double back to an Integer rounds it: 100 / 1.609 = 62.15 gives 62,
                 ' and 250 gives 155.
@@ -143,7 +143,8 @@ Partial Public Class frmMain
             Else
                 TBShiftMapE3.Text = 5
             End If
-            If Integer.TryParse(TBShiftMapE3.Text, ShiftMapE(3)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE3.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE3.Text)
                 If StandardMeasure = False Then tmpvalue = tmpvalue / 1.609
                 LocalData(92, 3) = tmpvalue
@@ -222,7 +223,8 @@ Partial Public Class frmMain
             Else
                 TBShiftMapE4.Text = 10
             End If
-            If Integer.TryParse(TBShiftMapE4.Text, ShiftMapE(4)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE4.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE4.Text)
                 If StandardMeasure = False Then tmpvalue = tmpvalue / 1.609
                 LocalData(92, 4) = tmpvalue
@@ -303,7 +305,8 @@ Partial Public Class frmMain
             Else
                 TBShiftMapE5.Text = 10
             End If
-            If Integer.TryParse(TBShiftMapE5.Text, ShiftMapE(5)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE5.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE5.Text)
                 If StandardMeasure = False Then tmpvalue = tmpvalue / 1.609
                 LocalData(92, 5) = tmpvalue
@@ -383,7 +386,8 @@ Partial Public Class frmMain
             Else
                 TBShiftMapE6.Text = 10
             End If
-            If Integer.TryParse(TBShiftMapE6.Text, ShiftMapE(6)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE6.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE6.Text)
                 If StandardMeasure = False Then tmpvalue = tmpvalue / 1.609
                 LocalData(92, 6) = tmpvalue
@@ -462,7 +466,8 @@ Partial Public Class frmMain
             Else
                 TBShiftMapE7.Text = 90
             End If
-            If Integer.TryParse(TBShiftMapE7.Text, ShiftMapE(7)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapE7.Text, parsed) Then
                 Dim tmpvalue As Integer = CInt(TBShiftMapE7.Text)
                 If StandardMeasure = False Then tmpvalue = tmpvalue / 1.609
                 LocalData(92, 7) = tmpvalue
