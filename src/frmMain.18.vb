@@ -76,10 +76,11 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			' TryParse writes straight into ShiftMapE(8). When it fails, as with empty text or a
-			' decimal such as "12.5" that passed IsNumeric, the element becomes 0 and nothing is
-			' sent, stored or saved.
-			If Integer.TryParse(TBShiftMapE8.Text, ShiftMapE(8)) Then
+			' TryParse writes into a local value, so ShiftMapE(8) is only set below. When it fails,
+			' as with empty text or a decimal such as "12.5" that passed IsNumeric, the element
+			' keeps its value and nothing is sent, stored or saved.
+			Dim parsedvalue As Integer
+			If Integer.TryParse(TBShiftMapE8.Text, parsedvalue) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE8.Text)
 
