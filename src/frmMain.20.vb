@@ -25,14 +25,14 @@ Partial Public Class frmMain
             If IsNumeric(TBShiftMapED0.Text) Then
                 ' IsNumeric above keeps this conversion from throwing on letters. "12.5" still
                 ' passes and is rounded to even, giving 12.
-                Dim oldnum As Integer = TBShiftMapED0.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED0.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED0.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED0.Text) Then
-                Dim oldnum As Integer = TBShiftMapED0.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED0.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED0.Text = oldnum
             End If
@@ -57,7 +57,8 @@ Partial Public Class frmMain
             End If
 
             ' Checks for a valid entry if invalid it will put 3 if invalid letter was entered
-            If Integer.TryParse(TBShiftMapED0.Text, ShiftMapED(0)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED0.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED0.Text
                 ' The Double result is rounded to the Integer, not truncated: 100 gives 62
@@ -167,9 +168,10 @@ Partial Public Class frmMain
                 End If
             End If
 
-            ' TryParse writes straight into ShiftMapED(1). When it fails, as for empty text or
-            ' "12.5", that entry becomes 0 and nothing is sent.
-            If Integer.TryParse(TBShiftMapED1.Text, ShiftMapED(1)) Then
+            ' TryParse writes into a local. When it fails, as for empty text or
+            ' "12.5", ShiftMapED(1) keeps its value and nothing is sent.
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED1.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED1.Text
                 If StandardMeasure = False Then SerialRaw = SerialRaw / 1.609
@@ -256,7 +258,8 @@ Partial Public Class frmMain
             End If
 
             ' If correct data format was entered, then proceed
-            If Integer.TryParse(TBShiftMapED2.Text, ShiftMapED(2)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED2.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED2.Text
                 If StandardMeasure = False Then SerialRaw = SerialRaw / 1.609
@@ -270,9 +273,9 @@ Partial Public Class frmMain
                 If SerialPort1.IsOpen Then SerialPort1.Write(datasend, 0, datasend.Length)
                 If SerialPort1.IsOpen Then SerialPort1.Write(data, 0, data.Length)
                 If SerialPort1.IsOpen Then SerialPort1.Write(">")
-                TBShiftMapED2.BackColor = Color.FromArgb(color1, color2, color3)
                 colors = (TBShiftMapED2.Text / 2)
                 TextBoxColor()
+                TBShiftMapED2.BackColor = Color.FromArgb(color1, color2, color3)
                 TBShiftMapED2.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
                 ShiftMapED(2) = TBShiftMapED2.Text
 
@@ -342,7 +345,8 @@ Partial Public Class frmMain
             End If
 
 
-            If Integer.TryParse(TBShiftMapED3.Text, ShiftMapED(3)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED3.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED3.Text
                 If StandardMeasure = False Then SerialRaw = SerialRaw / 1.609
@@ -426,7 +430,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapED4.Text, ShiftMapED(4)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED4.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED4.Text
                 If StandardMeasure = False Then SerialRaw = SerialRaw / 1.609
@@ -515,7 +520,8 @@ Partial Public Class frmMain
             End If
 
 
-            If Integer.TryParse(TBShiftMapED5.Text, ShiftMapED(5)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED5.Text, parsed) Then
 
                 Dim SerialRaw As Integer = TBShiftMapED5.Text
                 If StandardMeasure = False Then SerialRaw = SerialRaw / 1.609
@@ -529,9 +535,9 @@ Partial Public Class frmMain
                 If SerialPort1.IsOpen Then SerialPort1.Write(datasend, 0, datasend.Length)
                 If SerialPort1.IsOpen Then SerialPort1.Write(data, 0, data.Length)
                 If SerialPort1.IsOpen Then SerialPort1.Write(">")
-                TBShiftMapED5.BackColor = Color.FromArgb(color1, color2, color3)
                 colors = (TBShiftMapED5.Text / 2)
                 TextBoxColor()
+                TBShiftMapED5.BackColor = Color.FromArgb(color1, color2, color3)
                 TBShiftMapED5.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
                 ShiftMapED(5) = TBShiftMapED5.Text
                 changes = True
