@@ -57,8 +57,9 @@ Partial Public Class frmMain
                 End If
             End If
             ' Only whole-number text gets past here, so 12.5 stops without sending. TryParse
-            ' writes straight into ShiftMapED(12).
-            If Integer.TryParse(TBShiftMapED12.Text, ShiftMapED(12)) Then
+            ' writes into a local, so ShiftMapED(12) is left alone when it fails.
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED12.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED12.Text)
                 ' Assigning the Double quotient to an Integer rounds to the nearest whole number:
                 ' 100 becomes 62, 250 becomes 155, and 1 stays 1.
@@ -84,7 +85,7 @@ Partial Public Class frmMain
 
                 'Change font style to regular
                 TBShiftMapED12.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
-                ' TryParse has already stored this value; this assignment keeps the entry in step
+                ' This assignment stores the value and keeps the entry in step
                 ' with the text shown.
                 ShiftMapED(12) = CInt(TBShiftMapED12.Text)
                 changes = True
@@ -157,7 +158,8 @@ Partial Public Class frmMain
                     TBShiftMapED13.Text = 12
                 End If
             End If
-            If Integer.TryParse(TBShiftMapED13.Text, ShiftMapED(13)) Then
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED13.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED13.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 13) = DisplayData
@@ -236,7 +238,8 @@ Partial Public Class frmMain
                     TBShiftMapED14.Text = 12
                 End If
             End If
-            If Integer.TryParse(TBShiftMapED14.Text, ShiftMapED(14)) Then
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED14.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED14.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 14) = DisplayData
@@ -315,7 +318,8 @@ Partial Public Class frmMain
                     TBShiftMapED15.Text = 140
                 End If
             End If
-            If Integer.TryParse(TBShiftMapED15.Text, ShiftMapED(15)) Then
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED15.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED15.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 15) = DisplayData
@@ -392,7 +396,8 @@ Partial Public Class frmMain
                     TBShiftMapED16.Text = 12
                 End If
             End If
-            If Integer.TryParse(TBShiftMapED16.Text, ShiftMapED(16)) Then
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED16.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED16.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 16) = DisplayData
@@ -471,7 +476,8 @@ Partial Public Class frmMain
                     TBShiftMapED17.Text = 12
                 End If
             End If
-            If Integer.TryParse(TBShiftMapED17.Text, ShiftMapED(17)) Then
+            Dim ParsedValue As Integer
+            If Integer.TryParse(TBShiftMapED17.Text, ParsedValue) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED17.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 17) = DisplayData
