@@ -76,7 +76,8 @@ Partial Public Class frmMain
             ' Only whole-number text gets past this parse. Empty text stops here, so nothing is
             ' sent, saved or written to LocalData. Text such as "12.5" passes IsNumeric and the
             ' clamp, but stops here too.
-            If Integer.TryParse(TBShiftMapED18.Text, ShiftMapED(18)) Then
+            Dim Parsed As Integer
+            If Integer.TryParse(TBShiftMapED18.Text, Parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapED18.Text
                 'Convert to local data value
