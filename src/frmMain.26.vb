@@ -45,9 +45,10 @@ Partial Public Class frmMain
                 If TBShiftMapS16.Text = "" = False Then TBShiftMapS16.Text = 15 ' Places 15 in box if non-numeric value is entered
             End If
 
-            ' TryParse writes straight into ShiftMapS(16) and leaves 0 there when it fails. Text
+            ' TryParse writes into a local, so ShiftMapS(16) keeps its committed value when it fails. Text
             ' such as "12.5" passes IsNumeric and the clamp but fails here, so it is not sent.
-            If Int32.TryParse(TBShiftMapS16.Text, ShiftMapS(16)) = True Then
+            Dim parsedS16 As Integer
+            If Int32.TryParse(TBShiftMapS16.Text, parsedS16) = True Then
 
                 Dim int As Integer = TBShiftMapS16.Text
 
