@@ -62,11 +62,11 @@ Partial Public Class frmMain
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
-                TBShiftMapSD2.BackColor = Color.FromArgb(color1, color2, color3)
                 ' The shade index is half the displayed value, so 1..250 gives 0..125. CInt rounds
                 ' halves to even, so 1 gives 0 and 3 gives 2.
                 colors = CInt(CDbl(TBShiftMapSD2.Text) / 2)
                 TextBoxColor()
+                TBShiftMapSD2.BackColor = Color.FromArgb(color1, color2, color3)
                 TBShiftMapSD2.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
                 ShiftMapSD(2) = CInt(TBShiftMapSD2.Text)
                 changes = True
@@ -258,9 +258,9 @@ Partial Public Class frmMain
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
-                TBShiftMapSD5.BackColor = Color.FromArgb(color1, color2, color3)
                 colors = CInt(CDbl(TBShiftMapSD5.Text) / 2)
                 TextBoxColor()
+                TBShiftMapSD5.BackColor = Color.FromArgb(color1, color2, color3)
                 TBShiftMapSD5.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
                 ShiftMapSD(5) = CInt(TBShiftMapSD5.Text)
                 changes = True
