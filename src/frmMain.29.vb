@@ -48,10 +48,11 @@ Partial Public Class frmMain
                 ' as it is and is skipped by TryParse below.
                 If TBShiftMapSD14.Text <> "" Then Me.TBShiftMapSD14.Text = 12
             End If
-            ' TryParse writes straight into ShiftMapSD(14). If parsing fails it stores 0 and
-            ' nothing is sent. This happens for empty text and for decimal text such as 12.5,
-            ' which passes IsNumeric.
-            If Integer.TryParse(TBShiftMapSD14.Text, ShiftMapSD(14)) Then
+            ' TryParse writes into a local, so ShiftMapSD(14) keeps its last sent value if parsing
+            ' fails, and nothing is sent. This happens for empty text and for decimal text such as
+            ' 12.5, which passes IsNumeric.
+            Dim parsedValue As Integer
+            If Integer.TryParse(TBShiftMapSD14.Text, parsedValue) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD14.Text)
                 If Not StandardMeasure Then
@@ -83,7 +84,7 @@ Partial Public Class frmMain
                 ' TextChanged runs before ShiftMapSD(14) is updated and may have left the cell
                 ' bold. Regular font here marks it as sent.
                 TBShiftMapSD14.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
-                ' TryParse already stored this same value, since the text is a plain integer at
+                ' This is the same value TryParse parsed, since the text is a plain integer at
                 ' this point.
                 ShiftMapSD(14) = CInt(TBShiftMapSD14.Text)
                 changes = True
