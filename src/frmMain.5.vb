@@ -77,7 +77,7 @@ Partial Public Class frmMain
         Me.TextBoxAdaptive3.BackColor = System.Drawing.Color.Black
         Me.TextBoxAdaptive3.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBoxAdaptive3.ForeColor = System.Drawing.Color.Lime
-        Me.TextBoxAdaptive3.Location = New System.Drawing.Point(870, Me.DurMax)
+        Me.TextBoxAdaptive3.Location = New System.Drawing.Point(870, 255)
         Me.TextBoxAdaptive3.Name = "TextBoxAdaptive3"
         Me.TextBoxAdaptive3.ReadOnly = True
         Me.TextBoxAdaptive3.Size = New System.Drawing.Size(80, 29)
@@ -612,7 +612,7 @@ Partial Public Class frmMain
         Me.TBShiftMapED0.MaxLength = 3
         Me.TBShiftMapED0.Name = "TBShiftMapED0"
         Me.TBShiftMapED0.Size = New System.Drawing.Size(50, 23)
-        Me.TBShiftMapED0.TabIndex = Me.DutyMax
+        Me.TBShiftMapED0.TabIndex = 100
         Me.TBShiftMapED0.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label76
