@@ -439,6 +439,7 @@ is_error:
             RTBStatus.AppendText("Serial Port Error " + ex.Message + vbCrLf)
             MsgBox(ex.Message)
             Error_Disconnect()
+            Exit Sub
         End Try
 
 
@@ -499,6 +500,7 @@ is_error:
             RTBStatus.AppendText("Serial Port Error " + ex.Message + vbCrLf)
             MsgBox(ex.Message)
             Error_Disconnect()
+            Exit Sub
         End Try
 
         btnConnect.Enabled = False
