@@ -79,8 +79,8 @@ Partial Public Class frmMain
 			' TryParse writes into a local value, so ShiftMapE(8) is only set below. When it fails,
 			' as with empty text or a decimal such as "12.5" that passed IsNumeric, the element
 			' keeps its value and nothing is sent, stored or saved.
-			Dim parsedvalue As Integer
-			If Integer.TryParse(TBShiftMapE8.Text, parsedvalue) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE8.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE8.Text)
 
@@ -207,7 +207,8 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			If Integer.TryParse(TBShiftMapE9.Text, ShiftMapE(9)) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE9.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE9.Text)
 
@@ -308,7 +309,8 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			If Integer.TryParse(TBShiftMapE10.Text, ShiftMapE(10)) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE10.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE10.Text)
 
@@ -411,7 +413,8 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			If Integer.TryParse(TBShiftMapE11.Text, ShiftMapE(11)) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE11.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE11.Text)
 
@@ -517,7 +520,8 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			If Integer.TryParse(TBShiftMapE12.Text, ShiftMapE(12)) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE12.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE12.Text)
 
@@ -618,7 +622,8 @@ Partial Public Class frmMain
 				End If
 			End If
 
-			If Integer.TryParse(TBShiftMapE13.Text, ShiftMapE(13)) Then
+			Dim parsed As Integer
+			If Integer.TryParse(TBShiftMapE13.Text, parsed) Then
 
 				Dim tempint As Integer = CInt(TBShiftMapE13.Text)
 

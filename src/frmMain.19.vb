@@ -64,10 +64,10 @@ Partial Public Class frmMain
           TBShiftMapE14.Text = 15
         End If
       End If
-      ' TryParse writes straight into ShiftMapE(14), so the stored value is replaced here, before
-      ' the send below. Text that IsNumeric accepts but TryParse rejects, such as "12.5", skips
-      ' the send, colour and save.
-      If Integer.TryParse(TBShiftMapE14.Text, ShiftMapE(14)) Then
+      ' Text that IsNumeric accepts but TryParse rejects, such as "12.5", skips the send, colour
+      ' and save, and ShiftMapE(14) keeps its value.
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE14.Text, parsed) Then
         Dim data As Integer = TBShiftMapE14.Text
         Dim value As Byte()
         Dim Address As Byte()
@@ -171,7 +171,8 @@ Partial Public Class frmMain
           TBShiftMapE15.Text = 150
         End If
       End If
-      If Integer.TryParse(TBShiftMapE15.Text, ShiftMapE(15)) Then
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE15.Text, parsed) Then
         Dim data As Integer = TBShiftMapE15.Text
         Dim value As Byte()
         Dim Address As Byte()
@@ -253,7 +254,8 @@ Partial Public Class frmMain
           TBShiftMapE16.Text = 15
         End If
       End If
-      If Integer.TryParse(TBShiftMapE16.Text, ShiftMapE(16)) Then
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE16.Text, parsed) Then
         Dim data As Integer = TBShiftMapE16.Text
         Dim value As Byte()
         Dim Address As Byte()
@@ -335,7 +337,8 @@ Partial Public Class frmMain
           TBShiftMapE17.Text = 15
         End If
       End If
-      If Integer.TryParse(TBShiftMapE17.Text, ShiftMapE(17)) Then
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE17.Text, parsed) Then
         Dim data As Integer = TBShiftMapE17.Text
         Dim value As Byte()
         Dim Address As Byte()
@@ -417,7 +420,8 @@ Partial Public Class frmMain
           TBShiftMapE18.Text = 15
         End If
       End If
-      If Integer.TryParse(TBShiftMapE18.Text, ShiftMapE(18)) Then
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE18.Text, parsed) Then
         Dim data As Integer = TBShiftMapE18.Text
         Dim value As Byte()
         Dim Address As Byte()
@@ -500,7 +504,8 @@ Partial Public Class frmMain
           TBShiftMapE19.Text = 150
         End If
       End If
-      If Integer.TryParse(TBShiftMapE19.Text, ShiftMapE(19)) Then
+      Dim parsed As Integer
+      If Integer.TryParse(TBShiftMapE19.Text, parsed) Then
         Dim data As Integer = TBShiftMapE19.Text
         Dim value As Byte()
         Dim Address As Byte()

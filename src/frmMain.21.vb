@@ -69,10 +69,10 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED6.Text <> "" Then
                 TBShiftMapED6.Text = 8
             End If
-            ' TryParse writes straight into ShiftMapED(6). Text such as "12.5" passes IsNumeric
-            ' and the clamp but fails here. In that case ShiftMapED(6) is left at 0 and the rest
-            ' of the Enter flow is skipped.
-            If Int32.TryParse(TBShiftMapED6.Text, ShiftMapED(6)) Then
+            ' Text such as "12.5" passes IsNumeric and the clamp but fails here. In that case
+            ' ShiftMapED(6) keeps its value and the rest of the Enter flow is skipped.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED6.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED6.Text)
                 ' ShiftMapED keeps the value in displayed units, while LocalData and the device
@@ -181,8 +181,9 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED7.Text <> "" Then
                 TBShiftMapED7.Text = 80
             End If
-            ' As with ED6, text that fails TryParse leaves ShiftMapED(7) at 0 and skips sending.
-            If Int32.TryParse(TBShiftMapED7.Text, ShiftMapED(7)) Then
+            ' As with ED6, text that fails TryParse leaves ShiftMapED(7) as it was and skips sending.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED7.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED7.Text)
                 If Not StandardMeasure Then
@@ -275,8 +276,9 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED8.Text <> "" Then
                 TBShiftMapED8.Text = 12
             End If
-            ' As with ED6, text that fails TryParse leaves ShiftMapED(8) at 0 and skips sending.
-            If Int32.TryParse(TBShiftMapED8.Text, ShiftMapED(8)) Then
+            ' As with ED6, text that fails TryParse leaves ShiftMapED(8) as it was and skips sending.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED8.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED8.Text)
                 If Not StandardMeasure Then
@@ -372,8 +374,9 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED9.Text <> "" Then
                 TBShiftMapED9.Text = 12
             End If
-            ' As with ED6, text that fails TryParse leaves ShiftMapED(9) at 0 and skips sending.
-            If Int32.TryParse(TBShiftMapED9.Text, ShiftMapED(9)) Then
+            ' As with ED6, text that fails TryParse leaves ShiftMapED(9) as it was and skips sending.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED9.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED9.Text)
                 If Not StandardMeasure Then
@@ -468,8 +471,9 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED10.Text <> "" Then
                 TBShiftMapED10.Text = 12
             End If
-            ' As with ED6, text that fails TryParse leaves ShiftMapED(10) at 0 and skips sending.
-            If Int32.TryParse(TBShiftMapED10.Text, ShiftMapED(10)) Then
+            ' As with ED6, text that fails TryParse leaves ShiftMapED(10) as it was and skips sending.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED10.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED10.Text)
                 If Not StandardMeasure Then
@@ -561,8 +565,9 @@ Partial Public Class frmMain
             ElseIf TBShiftMapED11.Text <> "" Then
                 TBShiftMapED11.Text = 140
             End If
-            ' As with ED6, text that fails TryParse leaves ShiftMapED(11) at 0 and skips sending.
-            If Int32.TryParse(TBShiftMapED11.Text, ShiftMapED(11)) Then
+            ' As with ED6, text that fails TryParse leaves ShiftMapED(11) as it was and skips sending.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapED11.Text, parsed) Then
                 'If int succesfully parsed'
                 Dim p As Integer = CInt(TBShiftMapED11.Text)
                 If Not StandardMeasure Then

@@ -58,8 +58,8 @@ Partial Public Class frmMain
             End If
             ' Only whole-number text gets past here, so 12.5 stops without sending. TryParse
             ' writes into a local, so ShiftMapED(12) is left alone when it fails.
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED12.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED12.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED12.Text)
                 ' Assigning the Double quotient to an Integer rounds to the nearest whole number:
                 ' 100 becomes 62, 250 becomes 155, and 1 stays 1.
@@ -158,8 +158,8 @@ Partial Public Class frmMain
                     TBShiftMapED13.Text = 12
                 End If
             End If
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED13.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED13.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED13.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 13) = DisplayData
@@ -238,8 +238,8 @@ Partial Public Class frmMain
                     TBShiftMapED14.Text = 12
                 End If
             End If
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED14.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED14.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED14.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 14) = DisplayData
@@ -318,8 +318,8 @@ Partial Public Class frmMain
                     TBShiftMapED15.Text = 140
                 End If
             End If
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED15.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED15.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED15.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 15) = DisplayData
@@ -396,8 +396,8 @@ Partial Public Class frmMain
                     TBShiftMapED16.Text = 12
                 End If
             End If
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED16.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED16.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED16.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 16) = DisplayData
@@ -476,8 +476,8 @@ Partial Public Class frmMain
                     TBShiftMapED17.Text = 12
                 End If
             End If
-            Dim ParsedValue As Integer
-            If Integer.TryParse(TBShiftMapED17.Text, ParsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED17.Text, parsed) Then
                 Dim DisplayData As Integer = CInt(TBShiftMapED17.Text)
                 If Not StandardMeasure Then DisplayData = DisplayData / 1.609
                 LocalData(93, 17) = DisplayData

@@ -76,8 +76,8 @@ Partial Public Class frmMain
             ' Only whole-number text gets past this parse. Empty text stops here, so nothing is
             ' sent, saved or written to LocalData. Text such as "12.5" passes IsNumeric and the
             ' clamp, but stops here too.
-            Dim Parsed As Integer
-            If Integer.TryParse(TBShiftMapED18.Text, Parsed) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED18.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapED18.Text
                 'Convert to local data value
@@ -194,7 +194,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapED19.Text, ShiftMapED(19)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapED19.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapED19.Text
                 'Convert to local data value
@@ -295,7 +296,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapS0.Text, ShiftMapS(0)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapS0.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapS0.Text
                 'Convert to local data value
@@ -396,7 +398,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapS1.Text, ShiftMapS(1)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapS1.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapS1.Text
                 'Convert to local data value
@@ -496,7 +499,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapS2.Text, ShiftMapS(2)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapS2.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapS2.Text
                 'Convert to local data value
@@ -593,7 +597,8 @@ Partial Public Class frmMain
                 End If
             End If
 
-            If Integer.TryParse(TBShiftMapS3.Text, ShiftMapS(3)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapS3.Text, parsed) Then
                 'Read values from textbox
                 Dim Value As Integer = TBShiftMapS3.Text
                 'Convert to local data value

@@ -54,9 +54,10 @@ Partial Public Class frmMain
             ElseIf TBShiftMapS4.Text <> "" Then
                 TBShiftMapS4.Text = 10
             End If
-            ' Decimal text such as "12.5" passes IsNumeric but fails here, so nothing is sent. A
-            ' failed TryParse also sets ShiftMapS(4) to 0.
-            If Int32.TryParse(TBShiftMapS4.Text, ShiftMapS(4)) Then
+            ' Decimal text such as "12.5" passes IsNumeric but fails here, so nothing is sent or
+            ' stored.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS4.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS4.Text
 
                 'TEST for metric/2.9
@@ -84,7 +85,7 @@ Partial Public Class frmMain
                 ' Regular font marks the value as sent. Every cell takes its base font from
                 ' TBShiftMapE0.
                 TBShiftMapS4.Font = New Font(TBShiftMapE0.Font, FontStyle.Regular)
-                ' Stores the typed value, which is the same value TryParse already wrote.
+                ' Stores the typed value, which is the same value TryParse parsed.
                 ShiftMapS(4) = TBShiftMapS4.Text
                 changes = True
 
@@ -152,7 +153,8 @@ Partial Public Class frmMain
             ElseIf TBShiftMapS5.Text <> "" Then
                 TBShiftMapS5.Text = 10
             End If
-            If Int32.TryParse(TBShiftMapS5.Text, ShiftMapS(5)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS5.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS5.Text
 
                 'TEST for metric/2.9
@@ -232,7 +234,8 @@ Partial Public Class frmMain
             ElseIf TBShiftMapS6.Text <> "" Then
                 TBShiftMapS6.Text = 10
             End If
-            If Int32.TryParse(TBShiftMapS6.Text, ShiftMapS(6)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS6.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS6.Text
 
                 'TEST for metric/2.9
@@ -314,7 +317,8 @@ Partial Public Class frmMain
                 ' This cell defaults to 90 rather than 10.
                 TBShiftMapS7.Text = 90
             End If
-            If Int32.TryParse(TBShiftMapS7.Text, ShiftMapS(7)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS7.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS7.Text
 
                 'TEST for metric/2.9
@@ -397,7 +401,8 @@ Partial Public Class frmMain
                 ' The 3-4 row defaults to 15.
                 TBShiftMapS8.Text = 15
             End If
-            If Int32.TryParse(TBShiftMapS8.Text, ShiftMapS(8)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS8.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS8.Text
 
                 'TEST for metric/2.9
@@ -479,7 +484,8 @@ Partial Public Class frmMain
             ElseIf TBShiftMapS9.Text <> "" Then
                 TBShiftMapS9.Text = 15
             End If
-            If Int32.TryParse(TBShiftMapS9.Text, ShiftMapS(9)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS9.Text, parsed) Then
                 Dim i As Integer = TBShiftMapS9.Text
 
                 'TEST for metric/2.9

@@ -41,9 +41,9 @@ Partial Public Class frmMain
                 If TBShiftMapS10.Text <> "" Then TBShiftMapS10.Text = 15
             End If
             ' The text must parse as a whole number. An empty box or a decimal such as "12.5"
-            ' fails here, and nothing is stored or sent. TryParse still writes its result into
-            ' ShiftMapS(10), and that result is 0 on failure.
-            If Int32.TryParse(TBShiftMapS10.Text, ShiftMapS(10)) Then
+            ' fails here, and nothing is stored or sent.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS10.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS10.Text)
                 ' Assigning the Double quotient to an Integer rounds it. For example, 100 / 1.609
                 ' = 62.15 gives 62, and 250 / 1.609 = 155.4 gives 155.
@@ -129,7 +129,8 @@ Partial Public Class frmMain
                 ' Non-numeric text in this cell becomes 150 rather than 15.
                 If TBShiftMapS11.Text <> "" Then TBShiftMapS11.Text = 150
             End If
-            If Int32.TryParse(TBShiftMapS11.Text, ShiftMapS(11)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS11.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS11.Text)
                 If StandardMeasure = False Then Rdata = (Rdata / 1.609)
                 LocalData(94, 11) = Rdata
@@ -197,7 +198,8 @@ Partial Public Class frmMain
             Else
                 If TBShiftMapS12.Text <> "" Then TBShiftMapS12.Text = 15
             End If
-            If Int32.TryParse(TBShiftMapS12.Text, ShiftMapS(12)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS12.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS12.Text)
                 If StandardMeasure = False Then Rdata = (Rdata / 1.609)
                 LocalData(94, 12) = Rdata
@@ -259,7 +261,8 @@ Partial Public Class frmMain
             Else
                 If TBShiftMapS13.Text <> "" Then TBShiftMapS13.Text = 15
             End If
-            If Int32.TryParse(TBShiftMapS13.Text, ShiftMapS(13)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS13.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS13.Text)
                 If StandardMeasure = False Then Rdata = (Rdata / 1.609)
                 LocalData(94, 13) = Rdata
@@ -321,7 +324,8 @@ Partial Public Class frmMain
             Else
                 If TBShiftMapS14.Text <> "" Then TBShiftMapS14.Text = 15
             End If
-            If Int32.TryParse(TBShiftMapS14.Text, ShiftMapS(14)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS14.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS14.Text)
                 If StandardMeasure = False Then Rdata = (Rdata / 1.609)
                 LocalData(94, 14) = Rdata
@@ -386,7 +390,8 @@ Partial Public Class frmMain
                 ' Non-numeric text becomes 150 here, as it does for TBShiftMapS11.
                 If TBShiftMapS15.Text <> "" Then TBShiftMapS15.Text = 150
             End If
-            If Int32.TryParse(TBShiftMapS15.Text, ShiftMapS(15)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS15.Text, parsed) Then
                 Dim Rdata As Integer = CInt(TBShiftMapS15.Text)
                 If StandardMeasure = False Then Rdata = (Rdata / 1.609)
                 LocalData(94, 15) = Rdata

@@ -47,8 +47,8 @@ Partial Public Class frmMain
 
             ' TryParse writes into a local, so ShiftMapS(16) keeps its committed value when it fails. Text
             ' such as "12.5" passes IsNumeric and the clamp but fails here, so it is not sent.
-            Dim parsedS16 As Integer
-            If Int32.TryParse(TBShiftMapS16.Text, parsedS16) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS16.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapS16.Text
 
@@ -151,7 +151,8 @@ Partial Public Class frmMain
                 If TBShiftMapS17.Text = "" = False Then TBShiftMapS17.Text = 15 ' Places 15 in box if non-numeric value is entered
             End If
 
-            If Int32.TryParse(TBShiftMapS17.Text, ShiftMapS(17)) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS17.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapS17.Text
 
@@ -236,7 +237,8 @@ Partial Public Class frmMain
                 If TBShiftMapS18.Text = "" = False Then TBShiftMapS18.Text = 15 ' Places 15 in box if non-numeric value is entered
             End If
 
-            If Int32.TryParse(TBShiftMapS18.Text, ShiftMapS(18)) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS18.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapS18.Text
 
@@ -320,7 +322,8 @@ Partial Public Class frmMain
                 If TBShiftMapS19.Text = "" = False Then TBShiftMapS19.Text = 150 ' Places 150 in box if non-numeric value is entered
             End If
 
-            If Int32.TryParse(TBShiftMapS19.Text, ShiftMapS(19)) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapS19.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapS19.Text
 
@@ -404,8 +407,8 @@ Partial Public Class frmMain
                 If TBShiftMapSD0.Text = "" = False Then TBShiftMapSD0.Text = 3 ' Places 3 in box if non-numeric value is entered
             End If
 
-            ' On failure this leaves 0 in ShiftMapSD(0), not in ShiftMapS.
-            If Int32.TryParse(TBShiftMapSD0.Text, ShiftMapSD(0)) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD0.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapSD0.Text
 
@@ -491,7 +494,8 @@ Partial Public Class frmMain
                 If TBShiftMapSD1.Text = "" = False Then TBShiftMapSD1.Text = 3 ' Places 3 in box if non-numeric value is entered
             End If
 
-            If Int32.TryParse(TBShiftMapSD1.Text, ShiftMapSD(1)) = True Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD1.Text, parsed) = True Then
 
                 Dim int As Integer = TBShiftMapSD1.Text
 

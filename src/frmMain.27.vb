@@ -40,10 +40,10 @@ Partial Public Class frmMain
                 ' is left as is and then rejected by TryParse.
                 If TBShiftMapSD2.Text <> "" Then TBShiftMapSD2.Text = CStr(3)
             End If
-            ' TryParse writes straight into ShiftMapSD(2). On empty or decimal text such as "2.5"
-            ' it fails and leaves 0 there. Nothing below then runs, so no frame is sent and
-            ' nothing is saved.
-            If Int32.TryParse(TBShiftMapSD2.Text, ShiftMapSD(2)) Then
+            ' On empty or decimal text such as "2.5" TryParse fails. Nothing below then runs, so
+            ' no frame is sent and nothing is stored or saved.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD2.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD2.Text)
                 ' Metric entries are divided by 1.609 (km per mile) and rounded by CInt before
                 ' they reach the device or LocalData. For example, 100 gives 62, 250 gives 155 and
@@ -120,8 +120,9 @@ Partial Public Class frmMain
                 ' Default for this box is 50.
                 If TBShiftMapSD3.Text <> "" Then TBShiftMapSD3.Text = CStr(50)
             End If
-            ' As with SD2, a failed parse leaves 0 in ShiftMapSD(3) and sends nothing.
-            If Int32.TryParse(TBShiftMapSD3.Text, ShiftMapSD(3)) Then
+            ' As with SD2, a failed parse stores and sends nothing.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD3.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD3.Text)
                 ' Same conversion as SD2: 250 in metric becomes 155 before sending.
                 If StandardMeasure = False Then x = CInt(x / 1.609)
@@ -183,8 +184,9 @@ Partial Public Class frmMain
                 ' Default for this box is 8.
                 If TBShiftMapSD4.Text <> "" Then TBShiftMapSD4.Text = CStr(8)
             End If
-            ' A failed parse leaves 0 in ShiftMapSD(4) and sends nothing.
-            If Int32.TryParse(TBShiftMapSD4.Text, ShiftMapSD(4)) Then
+            ' A failed parse stores and sends nothing.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD4.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD4.Text)
                 If StandardMeasure = False Then x = CInt(x / 1.609)
                 LocalData(95, 4) = x
@@ -247,8 +249,9 @@ Partial Public Class frmMain
                 ' Default for this box is 8.
                 If TBShiftMapSD5.Text <> "" Then TBShiftMapSD5.Text = CStr(8)
             End If
-            ' A failed parse leaves 0 in ShiftMapSD(5) and sends nothing.
-            If Int32.TryParse(TBShiftMapSD5.Text, ShiftMapSD(5)) Then
+            ' A failed parse stores and sends nothing.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD5.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD5.Text)
                 If StandardMeasure = False Then x = CInt(x / 1.609)
                 LocalData(95, 5) = x
@@ -308,8 +311,9 @@ Partial Public Class frmMain
                 ' Default for this box is 8.
                 If TBShiftMapSD6.Text <> "" Then TBShiftMapSD6.Text = CStr(8)
             End If
-            ' A failed parse leaves 0 in ShiftMapSD(6) and sends nothing.
-            If Int32.TryParse(TBShiftMapSD6.Text, ShiftMapSD(6)) Then
+            ' A failed parse stores and sends nothing.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD6.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD6.Text)
                 If StandardMeasure = False Then x = CInt(x / 1.609)
                 LocalData(95, 6) = x
@@ -368,8 +372,9 @@ Partial Public Class frmMain
                 ' Default for this box is 80.
                 If TBShiftMapSD7.Text <> "" Then TBShiftMapSD7.Text = CStr(80)
             End If
-            ' A failed parse leaves 0 in ShiftMapSD(7) and sends nothing.
-            If Int32.TryParse(TBShiftMapSD7.Text, ShiftMapSD(7)) Then
+            ' A failed parse stores and sends nothing.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD7.Text, parsed) Then
                 Dim x As Integer = CInt(TBShiftMapSD7.Text)
                 If StandardMeasure = False Then x = CInt(x / 1.609)
                 LocalData(95, 7) = x

@@ -57,11 +57,11 @@ Partial Public Class frmMain
                     TBShiftMapSD8.Text = CInt(12)
                 End If
             End If
-            ' TryParse writes straight into ShiftMapSD(8) before any unit conversion. Text that
-            ' IsNumeric accepts but that is not a whole number, such as "12.5", fails here. In
-            ' that case nothing is sent or saved, and ShiftMapSD(8) is left at 0. An empty box
-            ' ends up here too.
-            If Int32.TryParse(TBShiftMapSD8.Text, ShiftMapSD(8)) Then
+            ' Text that IsNumeric accepts but that is not a whole number, such as "12.5", fails
+            ' here. In that case nothing is sent or saved, and ShiftMapSD(8) keeps its value. An
+            ' empty box ends up here too.
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD8.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD8.Text)
                 If Not StandardMeasure Then
                     ' When StandardMeasure is False, the box shows the other unit and the device
@@ -179,7 +179,8 @@ Partial Public Class frmMain
                     TBShiftMapSD9.Text = CInt(12)
                 End If
             End If
-            If Int32.TryParse(TBShiftMapSD9.Text, ShiftMapSD(9)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD9.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD9.Text)
                 If Not StandardMeasure Then
                     EU = CInt(EU / 1.609)
@@ -274,7 +275,8 @@ Partial Public Class frmMain
                     TBShiftMapSD10.Text = CInt(12)
                 End If
             End If
-            If Int32.TryParse(TBShiftMapSD10.Text, ShiftMapSD(10)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD10.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD10.Text)
                 If Not StandardMeasure Then
                     EU = CInt(EU / 1.609)
@@ -365,7 +367,8 @@ Partial Public Class frmMain
                     TBShiftMapSD11.Text = CInt(140)
                 End If
             End If
-            If Int32.TryParse(TBShiftMapSD11.Text, ShiftMapSD(11)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD11.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD11.Text)
                 If Not StandardMeasure Then
                     EU = CInt(EU / 1.609)
@@ -459,7 +462,8 @@ Partial Public Class frmMain
                 End If
             End If
             ' As with SD8, a failed parse leaves ShiftMapSD(12) at 0 and sends nothing.
-            If Int32.TryParse(TBShiftMapSD12.Text, ShiftMapSD(12)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD12.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD12.Text)
                 If Not StandardMeasure Then
                     EU = CInt(EU / 1.609)
@@ -551,7 +555,8 @@ Partial Public Class frmMain
                     TBShiftMapSD13.Text = CInt(12)
                 End If
             End If
-            If Int32.TryParse(TBShiftMapSD13.Text, ShiftMapSD(13)) Then
+            Dim parsed As Integer
+            If Int32.TryParse(TBShiftMapSD13.Text, parsed) Then
                 Dim EU As Integer = CInt(TBShiftMapSD13.Text)
                 If Not StandardMeasure Then
                     EU = CInt(EU / 1.609)

@@ -51,8 +51,8 @@ Partial Public Class frmMain
             ' TryParse writes into a local, so ShiftMapSD(14) keeps its last sent value if parsing
             ' fails, and nothing is sent. This happens for empty text and for decimal text such as
             ' 12.5, which passes IsNumeric.
-            Dim parsedValue As Integer
-            If Integer.TryParse(TBShiftMapSD14.Text, parsedValue) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD14.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD14.Text)
                 If Not StandardMeasure Then
@@ -152,7 +152,8 @@ Partial Public Class frmMain
                 If TBShiftMapSD15.Text <> "" Then Me.TBShiftMapSD15.Text = 140
             End If
             ' As with cell 14, a failed parse leaves ShiftMapSD(15) at 0 and sends nothing.
-            If Integer.TryParse(TBShiftMapSD15.Text, ShiftMapSD(15)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD15.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD15.Text)
                 If Not StandardMeasure Then
@@ -232,7 +233,8 @@ Partial Public Class frmMain
                 ' Non-numeric, non-empty text falls back to 12.
                 If TBShiftMapSD16.Text <> "" Then Me.TBShiftMapSD16.Text = 12
             End If
-            If Integer.TryParse(TBShiftMapSD16.Text, ShiftMapSD(16)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD16.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD16.Text)
                 If Not StandardMeasure Then
@@ -312,7 +314,8 @@ Partial Public Class frmMain
                 If TBShiftMapSD17.Text <> "" Then Me.TBShiftMapSD17.Text = 12
             End If
             ' A failed parse leaves ShiftMapSD(17) at 0 and sends nothing.
-            If Integer.TryParse(TBShiftMapSD17.Text, ShiftMapSD(17)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD17.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD17.Text)
                 If Not StandardMeasure Then
@@ -391,7 +394,8 @@ Partial Public Class frmMain
                 If TBShiftMapSD18.Text <> "" Then Me.TBShiftMapSD18.Text = 12
             End If
             ' A failed parse leaves ShiftMapSD(18) at 0 and sends nothing.
-            If Integer.TryParse(TBShiftMapSD18.Text, ShiftMapSD(18)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD18.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD18.Text)
                 If Not StandardMeasure Then
@@ -469,7 +473,8 @@ Partial Public Class frmMain
                 ' This cell falls back to 140, like cell 15.
                 If TBShiftMapSD19.Text <> "" Then Me.TBShiftMapSD19.Text = 140
             End If
-            If Integer.TryParse(TBShiftMapSD19.Text, ShiftMapSD(19)) Then
+            Dim parsed As Integer
+            If Integer.TryParse(TBShiftMapSD19.Text, parsed) Then
                 Dim ActualInteger As Integer
                 ActualInteger = CInt(TBShiftMapSD19.Text)
                 If Not StandardMeasure Then
