@@ -410,7 +410,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then 'increments text up when page up pressed
             If IsNumeric(TBShiftMapE0.Text) Then
                 ' IsNumeric accepts decimals, so "12.6" becomes 13 here before stepping.
-                Dim i As Integer = TBShiftMapE0.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE0.Text))
                 If i < 250 Then
                     i = i + 1
                 End If
@@ -419,7 +419,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then 'increments text down when page down pressed
             If IsNumeric(TBShiftMapE0.Text) Then
-                Dim i As Integer = TBShiftMapE0.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE0.Text))
                 ' PageDown stops at 0, while Enter raises anything below 1 to 1.
                 If i > 0 Then
                     i = i - 1
@@ -518,7 +518,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then 'increments text up when page up pressed
             If IsNumeric(TBShiftMapE1.Text) Then
-                Dim i As Integer = TBShiftMapE1.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE1.Text))
                 If i < 250 Then
                     i = i + 1
                 End If
@@ -527,7 +527,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then 'increments text down when page down pressed
             If IsNumeric(TBShiftMapE1.Text) Then
-                Dim i As Integer = TBShiftMapE1.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE1.Text))
                 If i > 0 Then
                     i = i - 1
                 End If

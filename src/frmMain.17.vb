@@ -13,16 +13,15 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE2.Text) Then
-                Dim i As Integer = TBShiftMapE2.Text
-                ' Stepping up stops at 250. Text such as "12.5" is rounded by the Integer
-                ' conversion before the step.
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE2.Text))
+                ' Stepping up stops at 250. Text such as "12.5" is rounded before the step.
                 If i < 250 Then i += 1
                 TBShiftMapE2.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE2.Text) Then
-                Dim i As Integer = TBShiftMapE2.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE2.Text))
                 ' PageDown can reach 0, which Enter later raises to 1.
                 If i > 0 Then i -= 1
                 TBShiftMapE2.Text = i
@@ -117,14 +116,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE3.Text) Then
-                Dim i As Integer = TBShiftMapE3.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE3.Text))
                 If i < 250 Then i += 1
                 TBShiftMapE3.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE3.Text) Then
-                Dim i As Integer = TBShiftMapE3.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE3.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapE3.Text = i
             End If
@@ -197,14 +196,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE4.Text) Then
-                Dim i As Integer = TBShiftMapE4.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE4.Text))
                 If i < 250 Then i += 1
                 TBShiftMapE4.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE4.Text) Then
-                Dim i As Integer = TBShiftMapE4.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE4.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapE4.Text = i
             End If
@@ -279,14 +278,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE5.Text) Then
-                Dim i As Integer = TBShiftMapE5.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE5.Text))
                 If i < 250 Then i += 1
                 TBShiftMapE5.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE5.Text) Then
-                Dim i As Integer = TBShiftMapE5.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE5.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapE5.Text = i
             End If
@@ -360,14 +359,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE6.Text) Then
-                Dim i As Integer = TBShiftMapE6.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE6.Text))
                 If i < 250 Then i += 1
                 TBShiftMapE6.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE6.Text) Then
-                Dim i As Integer = TBShiftMapE6.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE6.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapE6.Text = i
             End If
@@ -440,14 +439,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapE7.Text) Then
-                Dim i As Integer = TBShiftMapE7.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE7.Text))
                 If i < 250 Then i += 1
                 TBShiftMapE7.Text = i
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapE7.Text) Then
-                Dim i As Integer = TBShiftMapE7.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapE7.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapE7.Text = i
             End If

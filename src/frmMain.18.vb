@@ -36,10 +36,10 @@ Partial Public Class frmMain
 			TBShiftMapE12.Select()
 		End If
 		If e.KeyCode = Keys.PageUp Then
-			' Page Up stops at 250 and Page Down at 0. CInt rounds decimal text first, so "12.6"
+			' Page Up stops at 250 and Page Down at 0. Decimal text is rounded first, so "12.6"
 			' becomes 14 after one step up.
 			If IsNumeric(TBShiftMapE8.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE8.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE8.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -48,7 +48,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE8.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE8.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE8.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If
@@ -175,7 +175,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageUp Then
 			If IsNumeric(TBShiftMapE9.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE9.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE9.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -184,7 +184,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE9.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE9.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE9.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If
@@ -277,7 +277,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageUp Then
 			If IsNumeric(TBShiftMapE10.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE10.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE10.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -286,7 +286,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE10.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE10.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE10.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If
@@ -379,7 +379,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageUp Then
 			If IsNumeric(TBShiftMapE11.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE11.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE11.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -388,7 +388,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE11.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE11.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE11.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If
@@ -483,7 +483,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageUp Then
 			If IsNumeric(TBShiftMapE12.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE12.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE12.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -492,7 +492,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE12.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE12.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE12.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If
@@ -590,7 +590,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageUp Then
 			If IsNumeric(TBShiftMapE13.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE13.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE13.Text))
 				If tbvalue < 250 Then
 					tbvalue = tbvalue + 1
 				End If
@@ -599,7 +599,7 @@ Partial Public Class frmMain
 		End If
 		If e.KeyCode = Keys.PageDown Then
 			If IsNumeric(TBShiftMapE13.Text) Then
-				Dim tbvalue As Integer = CInt(TBShiftMapE13.Text)
+				Dim tbvalue As Double = Math.Round(CDbl(TBShiftMapE13.Text))
 				If tbvalue > 0 Then
 					tbvalue = tbvalue - 1
 				End If

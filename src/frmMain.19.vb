@@ -25,7 +25,7 @@ Partial Public Class frmMain
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE14.Text) Then
         ' The text is converted with rounding to even, so "12.5" becomes 12 and Page Up shows 13.
-        Dim i As Integer = TBShiftMapE14.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE14.Text))
         ' Page Up and Page Down only change the text. TextChanged then recolours and bolds the
         ' cell, and nothing reaches the device until Enter. The step range is 0–250, one lower at
         ' the bottom than Enter's 1–250.
@@ -37,7 +37,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE14.Text) Then
-        Dim i As Integer = TBShiftMapE14.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE14.Text))
         If i > 0 Then
           i -= 1
         End If
@@ -140,7 +140,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE15.Text) Then
-        Dim i As Integer = TBShiftMapE15.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE15.Text))
         If i < 250 Then
           i += 1
         End If
@@ -149,7 +149,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE15.Text) Then
-        Dim i As Integer = TBShiftMapE15.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE15.Text))
         If i > 0 Then
           i -= 1
         End If
@@ -224,7 +224,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE16.Text) Then
-        Dim i As Integer = TBShiftMapE16.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE16.Text))
         If i < 250 Then
           i += 1
         End If
@@ -233,7 +233,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE16.Text) Then
-        Dim i As Integer = TBShiftMapE16.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE16.Text))
         If i > 0 Then
           i -= 1
         End If
@@ -307,7 +307,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE17.Text) Then
-        Dim i As Integer = TBShiftMapE17.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE17.Text))
         If i < 250 Then
           i += 1
         End If
@@ -316,7 +316,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE17.Text) Then
-        Dim i As Integer = TBShiftMapE17.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE17.Text))
         If i > 0 Then
           i -= 1
         End If
@@ -390,7 +390,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE18.Text) Then
-        Dim i As Integer = TBShiftMapE18.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE18.Text))
         If i < 250 Then
           i += 1
         End If
@@ -399,7 +399,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE18.Text) Then
-        Dim i As Integer = TBShiftMapE18.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE18.Text))
         If i > 0 Then
           i -= 1
         End If
@@ -473,7 +473,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageUp Then
       If IsNumeric(TBShiftMapE19.Text) Then
-        Dim i As Integer = TBShiftMapE19.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE19.Text))
         If i < 250 Then
           i += 1
         End If
@@ -482,7 +482,7 @@ Partial Public Class frmMain
     End If
     If e.KeyCode = Keys.PageDown Then
       If IsNumeric(TBShiftMapE19.Text) Then
-        Dim i As Integer = TBShiftMapE19.Text
+        Dim i As Double = Math.Round(CDbl(TBShiftMapE19.Text))
         If i > 0 Then
           i -= 1
         End If

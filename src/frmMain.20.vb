@@ -142,14 +142,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then ' operates above in the loop
             If IsNumeric(TBShiftMapED1.Text) Then
-                Dim oldnum As Integer = TBShiftMapED1.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED1.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED1.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED1.Text) Then
-                Dim oldnum As Integer = TBShiftMapED1.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED1.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED1.Text = oldnum
             End If
@@ -231,14 +231,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then ' operates above in the loop
             If IsNumeric(TBShiftMapED2.Text) Then
-                Dim oldnum As Integer = TBShiftMapED2.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED2.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED2.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED2.Text) Then
-                Dim oldnum As Integer = TBShiftMapED2.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED2.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED2.Text = oldnum
             End If
@@ -316,14 +316,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then ' operates above in the loop
             If IsNumeric(TBShiftMapED3.Text) Then
-                Dim oldnum As Integer = TBShiftMapED3.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED3.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED3.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED3.Text) Then
-                Dim oldnum As Integer = TBShiftMapED3.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED3.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED3.Text = oldnum
             End If
@@ -403,14 +403,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then ' operates above in the loop
             If IsNumeric(TBShiftMapED4.Text) Then
-                Dim oldnum As Integer = TBShiftMapED4.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED4.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED4.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED4.Text) Then
-                Dim oldnum As Integer = TBShiftMapED4.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED4.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED4.Text = oldnum
             End If
@@ -492,14 +492,14 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then ' operates above in the loop
             If IsNumeric(TBShiftMapED5.Text) Then
-                Dim oldnum As Integer = TBShiftMapED5.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED5.Text))
                 If oldnum < 250 Then oldnum += 1
                 TBShiftMapED5.Text = oldnum
             End If
         End If
         If e.KeyCode = Keys.PageDown Then ' operates below in the loop
             If IsNumeric(TBShiftMapED5.Text) Then
-                Dim oldnum As Integer = TBShiftMapED5.Text
+                Dim oldnum As Double = Math.Round(CDbl(TBShiftMapED5.Text))
                 If oldnum > 0 Then oldnum -= 1
                 TBShiftMapED5.Text = oldnum
             End If

@@ -29,11 +29,10 @@ Partial Public Class frmMain
             TBShiftMapED10.Select()
         End If
         If e.KeyCode = Keys.PageUp Then
-            ' The IsNumeric guard leaves empty or non-numeric text untouched. Numeric text beyond
-            ' the Int32 range still passes it and makes CInt throw OverflowException.
+            ' The IsNumeric guard leaves empty or non-numeric text untouched.
             If IsNumeric(TBShiftMapED6.Text) Then
-                ' CInt rounds half to even, so "12.5" becomes 12 and PageUp then shows 13.
-                Dim p As Integer = CInt(TBShiftMapED6.Text)
+                ' Rounding is half to even, so "12.5" becomes 12 and PageUp then shows 13.
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED6.Text))
                 ' Stepping is limited to 0..250, but Enter clamps to 1..250. A 0 reached with
                 ' PageDown becomes 1 when Enter is pressed.
                 If p < 250 Then
@@ -46,7 +45,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED6.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED6.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED6.Text))
                 If p > 0 Then
                     p = p - 1
                 End If
@@ -152,7 +151,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED7.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED7.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED7.Text))
                 If p < 250 Then
                     p = p + 1
                 End If
@@ -161,7 +160,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED7.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED7.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED7.Text))
                 If p > 0 Then
                     p = p - 1
                 End If
@@ -247,7 +246,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED8.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED8.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED8.Text))
                 If p < 250 Then
                     p = p + 1
                 End If
@@ -256,7 +255,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED8.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED8.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED8.Text))
                 If p > 0 Then
                     p = p - 1
                 End If
@@ -345,7 +344,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED9.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED9.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED9.Text))
                 If p < 250 Then
                     p = p + 1
                 End If
@@ -354,7 +353,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED9.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED9.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED9.Text))
                 If p > 0 Then
                     p = p - 1
                 End If
@@ -442,7 +441,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED10.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED10.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED10.Text))
                 If p < 250 Then
                     p = p + 1
                 End If
@@ -451,7 +450,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED10.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED10.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED10.Text))
                 If p > 0 Then
                     p = p - 1
                 End If
@@ -536,7 +535,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED11.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED11.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED11.Text))
                 If p < 250 Then
                     p = p + 1
                 End If
@@ -545,7 +544,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED11.Text) Then
-                Dim p As Integer = CInt(TBShiftMapED11.Text)
+                Dim p As Double = Math.Round(CDbl(TBShiftMapED11.Text))
                 If p > 0 Then
                     p = p - 1
                 End If

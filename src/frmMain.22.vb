@@ -20,7 +20,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED12.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED12.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED12.Text))
                 ' PgUp stops at 250, the same ceiling Enter enforces.
                 If Increment < 250 Then Increment += 1
                 ' Assigning Text fires TextChanged, which bolds and recolours the box until Enter
@@ -31,7 +31,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED12.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED12.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED12.Text))
                 ' PgDn can reach 0, which is below the Enter floor. Pressing Enter then raises it
                 ' to 1.
                 If Decrement > 0 Then Decrement -= 1
@@ -132,7 +132,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED13.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED13.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED13.Text))
                 If Increment < 250 Then Increment += 1
                 TBShiftMapED13.Text = Increment
             End If
@@ -140,7 +140,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED13.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED13.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED13.Text))
                 If Decrement > 0 Then Decrement -= 1
                 TBShiftMapED13.Text = Decrement
             End If
@@ -212,7 +212,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED14.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED14.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED14.Text))
                 If Increment < 250 Then Increment += 1
                 TBShiftMapED14.Text = Increment
             End If
@@ -220,7 +220,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED14.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED14.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED14.Text))
                 If Decrement > 0 Then Decrement -= 1
                 TBShiftMapED14.Text = Decrement
             End If
@@ -291,7 +291,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED15.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED15.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED15.Text))
                 If Increment < 250 Then Increment += 1
                 TBShiftMapED15.Text = Increment
             End If
@@ -299,7 +299,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED15.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED15.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED15.Text))
                 If Decrement > 0 Then Decrement -= 1
                 TBShiftMapED15.Text = Decrement
             End If
@@ -370,7 +370,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED16.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED16.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED16.Text))
                 If Increment < 250 Then Increment += 1
                 TBShiftMapED16.Text = Increment
             End If
@@ -378,7 +378,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED16.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED16.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED16.Text))
                 If Decrement > 0 Then Decrement -= 1
                 TBShiftMapED16.Text = Decrement
             End If
@@ -450,7 +450,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageUp Then
             'Increments value by 1 every PgUp press
             If IsNumeric(TBShiftMapED17.Text) Then
-                Dim Increment As Integer = CInt(TBShiftMapED17.Text)
+                Dim Increment As Double = Math.Round(CDbl(TBShiftMapED17.Text))
                 If Increment < 250 Then Increment += 1
                 TBShiftMapED17.Text = Increment
             End If
@@ -458,7 +458,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.PageDown Then
             'Decrements value by 1 every PgDn press
             If IsNumeric(TBShiftMapED17.Text) Then
-                Dim Decrement As Integer = CInt(TBShiftMapED17.Text)
+                Dim Decrement As Double = Math.Round(CDbl(TBShiftMapED17.Text))
                 If Decrement > 0 Then Decrement -= 1
                 TBShiftMapED17.Text = Decrement
             End If

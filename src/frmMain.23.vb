@@ -28,7 +28,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED18.Text) Then
-                Dim Temp As Integer = TBShiftMapED18.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapED18.Text))
                 ' Stepping is capped at 250. Decimal text is rounded first, so "12.6" with PageUp
                 ' gives 14.
                 If Temp < 250 Then
@@ -40,7 +40,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED18.Text) Then
-                Dim Temp As Integer = TBShiftMapED18.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapED18.Text))
                 ' Stepping stops at 0, which is below the 1 that Enter enforces, so a stepped 0 is
                 ' raised to 1 on confirm.
                 If Temp > 0 Then
@@ -159,7 +159,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapED19.Text) Then
-                Dim Temp As Integer = TBShiftMapED19.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapED19.Text))
                 If Temp < 250 Then
                     Temp = Temp + 1
                 End If
@@ -169,7 +169,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapED19.Text) Then
-                Dim Temp As Integer = TBShiftMapED19.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapED19.Text))
                 If Temp > 0 Then
                     Temp = Temp - 1
                 End If
@@ -261,7 +261,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS0.Text) Then
-                Dim Temp As Integer = TBShiftMapS0.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS0.Text))
                 If Temp < 250 Then
                     Temp = Temp + 1
                 End If
@@ -271,7 +271,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS0.Text) Then
-                Dim Temp As Integer = TBShiftMapS0.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS0.Text))
                 If Temp > 0 Then
                     Temp = Temp - 1
                 End If
@@ -363,7 +363,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS1.Text) Then
-                Dim Temp As Integer = TBShiftMapS1.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS1.Text))
                 If Temp < 250 Then
                     Temp = Temp + 1
                 End If
@@ -373,7 +373,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS1.Text) Then
-                Dim Temp As Integer = TBShiftMapS1.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS1.Text))
                 If Temp > 0 Then
                     Temp = Temp - 1
                 End If
@@ -464,7 +464,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS2.Text) Then
-                Dim Temp As Integer = TBShiftMapS2.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS2.Text))
                 If Temp < 250 Then
                     Temp = Temp + 1
                 End If
@@ -474,7 +474,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS2.Text) Then
-                Dim Temp As Integer = TBShiftMapS2.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS2.Text))
                 If Temp > 0 Then
                     Temp = Temp - 1
                 End If
@@ -562,7 +562,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS3.Text) Then
-                Dim Temp As Integer = TBShiftMapS3.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS3.Text))
                 If Temp < 250 Then
                     Temp = Temp + 1
                 End If
@@ -572,7 +572,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS3.Text) Then
-                Dim Temp As Integer = TBShiftMapS3.Text
+                Dim Temp As Double = Math.Round(CDbl(TBShiftMapS3.Text))
                 If Temp > 0 Then
                     Temp = Temp - 1
                 End If

@@ -27,7 +27,7 @@ Partial Public Class frmMain
             If IsNumeric(TBShiftMapS4.Text) Then
                 ' IsNumeric guards this implicit conversion, which would throw on text like "abc".
                 ' A decimal is rounded, so "12.5" becomes 12.
-                Dim i As Integer = TBShiftMapS4.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS4.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS4.Text = i
             End If
@@ -36,7 +36,7 @@ Partial Public Class frmMain
         ' PageDown can reach 0, but Enter raises anything below 1 to 1.
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS4.Text) Then
-                Dim i As Integer = TBShiftMapS4.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS4.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS4.Text = i
             End If
@@ -131,7 +131,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS5.Text) Then
-                Dim i As Integer = TBShiftMapS5.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS5.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS5.Text = i
             End If
@@ -139,7 +139,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS5.Text) Then
-                Dim i As Integer = TBShiftMapS5.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS5.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS5.Text = i
             End If
@@ -212,7 +212,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS6.Text) Then
-                Dim i As Integer = TBShiftMapS6.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS6.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS6.Text = i
             End If
@@ -220,7 +220,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS6.Text) Then
-                Dim i As Integer = TBShiftMapS6.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS6.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS6.Text = i
             End If
@@ -294,7 +294,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS7.Text) Then
-                Dim i As Integer = TBShiftMapS7.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS7.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS7.Text = i
             End If
@@ -302,7 +302,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS7.Text) Then
-                Dim i As Integer = TBShiftMapS7.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS7.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS7.Text = i
             End If
@@ -378,7 +378,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS8.Text) Then
-                Dim i As Integer = TBShiftMapS8.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS8.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS8.Text = i
             End If
@@ -386,7 +386,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS8.Text) Then
-                Dim i As Integer = TBShiftMapS8.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS8.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS8.Text = i
             End If
@@ -462,7 +462,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS9.Text) Then
-                Dim i As Integer = TBShiftMapS9.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS9.Text))
                 If i < 250 Then i += 1
                 TBShiftMapS9.Text = i
             End If
@@ -470,7 +470,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS9.Text) Then
-                Dim i As Integer = TBShiftMapS9.Text
+                Dim i As Double = Math.Round(CDbl(TBShiftMapS9.Text))
                 If i > 0 Then i -= 1
                 TBShiftMapS9.Text = i
             End If

@@ -17,14 +17,14 @@ Partial Public Class frmMain
         ' which turns the box bold until Enter commits it.
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS10.Text) Then
-                Dim value As Integer = CType(TBShiftMapS10.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS10.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS10.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS10.Text) Then
-                Dim value As Integer = CType(TBShiftMapS10.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS10.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS10.Text = value
             End If
@@ -108,14 +108,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapS15.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS11.Text) Then
-                Dim value As Integer = CType(TBShiftMapS11.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS11.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS11.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS11.Text) Then
-                Dim value As Integer = CType(TBShiftMapS11.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS11.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS11.Text = value
             End If
@@ -178,14 +178,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapS16.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS12.Text) Then
-                Dim value As Integer = CType(TBShiftMapS12.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS12.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS12.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS12.Text) Then
-                Dim value As Integer = CType(TBShiftMapS12.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS12.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS12.Text = value
             End If
@@ -241,14 +241,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapS17.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS13.Text) Then
-                Dim value As Integer = CType(TBShiftMapS13.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS13.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS13.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS13.Text) Then
-                Dim value As Integer = CType(TBShiftMapS13.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS13.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS13.Text = value
             End If
@@ -304,14 +304,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapS18.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS14.Text) Then
-                Dim value As Integer = CType(TBShiftMapS14.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS14.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS14.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS14.Text) Then
-                Dim value As Integer = CType(TBShiftMapS14.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS14.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS14.Text = value
             End If
@@ -369,14 +369,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapS19.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS15.Text) Then
-                Dim value As Integer = CType(TBShiftMapS15.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS15.Text))
                 If value < 250 Then value += 1
                 TBShiftMapS15.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS15.Text) Then
-                Dim value As Integer = CType(TBShiftMapS15.Text, Integer)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapS15.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapS15.Text = value
             End If

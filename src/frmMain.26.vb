@@ -16,7 +16,7 @@ Partial Public Class frmMain
         ' is sent until Enter.
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS16.Text) = True Then
-                Dim temp As Integer = TBShiftMapS16.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS16.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapS16.Text = temp
             End If
@@ -24,7 +24,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS16.Text) = True Then
-                Dim temp As Integer = TBShiftMapS16.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS16.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapS16.Text = temp
             End If
@@ -126,7 +126,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS17.Text) = True Then
-                Dim temp As Integer = TBShiftMapS17.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS17.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapS17.Text = temp
             End If
@@ -134,7 +134,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS17.Text) = True Then
-                Dim temp As Integer = TBShiftMapS17.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS17.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapS17.Text = temp
             End If
@@ -212,7 +212,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS18.Text) = True Then
-                Dim temp As Integer = TBShiftMapS18.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS18.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapS18.Text = temp
             End If
@@ -220,7 +220,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS18.Text) = True Then
-                Dim temp As Integer = TBShiftMapS18.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS18.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapS18.Text = temp
             End If
@@ -297,7 +297,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapS19.Text) = True Then
-                Dim temp As Integer = TBShiftMapS19.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS19.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapS19.Text = temp
             End If
@@ -305,7 +305,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapS19.Text) = True Then
-                Dim temp As Integer = TBShiftMapS19.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapS19.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapS19.Text = temp
             End If
@@ -382,7 +382,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD0.Text) = True Then
-                Dim temp As Integer = TBShiftMapSD0.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapSD0.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapSD0.Text = temp
             End If
@@ -390,7 +390,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD0.Text) = True Then
-                Dim temp As Integer = TBShiftMapSD0.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapSD0.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapSD0.Text = temp
             End If
@@ -469,7 +469,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD1.Text) = True Then
-                Dim temp As Integer = TBShiftMapSD1.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapSD1.Text))
                 If temp < 250 Then temp += 1
                 TBShiftMapSD1.Text = temp
             End If
@@ -477,7 +477,7 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD1.Text) = True Then
-                Dim temp As Integer = TBShiftMapSD1.Text
+                Dim temp As Double = Math.Round(CDbl(TBShiftMapSD1.Text))
                 If temp > 0 Then temp -= 1
                 TBShiftMapSD1.Text = temp
             End If

@@ -14,7 +14,7 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD6.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD2.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD2.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD2.Text))
                 ' PageUp stops at 250 and PageDown at 0. Enter raises 0 to 1, so the lowest value
                 ' the device receives is 1.
                 If x < 250 Then x += 1
@@ -23,7 +23,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD2.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD2.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD2.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD2.Text = x
             End If
@@ -99,14 +99,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD7.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD3.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD3.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD3.Text))
                 If x < 250 Then x += 1
                 TBShiftMapSD3.Text = x
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD3.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD3.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD3.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD3.Text = x
             End If
@@ -163,14 +163,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD8.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD4.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD4.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD4.Text))
                 If x < 250 Then x += 1
                 TBShiftMapSD4.Text = x
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD4.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD4.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD4.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD4.Text = x
             End If
@@ -228,14 +228,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD9.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD5.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD5.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD5.Text))
                 If x < 250 Then x += 1
                 TBShiftMapSD5.Text = x
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD5.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD5.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD5.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD5.Text = x
             End If
@@ -290,14 +290,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD10.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD6.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD6.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD6.Text))
                 If x < 250 Then x += 1
                 TBShiftMapSD6.Text = x
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD6.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD6.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD6.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD6.Text = x
             End If
@@ -351,14 +351,14 @@ Partial Public Class frmMain
         If e.KeyCode = Keys.Down Then TBShiftMapSD11.Select()
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD7.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD7.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD7.Text))
                 If x < 250 Then x += 1
                 TBShiftMapSD7.Text = x
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD7.Text) = True Then
-                Dim x As Integer = CInt(TBShiftMapSD7.Text)
+                Dim x As Double = Math.Round(CDbl(TBShiftMapSD7.Text))
                 If x > 0 Then x -= 1
                 TBShiftMapSD7.Text = x
             End If

@@ -21,8 +21,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD8.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD8.Text)
-                ' This cap matches the Enter clamp of 250. CInt rounds the text first, so "12.6"
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD8.Text))
+                ' This cap matches the Enter clamp of 250. The text is rounded first, so "12.6"
                 ' steps to 14.
                 If value < 250 Then value += 1
                 ' Setting Text raises TextChanged, which turns the box bold and recolours it until
@@ -32,7 +32,7 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD8.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD8.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD8.Text))
                 ' PageDown stops at 0, while Enter lifts anything under 1 up to 1. A 0 therefore
                 ' only lasts until Enter is pressed.
                 If value > 0 Then value -= 1
@@ -153,14 +153,14 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD9.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD9.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD9.Text))
                 If value < 250 Then value += 1
                 TBShiftMapSD9.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD9.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD9.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD9.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapSD9.Text = value
             End If
@@ -249,14 +249,14 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD10.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD10.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD10.Text))
                 If value < 250 Then value += 1
                 TBShiftMapSD10.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD10.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD10.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD10.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapSD10.Text = value
             End If
@@ -340,14 +340,14 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD11.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD11.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD11.Text))
                 If value < 250 Then value += 1
                 TBShiftMapSD11.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD11.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD11.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD11.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapSD11.Text = value
             End If
@@ -435,14 +435,14 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD12.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD12.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD12.Text))
                 If value < 250 Then value += 1
                 TBShiftMapSD12.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD12.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD12.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD12.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapSD12.Text = value
             End If
@@ -529,14 +529,14 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = Keys.PageUp Then
             If IsNumeric(TBShiftMapSD13.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD13.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD13.Text))
                 If value < 250 Then value += 1
                 TBShiftMapSD13.Text = value
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If IsNumeric(TBShiftMapSD13.Text) Then
-                Dim value As Integer = CInt(TBShiftMapSD13.Text)
+                Dim value As Double = Math.Round(CDbl(TBShiftMapSD13.Text))
                 If value > 0 Then value -= 1
                 TBShiftMapSD13.Text = value
             End If

@@ -13,10 +13,10 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD14.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD14.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD14.Text))
                 ' Stepping only changes the text and stays within 0 to 250. Nothing is sent until
-                ' Enter, which raises 0 to 1. CInt rounds decimal text first, so 12.6 steps to 14.
+                ' Enter, which raises 0 to 1. Decimal text is rounded first, so 12.6 steps to 14.
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -25,8 +25,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD14.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD14.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD14.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -123,8 +123,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD15.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD15.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD15.Text))
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -133,8 +133,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD15.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD15.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD15.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -205,8 +205,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD16.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD16.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD16.Text))
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -215,8 +215,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD16.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD16.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD16.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -286,8 +286,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD17.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD17.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD17.Text))
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -296,8 +296,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD17.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD17.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD17.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -366,8 +366,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD18.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD18.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD18.Text))
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -376,8 +376,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD18.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD18.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD18.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -445,8 +445,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = System.Windows.Forms.Keys.PageUp Then
             If IsNumeric(TBShiftMapSD19.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD19.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD19.Text))
                 If current < 250 Then
                     current = current + 1
                 End If
@@ -455,8 +455,8 @@ Partial Public Class frmMain
         End If
         If e.KeyCode = System.Windows.Forms.Keys.PageDown Then
             If IsNumeric(TBShiftMapSD19.Text) Then
-                Dim current As Integer
-                current = CInt(TBShiftMapSD19.Text)
+                Dim current As Double
+                current = Math.Round(CDbl(TBShiftMapSD19.Text))
                 If current > 0 Then
                     current = current - 1
                 End If
@@ -535,7 +535,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub TB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB1.KeyDown, TB2.KeyDown, TB3.KeyDown, TB4.KeyDown, TB5.KeyDown
         If Not IsNumeric(sender.Text) Then Exit Sub
-        Dim current As Integer = CInt(sender.Text)
+        Dim current As Double = Math.Round(CDbl(sender.Text))
         If e.KeyCode = Keys.PageUp And current < 250 Then sender.Text = CStr(current + 1)
         If e.KeyCode = Keys.PageDown And current > 0 Then sender.Text = CStr(current - 1)
     End Sub
