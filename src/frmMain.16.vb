@@ -86,9 +86,20 @@ Partial Public Class frmMain
         Dim Point3toBrk0 As Integer
         Dim Point4toBrk0 As Integer
 
-        ' Only the main bitmap is cleared; the legend bitmaps keep whatever was drawn on them
-        ' before. The x axis below takes its length from ShiftMap2.Width, not ShiftMap2S.
+        ' The main bitmap and the legend bitmaps are cleared, so a swatch drawn on an earlier call
+        ' does not stay visible if forwardgears later drops. The x axis below takes its length
+        ' from ShiftMap2.Width, not ShiftMap2S.
         g.Clear(ShiftMap2S.BackColor)
+        g21.Clear(PBS21.BackColor)
+        g32.Clear(PBS32.BackColor)
+        g43.Clear(PBS43.BackColor)
+        g54.Clear(PBS54.BackColor)
+        g65.Clear(PBS65.BackColor)
+        g12.Clear(PBS12.BackColor)
+        g23.Clear(PBS23.BackColor)
+        g34.Clear(PBS34.BackColor)
+        g45.Clear(PBS45.BackColor)
+        g56.Clear(PBS56.BackColor)
 
         'draws axes lines
         g.DrawLine(Pens.White, 25, 265, ShiftMap2.Width - 10, 265)

@@ -231,15 +231,19 @@ Partial Public Class frmMain
         If TabControlOutputs.SelectedIndex = e.Index Then
             br = New SolidBrush(Color.DarkSeaGreen)
             g.FillRectangle(br, e.Bounds)
+            br.Dispose()
             br = New SolidBrush(t.ForeColor)
             g.DrawString(s, TabControlOutputs.Font, br, r, sf)
 
         Else
             br = New SolidBrush(Color.Transparent)
             g.FillRectangle(br, e.Bounds)
+            br.Dispose()
             br = New SolidBrush(Color.Black)
             g.DrawString(s, TabControlOutputs.Font, br, r, sf)
         End If
+        br.Dispose()
+        sf.Dispose()
     End Sub
 
     ''' <summary>
