@@ -31,8 +31,10 @@ Public Class DeviceTests
 
         form.CheckBoxPointer.Checked = True
         form.TabControl1.SelectedTab = form.TabPageShiftE
+        form.TBShiftMapE5.Focus()
         Pump(600)
         Assert.True(form.Panel4.Visible)
+        Assert.True(form.TBShiftMapE5.Focused)
         Assert.InRange(form.Panel4.Left, CInt(66 + Field(form, "MPH") * 3.75) - 20, CInt(66 + Field(form, "MPH") * 3.75) + 20)
         form.CheckBoxPointer.Checked = False
 
@@ -68,11 +70,13 @@ Public Class DeviceTests
         Assert.True(Logged("settings write: row 92, column 5, value 124 (", since))
         Assert.NotEqual(low, form.TBShiftMapE5.BackColor)
 
-        ' An empty cell sends nothing; arrows move between cells.
+        ' An empty cell sends nothing and keeps its value; arrows move between cells.
+        Dim kept = CType(Field(form, "ShiftMapE"), Integer())(6)
         form.TBShiftMapE6.Text = ""
         Key(form.TBShiftMapE6, Keys.Enter)
         Pump(300)
         Assert.DoesNotContain("row 92, column 6,", ReadLog().Substring(since))
+        Assert.Equal(kept, CType(Field(form, "ShiftMapE"), Integer())(6))
 
         ' The device keeps the value: it comes back on the next connect.
         Disconnect(form)
@@ -148,6 +152,11 @@ Public Class DeviceTests
         Assert.Equal("", Field(form, "receivedData"))
         Assert.Equal(100, mcu(92, 0))
         Assert.Equal(dataload, Field(form, "dataload"))
+
+        ' A cut short diagnostics frame is skipped.
+        SetField(form, "receivedData", "ST123E")
+        Invoke(form, "parseData")
+        Assert.Equal("", Field(form, "receivedData"))
     End Sub
 
 End Class
