@@ -674,7 +674,7 @@ Partial Class frmMain
         Me.GroupBox78.Controls.Add(Me.CBfnReverseSw)
         Me.GroupBox78.Controls.Add(Me.RBfnReverseLow)
         Me.GroupBox78.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox78.Location = New System.Drawing.Point(10, DutyMax)
+        Me.GroupBox78.Location = New System.Drawing.Point(10, 100)
         Me.GroupBox78.Margin = New System.Windows.Forms.Padding(2)
         Me.GroupBox78.Name = "GroupBox78"
         Me.GroupBox78.Padding = New System.Windows.Forms.Padding(2)
@@ -795,7 +795,7 @@ Partial Class frmMain
         Me.GroupBox86.Controls.Add(Me.ComboBox1)
         Me.GroupBox86.Controls.Add(Me.RadioButton10)
         Me.GroupBox86.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox86.Location = New System.Drawing.Point(10, DutyMax)
+        Me.GroupBox86.Location = New System.Drawing.Point(10, 100)
         Me.GroupBox86.Margin = New System.Windows.Forms.Padding(2)
         Me.GroupBox86.Name = "GroupBox86"
         Me.GroupBox86.Padding = New System.Windows.Forms.Padding(2)

@@ -197,7 +197,7 @@ Partial Class frmMain
         Me.GroupBox59.Controls.Add(Me.CBfnDnBtn)
         Me.GroupBox59.Controls.Add(Me.RBfnDnBtnLow)
         Me.GroupBox59.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox59.Location = New System.Drawing.Point(10, DutyMax)
+        Me.GroupBox59.Location = New System.Drawing.Point(10, 100)
         Me.GroupBox59.Margin = New System.Windows.Forms.Padding(2)
         Me.GroupBox59.Name = "GroupBox59"
         Me.GroupBox59.Padding = New System.Windows.Forms.Padding(2)
@@ -762,7 +762,7 @@ Partial Class frmMain
         '
         Me.GBprnd.Controls.Add(Me.CbFnPRND)
         Me.GBprnd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GBprnd.Location = New System.Drawing.Point(10, DutyMax)
+        Me.GBprnd.Location = New System.Drawing.Point(10, 100)
         Me.GBprnd.Margin = New System.Windows.Forms.Padding(2)
         Me.GBprnd.Name = "GBprnd"
         Me.GBprnd.Padding = New System.Windows.Forms.Padding(2)
@@ -974,7 +974,7 @@ Partial Class frmMain
         Me.GBmph.Controls.Add(Me.RadioButton3)
         Me.GBmph.Controls.Add(Me.RadioButton4)
         Me.GBmph.Controls.Add(Me.CBSpeed)
-        Me.GBmph.Location = New System.Drawing.Point(10, DutyMax)
+        Me.GBmph.Location = New System.Drawing.Point(10, 100)
         Me.GBmph.Margin = New System.Windows.Forms.Padding(2)
         Me.GBmph.Name = "GBmph"
         Me.GBmph.Padding = New System.Windows.Forms.Padding(2)
@@ -1257,7 +1257,7 @@ Partial Class frmMain
         Me.GroupBoxInvertDO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxInvertDO.Location = New System.Drawing.Point(490, 412)
         Me.GroupBoxInvertDO.Name = "GroupBoxInvertDO"
-        Me.GroupBoxInvertDO.Size = New System.Drawing.Size(150, DutyMax)
+        Me.GroupBoxInvertDO.Size = New System.Drawing.Size(150, 100)
         Me.GroupBoxInvertDO.TabIndex = 86
         Me.GroupBoxInvertDO.TabStop = False
         Me.GroupBoxInvertDO.Text = "Invert DOx Output"
@@ -1311,7 +1311,7 @@ Partial Class frmMain
         Me.GroupBoxInvertSolX.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxInvertSolX.Location = New System.Drawing.Point(333, 412)
         Me.GroupBoxInvertSolX.Name = "GroupBoxInvertSolX"
-        Me.GroupBoxInvertSolX.Size = New System.Drawing.Size(150, DutyMax)
+        Me.GroupBoxInvertSolX.Size = New System.Drawing.Size(150, 100)
         Me.GroupBoxInvertSolX.TabIndex = 119
         Me.GroupBoxInvertSolX.TabStop = False
         Me.GroupBoxInvertSolX.Text = "Invert SOLx Output"

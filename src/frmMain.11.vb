@@ -211,67 +211,67 @@ Partial Public Class frmMain
             tblDnShiftDuty(j).Text = TableDnShiftDuty(j)
         Next
 
-        ' Row DutyMax holds general settings. Columns 0, 8 and 18-21 are not read here: they keep
+        ' Row 100 holds general settings. Columns 0, 8 and 18-21 are not read here: they keep
         ' options that the live frames report back (frmMain.12.vb).
-        TransType = LocalData(DutyMax, 1)
-        textboxforwardgearsold = LocalData(DutyMax, 2)
+        TransType = LocalData(100, 1)
+        textboxforwardgearsold = LocalData(100, 2)
         ForWardGears = textboxforwardgearsold
         TextBoxForwardGears.Text = textboxforwardgearsold
-        textboxentrygearold = LocalData(DutyMax, 3)
-        TextBoxEntryGear.Text = LocalData(DutyMax, 3)
-        textbox15old = LocalData(DutyMax, 4)
+        textboxentrygearold = LocalData(100, 3)
+        TextBoxEntryGear.Text = LocalData(100, 3)
+        textbox15old = LocalData(100, 4)
         TextBox15.Text = textbox15old
-        textbox11old = LocalData(DutyMax, 5)
+        textbox11old = LocalData(100, 5)
         TextBox11.Text = textbox11old
-        Protocol = LocalData(DutyMax, 6)
+        Protocol = LocalData(100, 6)
         ' CBool maps any nonzero stored value to True.
-        audio = CBool(LocalData(DutyMax, 7))
+        audio = CBool(LocalData(100, 7))
         CheckBoxAudio.Checked = audio
-        adaptivemaxold = LocalData(DutyMax, 9)
+        adaptivemaxold = LocalData(100, 9)
         AdaptiveMax.Text = adaptivemaxold
-        adaptiveminold = LocalData(DutyMax, 10)
+        adaptiveminold = LocalData(100, 10)
         AdaptiveMin.Text = adaptiveminold
-        OdShifter = LocalData(DutyMax, 11)
-        textboxodtpsold = LocalData(DutyMax, 12)
+        OdShifter = LocalData(100, 11)
+        textboxodtpsold = LocalData(100, 12)
         TextBoxOdTps.Text = textboxodtpsold
-        textboxodtpsdurold = LocalData(DutyMax, 13)
+        textboxodtpsdurold = LocalData(100, 13)
         TextBoxOdTpsDur.Text = textboxodtpsdurold
-        DnShiftEnable = LocalData(DutyMax, 14)
-        UpShifter = LocalData(DutyMax, 15)
+        DnShiftEnable = LocalData(100, 14)
+        UpShifter = LocalData(100, 15)
         ' Only bit 5 (value 32) of UpShifter drives CheckBox2. UpShifter keeps the full stored
         ' value.
         CheckBox2.Checked = UpShifter And (2 ^ 5)
-        textboxupshiftdebounceold = LocalData(DutyMax, 16)
-        TextBoxUpShiftDebounce.Text = LocalData(DutyMax, 16)
-        TCUtoRPM = LocalData(DutyMax, 17)
+        textboxupshiftdebounceold = LocalData(100, 16)
+        TextBoxUpShiftDebounce.Text = LocalData(100, 16)
+        TCUtoRPM = LocalData(100, 17)
         textboxtcutorpmold = TCUtoRPM
         TextBoxTCUtoRPM.Text = TCUtoRPM
-        InvertDigitalA = LocalData(DutyMax, 22)
-        InvertDigitalB = LocalData(DutyMax, 23)
-        InvertDigitalC = LocalData(DutyMax, 24)
+        InvertDigitalA = LocalData(100, 22)
+        InvertDigitalB = LocalData(100, 23)
+        InvertDigitalC = LocalData(100, 24)
         ' Each input's High button shows its bit of InvertDigitalA or B, in the order that
         ' InvertDigitalA_CheckedChanged and InvertDigitalB_CheckedChanged build them.
         ShowInputLevels(InvertDigitalA, {RBfnUpBtnHigh, RBfnDnBtnHigh, RBfnBrakeHigh, RBfnStallHigh, RBfnAutoHigh, RBfnMapHigh, RBfnWinterHigh, RBfnOverdriveHigh}, {RBfnUpBtnLow, RBfnDnBtnLow, RBfnBrakeLow, RBfnStallLow, RBfnAutoLow, RBfnMapLow, RBfnWinterLow, RBfnOverdriveLow})
         ShowInputLevels(InvertDigitalB, {RBfnParkHigh, RBfnReverseHigh, RBfnNeutralHigh, RBfnDriveHigh, RBfn3rdHigh, RBfn2ndHigh, RBfnLowHigh}, {RBfnParkLow, RBfnReverseLow, RBfnNeutralLow, RBfnDriveLow, RBfn3rdLow, RBfn2ndLow, RBfnLowLow})
-        InvertOutputs = LocalData(DutyMax, 25)
+        InvertOutputs = LocalData(100, 25)
         ' InvertOutputs bits 0-3 map to DO1..DO4. A nonzero And result checks the box.
         CheckBoxInvertDO1.Checked = InvertOutputs And (2 ^ 0)
         CheckBoxInvertDO2.Checked = InvertOutputs And (2 ^ 1)
         CheckBoxInvertDo3.Checked = InvertOutputs And (2 ^ 2)
         CheckBoxInvertDo4.Checked = InvertOutputs And (2 ^ 3)
         ' The hold button functions, 0 Overdrive Off or 1 Auto/Manual Mode.
-        UpBtnFnOld = LocalData(DutyMax, HoldUpColumn)
+        UpBtnFnOld = LocalData(100, HoldUpColumn)
         If UpBtnFnOld = 0 Then RadioButton85.Checked = True
         If UpBtnFnOld = 1 Then RadioButton86.Checked = True
         DnBtnFnOld = LocalData(HoldDnRow, HoldDnColumn)
         If DnBtnFnOld = 0 Then RadioButton88.Checked = True
         If DnBtnFnOld = 1 Then RadioButton87.Checked = True
-        LockupByte = LocalData(DutyMax, 27)
-        LockSol = LocalData(DutyMax, 28)
-        PCS = LocalData(DutyMax, 29)
+        LockupByte = LocalData(100, 27)
+        LockSol = LocalData(100, 28)
+        PCS = LocalData(100, 29)
         ' Bit 0 is soft shift on; bits 1-5 are its options, shown from the live frames.
         CheckBoxSoft.Checked = PCS And 1
-        ' Row 101 column 0 sets PcsSol, separately from the PCS flag in row DutyMax column 29.
+        ' Row 101 column 0 sets PcsSol, separately from the PCS flag in row 100 column 29.
         PcsSol = LocalData(101, 0)
         textboxpprold = LocalData(101, 1)
         TextBoxPPR.Text = textboxpprold

@@ -208,7 +208,7 @@ Partial Class frmMain
         '
         'TbSolAMinCurrent
         '
-        Me.TbSolAMinCurrent.Location = New System.Drawing.Point(86, DutyMax)
+        Me.TbSolAMinCurrent.Location = New System.Drawing.Point(86, 100)
         Me.TbSolAMinCurrent.Name = "TbSolAMinCurrent"
         Me.TbSolAMinCurrent.Size = New System.Drawing.Size(51, 21)
         Me.TbSolAMinCurrent.TabIndex = 1
@@ -228,7 +228,7 @@ Partial Class frmMain
         Me.GroupBoxSolNeutral.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolNeutral.Location = New System.Drawing.Point(224, 326)
         Me.GroupBoxSolNeutral.Name = "GroupBoxSolNeutral"
-        Me.GroupBoxSolNeutral.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSolNeutral.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSolNeutral.TabIndex = 28
         Me.GroupBoxSolNeutral.TabStop = False
         Me.GroupBoxSolNeutral.Text = "Neutral Gear"
@@ -335,7 +335,7 @@ Partial Class frmMain
         Me.GroupBoxSolPark.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolPark.Location = New System.Drawing.Point(224, 166)
         Me.GroupBoxSolPark.Name = "GroupBoxSolPark"
-        Me.GroupBoxSolPark.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSolPark.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSolPark.TabIndex = 27
         Me.GroupBoxSolPark.TabStop = False
         Me.GroupBoxSolPark.Text = "Park Gear"
@@ -744,7 +744,7 @@ Partial Class frmMain
         Me.GroupBoxSol1st.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol1st.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxSol1st.Name = "GroupBoxSol1st"
-        Me.GroupBoxSol1st.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSol1st.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol1st.TabIndex = 4
         Me.GroupBoxSol1st.TabStop = False
         Me.GroupBoxSol1st.Text = "First Gear"
@@ -851,7 +851,7 @@ Partial Class frmMain
         Me.GroupBoxSolReverse.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolReverse.Location = New System.Drawing.Point(224, 7)
         Me.GroupBoxSolReverse.Name = "GroupBoxSolReverse"
-        Me.GroupBoxSolReverse.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSolReverse.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSolReverse.TabIndex = 17
         Me.GroupBoxSolReverse.TabStop = False
         Me.GroupBoxSolReverse.Text = "Reverse Gear"
@@ -958,7 +958,7 @@ Partial Class frmMain
         Me.GroupBoxSol2nd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol2nd.Location = New System.Drawing.Point(6, 166)
         Me.GroupBoxSol2nd.Name = "GroupBoxSol2nd"
-        Me.GroupBoxSol2nd.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSol2nd.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol2nd.TabIndex = 8
         Me.GroupBoxSol2nd.TabStop = False
         Me.GroupBoxSol2nd.Text = "Second Gear"
@@ -1065,7 +1065,7 @@ Partial Class frmMain
         Me.GroupBoxSol6th.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol6th.Location = New System.Drawing.Point(115, 326)
         Me.GroupBoxSol6th.Name = "GroupBoxSol6th"
-        Me.GroupBoxSol6th.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSol6th.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol6th.TabIndex = 12
         Me.GroupBoxSol6th.TabStop = False
         Me.GroupBoxSol6th.Text = "Sixth Gear"
@@ -1172,7 +1172,7 @@ Partial Class frmMain
         Me.GroupBoxSol3rd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol3rd.Location = New System.Drawing.Point(6, 326)
         Me.GroupBoxSol3rd.Name = "GroupBoxSol3rd"
-        Me.GroupBoxSol3rd.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSol3rd.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol3rd.TabIndex = 9
         Me.GroupBoxSol3rd.TabStop = False
         Me.GroupBoxSol3rd.Text = "Third Gear"
@@ -1279,7 +1279,7 @@ Partial Class frmMain
         Me.GroupBoxSol5th.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol5th.Location = New System.Drawing.Point(115, 166)
         Me.GroupBoxSol5th.Name = "GroupBoxSol5th"
-        Me.GroupBoxSol5th.Size = New System.Drawing.Size(DutyMax, 155)
+        Me.GroupBoxSol5th.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol5th.TabIndex = 11
         Me.GroupBoxSol5th.TabStop = False
         Me.GroupBoxSol5th.Text = "Fifth Gear"

@@ -81,10 +81,10 @@ Partial Public Class frmMain
             Panel10.Visible = True
         End If
         CheckBoxAudio.Checked = audio
-        ' These read fixed columns 11 and 14 of the DutyMax row of LocalData. Any nonzero value
+        ' These read fixed columns 11 and 14 of row 100 of LocalData. Any nonzero value
         ' counts as checked, not just 1.
-        CheckBoxOdShifter.Checked = LocalData(DutyMax, 11) <> 0
-        CheckBoxEnableDnShiftPro.Checked = LocalData(DutyMax, 14) <> 0
+        CheckBoxOdShifter.Checked = LocalData(100, 11) <> 0
+        CheckBoxEnableDnShiftPro.Checked = LocalData(100, 14) <> 0
         ' upshifter bits 1, 2, 4, 8 and 16 map in that order to CheckBox44, CheckBox6, CheckBox5,
         ' CheckBox4 and CheckBox3, so the box numbers run opposite to the bit values. For example,
         ' upshifter = 5 checks CheckBox44 and CheckBox5. Bits from 32 upward are not shown.
@@ -104,7 +104,7 @@ Partial Public Class frmMain
         CheckLockup4.Checked = (LockupByte And 16) <> 0
         CheckLockup5.Checked = (LockupByte And 32) <> 0
         CheckLockup6.Checked = (LockupByte And 64) <> 0
-        ' This reads row 102, column 4 of LocalData, a literal row unlike the DutyMax row above.
+        ' This reads row 102, column 4 of LocalData.
         ' Any nonzero value counts as checked.
         CheckLockupBrake.Checked = LocalData(102, 4) <> 0
 
@@ -971,20 +971,20 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' RPM up-shifter (row DutyMax, column 15): bit 1 the up-shifter, bits 2 to 32 the 1-2 to 5-6
+    ''' RPM up-shifter (row 100, column 15): bit 1 the up-shifter, bits 2 to 32 the 1-2 to 5-6
     ''' shifts.
     ''' </summary>
     Private Sub UpShifter_Click(sender As Object, e As EventArgs) Handles CheckBox44.Click, CheckBox6.Click, CheckBox5.Click, CheckBox4.Click, CheckBox3.Click, CheckBox2.Click
         If Filling = True Then Exit Sub
-        upshifter = SendChoiceBit(DutyMax, 15, sender, {CheckBox44, CheckBox6, CheckBox5, CheckBox4, CheckBox3, CheckBox2}, "RPM up-shift")
+        upshifter = SendChoiceBit(100, 15, sender, {CheckBox44, CheckBox6, CheckBox5, CheckBox4, CheckBox3, CheckBox2}, "RPM up-shift")
     End Sub
 
     ''' <summary>
-    ''' Lockup (row DutyMax, column 27): bit 1 lockup on, bits 2 to 64 lockup in 1st to 6th gear.
+    ''' Lockup (row 100, column 27): bit 1 lockup on, bits 2 to 64 lockup in 1st to 6th gear.
     ''' </summary>
     Private Sub LockupByte_Click(sender As Object, e As EventArgs) Handles CheckLockup.Click, CheckLockup1.Click, CheckLockup2.Click, CheckLockup3.Click, CheckLockup4.Click, CheckLockup5.Click, CheckLockup6.Click
         If Filling = True Then Exit Sub
-        LockupByte = SendChoiceBit(DutyMax, 27, sender, {CheckLockup, CheckLockup1, CheckLockup2, CheckLockup3, CheckLockup4, CheckLockup5, CheckLockup6}, "Lockup")
+        LockupByte = SendChoiceBit(100, 27, sender, {CheckLockup, CheckLockup1, CheckLockup2, CheckLockup3, CheckLockup4, CheckLockup5, CheckLockup6}, "Lockup")
     End Sub
 
     ''' <summary>
@@ -996,12 +996,12 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Inverted outputs DO1-DO4 (row DutyMax, column 25), pull-downs DI1-DI8 (row 101, column 16)
+    ''' Inverted outputs DO1-DO4 (row 100, column 25), pull-downs DI1-DI8 (row 101, column 16)
     ''' and inverted solenoids A-D (row 101, column 17), bit 1 for the first box.
     ''' </summary>
     Private Sub InvertOutputs_Click(sender As Object, e As EventArgs) Handles CheckBoxInvertDO1.Click, CheckBoxInvertDO2.Click, CheckBoxInvertDo3.Click, CheckBoxInvertDo4.Click
         If Filling = True Then Exit Sub
-        InvertOutputs = SendChoiceBit(DutyMax, 25, sender, {CheckBoxInvertDO1, CheckBoxInvertDO2, CheckBoxInvertDo3, CheckBoxInvertDo4}, "Invert outputs")
+        InvertOutputs = SendChoiceBit(100, 25, sender, {CheckBoxInvertDO1, CheckBoxInvertDO2, CheckBoxInvertDo3, CheckBoxInvertDo4}, "Invert outputs")
     End Sub
 
     Private Sub DIxPullDown_Click(sender As Object, e As EventArgs) Handles CbDI1PullDown.Click, CbDI2PullDown.Click, CbDI3PullDown.Click, CbDI4PullDown.Click, CbDI5PullDown.Click, CbDI6PullDown.Click, CbDI7PullDown.Click, CbDI8PullDown.Click
@@ -1031,7 +1031,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Cells that keep the options the live frames report back (the K frame's status and mode
     ''' bits, the R frame's test bit) and the hold button functions (the U and M frames), which
-    ''' the settings rows have no cells of their own for: columns of row DutyMax that
+    ''' the settings rows have no cells of their own for: columns of row 100 that
     ''' ParseDataArray did not read, and row 104 column 29.
     ''' </summary>
     Private Const TcuShifterColumn As Integer = 0
@@ -1053,20 +1053,20 @@ Partial Public Class frmMain
         Dim value As Integer = 0
         If sender.Checked = True Then value = 1
         Select Case True
-            Case sender Is CheckBoxAudio : audio = sender.Checked : SendSetting(DutyMax, 7, value)
-            Case sender Is CheckBoxOdShifter : OdShifter = value : SendSetting(DutyMax, 11, value)
-            Case sender Is CheckBoxEnableDnShiftPro : DnShiftEnable = value : SendSetting(DutyMax, 14, value)
+            Case sender Is CheckBoxAudio : audio = sender.Checked : SendSetting(100, 7, value)
+            Case sender Is CheckBoxOdShifter : OdShifter = value : SendSetting(100, 11, value)
+            Case sender Is CheckBoxEnableDnShiftPro : DnShiftEnable = value : SendSetting(100, 14, value)
             Case sender Is CheckLockupBrake : LockupBrake = value : SendSetting(102, 4, value)
             Case sender Is CheckBox36, sender Is CheckBox48
                 ' Both boxes show the same option, bit 0 of the K frame's status field.
                 CheckBox36.Checked = sender.Checked
                 CheckBox48.Checked = sender.Checked
-                SendSetting(DutyMax, TcuShifterColumn, value)
-            Case sender Is CheckBoxPRND : SendSetting(DutyMax, PrndDisplayColumn, value)
-            Case sender Is CheckBoxLimp : SendSetting(DutyMax, IgnoreLimpColumn, value)
-            Case sender Is CheckBoxEco : SendSetting(DutyMax, EcoLedColumn, value)
-            Case sender Is CheckBoxAdaptive : SendSetting(DutyMax, AdaptiveColumn, value)
-            Case sender Is CheckBoxTestOutData1 : SendSetting(DutyMax, ManualTestColumn, value)
+                SendSetting(100, TcuShifterColumn, value)
+            Case sender Is CheckBoxPRND : SendSetting(100, PrndDisplayColumn, value)
+            Case sender Is CheckBoxLimp : SendSetting(100, IgnoreLimpColumn, value)
+            Case sender Is CheckBoxEco : SendSetting(100, EcoLedColumn, value)
+            Case sender Is CheckBoxAdaptive : SendSetting(100, AdaptiveColumn, value)
+            Case sender Is CheckBoxTestOutData1 : SendSetting(100, ManualTestColumn, value)
         End Select
         changes = True
         RTBStatus.AppendText("Data sent to device... " + sender.Text + vbNewLine)
@@ -1074,13 +1074,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Pressure control options (row DutyMax, column 29), as bits 0-5 of the K frame's pressure
+    ''' Pressure control options (row 100, column 29), as bits 0-5 of the K frame's pressure
     ''' control field show them: soft shift on, auto downshifts, auto upshifts, PRND changes,
     ''' manual downshifts, manual upshifts.
     ''' </summary>
     Private Sub PcsOptions_Click(sender As Object, e As EventArgs) Handles CheckBoxSoft.Click, CheckBoxSoftDownShift.Click, CheckBox32.Click, CheckBoxPCSprnd.Click, CheckBoxSoftManDnShift.Click, CheckBox45.Click
         If Filling = True Then Exit Sub
-        PCS = SendChoiceBit(DutyMax, 29, sender, {CheckBoxSoft, CheckBoxSoftDownShift, CheckBox32, CheckBoxPCSprnd, CheckBoxSoftManDnShift, CheckBox45}, sender.Text)
+        PCS = SendChoiceBit(100, 29, sender, {CheckBoxSoft, CheckBoxSoftDownShift, CheckBox32, CheckBoxPCSprnd, CheckBoxSoftManDnShift, CheckBox45}, sender.Text)
     End Sub
 
     ''' <summary>
@@ -1094,7 +1094,7 @@ Partial Public Class frmMain
         If sender Is RadioButton85 OrElse sender Is RadioButton86 Then
             If code = UpBtnFnOld Then Exit Sub
             UpBtnFnOld = code
-            SendSetting(DutyMax, HoldUpColumn, code)
+            SendSetting(100, HoldUpColumn, code)
         Else
             If code = DnBtnFnOld Then Exit Sub
             DnBtnFnOld = code
@@ -1242,14 +1242,14 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Display protocol (row DutyMax, column 6) and transmission type (column 1).
+    ''' Display protocol (row 100, column 6) and transmission type (column 1).
     ''' </summary>
     Private Sub ComboBoxProtocol_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxProtocol.SelectedIndexChanged
         If Filling = True Then Exit Sub
         Dim code As Integer = Array.IndexOf(ProtocolTexts, ComboBoxProtocol.Text)
         If code < 0 Then Exit Sub
         protocol = code
-        SendSetting(DutyMax, 6, code)
+        SendSetting(100, 6, code)
         changes = True
         RTBStatus.AppendText("Data sent to device... Display protocol " + ComboBoxProtocol.Text + vbNewLine)
         AutoSave()
@@ -1260,7 +1260,7 @@ Partial Public Class frmMain
         Dim code As Integer = Array.IndexOf(TransTypeTexts, CBTransType.Text)
         If code < 0 Then Exit Sub
         TransType = code
-        SendSetting(DutyMax, 1, code)
+        SendSetting(100, 1, code)
         changes = True
         RTBStatus.AppendText("Data sent to device... Transmission type " + CBTransType.Text + vbNewLine)
         AutoSave()

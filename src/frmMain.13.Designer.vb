@@ -383,7 +383,7 @@ Partial Class frmMain
         Me.TBShiftMapS4.MaxLength = 3
         Me.TBShiftMapS4.Name = "TBShiftMapS4"
         Me.TBShiftMapS4.Size = New System.Drawing.Size(50, 23)
-        Me.TBShiftMapS4.TabIndex = DurMax
+        Me.TBShiftMapS4.TabIndex = 255
         Me.TBShiftMapS4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TBShiftMapS0
@@ -547,7 +547,7 @@ Partial Class frmMain
         Me.TextBoxAdaptive4.BackColor = System.Drawing.Color.Black
         Me.TextBoxAdaptive4.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBoxAdaptive4.ForeColor = System.Drawing.Color.Lime
-        Me.TextBoxAdaptive4.Location = New System.Drawing.Point(870, DurMax)
+        Me.TextBoxAdaptive4.Location = New System.Drawing.Point(870, 255)
         Me.TextBoxAdaptive4.Name = "TextBoxAdaptive4"
         Me.TextBoxAdaptive4.ReadOnly = True
         Me.TextBoxAdaptive4.Size = New System.Drawing.Size(80, 29)
@@ -1044,7 +1044,7 @@ Partial Class frmMain
         Me.Label243.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label243.Location = New System.Drawing.Point(17, 376)
         Me.Label243.Name = "Label243"
-        Me.Label243.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.Label243.Size = New System.Drawing.Size(100, 15)
         Me.Label243.TabIndex = 104
         Me.Label243.Text = "MAX C Current = "
         '
@@ -1054,7 +1054,7 @@ Partial Class frmMain
         Me.Label242.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label242.Location = New System.Drawing.Point(18, 361)
         Me.Label242.Name = "Label242"
-        Me.Label242.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.Label242.Size = New System.Drawing.Size(100, 15)
         Me.Label242.TabIndex = 103
         Me.Label242.Text = "MAX B Current = "
         '
@@ -1085,7 +1085,7 @@ Partial Class frmMain
         Me.Label228.Location = New System.Drawing.Point(18, 308)
         Me.Label228.Name = "Label228"
         Me.Label228.Size = New System.Drawing.Size(66, 15)
-        Me.Label228.TabIndex = DutyMax
+        Me.Label228.TabIndex = 100
         Me.Label228.Text = "MAX AI1 = "
         '
         'Button8
@@ -1262,7 +1262,7 @@ Partial Class frmMain
         '
         Me.RichTextBox5.Location = New System.Drawing.Point(6, 20)
         Me.RichTextBox5.Name = "RichTextBox5"
-        Me.RichTextBox5.Size = New System.Drawing.Size(DutyMax, 406)
+        Me.RichTextBox5.Size = New System.Drawing.Size(100, 406)
         Me.RichTextBox5.TabIndex = 96
         Me.RichTextBox5.Text = ""
         '
@@ -1281,7 +1281,7 @@ Partial Class frmMain
         '
         Me.RichTextBox4.Location = New System.Drawing.Point(5, 20)
         Me.RichTextBox4.Name = "RichTextBox4"
-        Me.RichTextBox4.Size = New System.Drawing.Size(DutyMax, 406)
+        Me.RichTextBox4.Size = New System.Drawing.Size(100, 406)
         Me.RichTextBox4.TabIndex = 95
         Me.RichTextBox4.Text = ""
         '
@@ -1300,7 +1300,7 @@ Partial Class frmMain
         '
         Me.RichTextBox3.Location = New System.Drawing.Point(9, 20)
         Me.RichTextBox3.Name = "RichTextBox3"
-        Me.RichTextBox3.Size = New System.Drawing.Size(DutyMax, 406)
+        Me.RichTextBox3.Size = New System.Drawing.Size(100, 406)
         Me.RichTextBox3.TabIndex = 94
         Me.RichTextBox3.Text = ""
         '

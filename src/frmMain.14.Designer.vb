@@ -19,7 +19,7 @@ Partial Class frmMain
         Me.GroupBoxPeriod.Text = "Period"
         Me.RichTextBox2.Location = New System.Drawing.Point(9, 20)
         Me.RichTextBox2.Name = "RichTextBox2"
-        Me.RichTextBox2.Size = New System.Drawing.Size(DutyMax, 406)
+        Me.RichTextBox2.Size = New System.Drawing.Size(100, 406)
         Me.RichTextBox2.TabIndex = 93
         Me.RichTextBox2.Text = ""
         Me.ReceivedRTB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -90,7 +90,7 @@ Partial Class frmMain
         Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series2.Legend = "Legend1"
         Series2.Name = "MPH"
-        Series2.ShadowColor = System.Drawing.Color.FromArgb(DurMax, 192, 192)
+        Series2.ShadowColor = System.Drawing.Color.FromArgb(255, 192, 192)
         Series3.ChartArea = "ChartArea1"
         Series3.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series3.Legend = "Legend1"
@@ -183,7 +183,7 @@ Partial Class frmMain
         Me.Label68.AutoSize = True
         Me.Label68.Location = New System.Drawing.Point(667, 121)
         Me.Label68.Name = "Label68"
-        Me.Label68.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.Label68.Size = New System.Drawing.Size(100, 15)
         Me.Label68.TabIndex = 16
         Me.Label68.Text = "Expansion I/O #1"
         Me.Label48.AutoSize = True
@@ -477,7 +477,7 @@ Partial Class frmMain
         Me.GroupBox11.Controls.Add(Me.TextBox4)
         Me.GroupBox11.Location = New System.Drawing.Point(608, 129)
         Me.GroupBox11.Name = "GroupBox11"
-        Me.GroupBox11.Size = New System.Drawing.Size(266, DutyMax)
+        Me.GroupBox11.Size = New System.Drawing.Size(266, 100)
         Me.GroupBox11.TabIndex = 38
         Me.GroupBox11.TabStop = False
         Me.GroupBox11.Text = "DO1 PWM Control"
@@ -796,7 +796,7 @@ Partial Class frmMain
         Me.GroupBox47.Controls.Add(Me.TextBox76)
         Me.GroupBox47.Location = New System.Drawing.Point(608, 23)
         Me.GroupBox47.Name = "GroupBox47"
-        Me.GroupBox47.Size = New System.Drawing.Size(266, DutyMax)
+        Me.GroupBox47.Size = New System.Drawing.Size(266, 100)
         Me.GroupBox47.TabIndex = 35
         Me.GroupBox47.TabStop = False
         Me.GroupBox47.Text = "SOL D PWM Control"
@@ -863,7 +863,7 @@ Partial Class frmMain
         Me.GroupBox48.Controls.Add(Me.CheckBox86)
         Me.GroupBox48.Location = New System.Drawing.Point(781, 291)
         Me.GroupBox48.Name = "GroupBox48"
-        Me.GroupBox48.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox48.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox48.TabIndex = 34
         Me.GroupBox48.TabStop = False
         Me.GroupBox48.Text = "Reverse Gear"
@@ -931,7 +931,7 @@ Partial Class frmMain
         Me.GroupBox49.Controls.Add(Me.CheckBox93)
         Me.GroupBox49.Location = New System.Drawing.Point(170, 290)
         Me.GroupBox49.Name = "GroupBox49"
-        Me.GroupBox49.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox49.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox49.TabIndex = 33
         Me.GroupBox49.TabStop = False
         Me.GroupBox49.Text = "Sixth Gear"
@@ -999,7 +999,7 @@ Partial Class frmMain
         Me.GroupBox50.Controls.Add(Me.CheckBox100)
         Me.GroupBox50.Location = New System.Drawing.Point(170, 157)
         Me.GroupBox50.Name = "GroupBox50"
-        Me.GroupBox50.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox50.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox50.TabIndex = 32
         Me.GroupBox50.TabStop = False
         Me.GroupBox50.Text = "Fifth Gear"

@@ -458,9 +458,7 @@ Partial Public Class frmMain
                             If processingdata.Length = 96 Then
                                 For index As Integer = 0 To 29
                                     Dim pointer As Integer = (index * 3) + 1
-                                    ' The row is DutyMax, not a fixed number, so this table lands
-                                    ' in whatever row DutyMax holds when the message arrives.
-                                    McuData(DutyMax, index) = Val(processingdata.Substring(pointer, 3))
+                                    McuData(100, index) = Val(processingdata.Substring(pointer, 3))
                                 Next
 
                                 dataload = dataload + 1

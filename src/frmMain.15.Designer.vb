@@ -91,10 +91,10 @@ Partial Class frmMain
         '
         Me.Label151.AutoSize = True
         Me.Label151.Location = New System.Drawing.Point(187, 111)
-        Me.Label151.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.Label151.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.Label151.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.Label151.MinimumSize = New System.Drawing.Size(100, 0)
         Me.Label151.Name = "Label151"
-        Me.Label151.Size = New System.Drawing.Size(DutyMax, 13)
+        Me.Label151.Size = New System.Drawing.Size(100, 13)
         Me.Label151.TabIndex = 21
         Me.Label151.Text = "0%"
         Me.Label151.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -123,10 +123,10 @@ Partial Class frmMain
         Me.Label153.AutoSize = True
         Me.Label153.Location = New System.Drawing.Point(187, 254)
         Me.Label153.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label153.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.Label153.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.Label153.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.Label153.MinimumSize = New System.Drawing.Size(100, 0)
         Me.Label153.Name = "Label153"
-        Me.Label153.Size = New System.Drawing.Size(DutyMax, 13)
+        Me.Label153.Size = New System.Drawing.Size(100, 13)
         Me.Label153.TabIndex = 18
         Me.Label153.Text = "0 RPM"
         Me.Label153.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -208,10 +208,10 @@ Partial Class frmMain
         '
         Me.Label156.AutoSize = True
         Me.Label156.Location = New System.Drawing.Point(184, 208)
-        Me.Label156.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.Label156.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.Label156.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.Label156.MinimumSize = New System.Drawing.Size(100, 0)
         Me.Label156.Name = "Label156"
-        Me.Label156.Size = New System.Drawing.Size(DutyMax, 13)
+        Me.Label156.Size = New System.Drawing.Size(100, 13)
         Me.Label156.TabIndex = 15
         Me.Label156.Text = "0 RPM"
         Me.Label156.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -220,10 +220,10 @@ Partial Class frmMain
         '
         Me.Label157.AutoSize = True
         Me.Label157.Location = New System.Drawing.Point(184, 161)
-        Me.Label157.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.Label157.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.Label157.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.Label157.MinimumSize = New System.Drawing.Size(100, 0)
         Me.Label157.Name = "Label157"
-        Me.Label157.Size = New System.Drawing.Size(DutyMax, 13)
+        Me.Label157.Size = New System.Drawing.Size(100, 13)
         Me.Label157.TabIndex = 14
         Me.Label157.Text = "0.50VDC"
         Me.Label157.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -194,14 +194,13 @@ Partial Public Class frmMain
         Dim PenS12 As New Pen(Color.Orange)
         PenS12.Width = 2
         ' Each curve runs as a vertical from 270 to 253, then three sloped segments through the
-        ' fixed rows 177, DutyMax and 27, then a vertical up to 10. The four speeds set only the x
+        ' fixed rows 177, 100 and 27, then a vertical up to 10. The four speeds set only the x
         ' of those bends.
         g.DrawLine(PenS12, Point1y, 270, Point1y, 253)
         g.DrawLine(PenS12, Point1y, 253, Point2y, 177)
-        ' DutyMax serves here as the pixel row of the third bend, so changing the constant moves
-        ' that bend. Row 100 reads as 66% on the throttle grid.
-        g.DrawLine(PenS12, Point2y, 177, Point3y, DutyMax)
-        g.DrawLine(PenS12, Point3y, DutyMax, Point4y, 27)
+        ' Row 100 reads as 66% on the throttle grid.
+        g.DrawLine(PenS12, Point2y, 177, Point3y, 100)
+        g.DrawLine(PenS12, Point3y, 100, Point4y, 27)
         g.DrawLine(PenS12, Point4y, 27, Point4y, 10) '1-2
         g12.DrawLine(PenS12, 2, 10, 35, 10) 'one throttle
         PenS12.Dispose()
@@ -210,8 +209,8 @@ Partial Public Class frmMain
         PenS23.Width = 2
         g.DrawLine(PenS23, Point5y, 270, Point5y, 253)
         g.DrawLine(PenS23, Point5y, 253, Point6y, 177)
-        g.DrawLine(PenS23, Point6y, 177, Point7y, DutyMax)
-        g.DrawLine(PenS23, Point7y, DutyMax, Point8y, 27)
+        g.DrawLine(PenS23, Point6y, 177, Point7y, 100)
+        g.DrawLine(PenS23, Point7y, 100, Point8y, 27)
         g.DrawLine(PenS23, Point8y, 27, Point8y, 10) '2-3
         g23.DrawLine(PenS23, 2, 10, 35, 10) 'one throttle
         PenS23.Dispose()
@@ -222,8 +221,8 @@ Partial Public Class frmMain
             PenS34.Width = 2
             g.DrawLine(PenS34, Point9y, 270, Point9y, 253)
             g.DrawLine(PenS34, Point9y, 253, Point10y, 177)
-            g.DrawLine(PenS34, Point10y, 177, Point11y, DutyMax)
-            g.DrawLine(PenS34, Point11y, DutyMax, Point12y, 27)
+            g.DrawLine(PenS34, Point10y, 177, Point11y, 100)
+            g.DrawLine(PenS34, Point11y, 100, Point12y, 27)
             g.DrawLine(PenS34, Point12y, 27, Point12y, 10) '3-4
             g34.DrawLine(PenS34, 2, 10, 35, 10) 'one throttle
             PenS34.Dispose()
@@ -234,8 +233,8 @@ Partial Public Class frmMain
             PenS45.Width = 2
             g.DrawLine(PenS45, Point5123y, 270, Point5123y, 253)
             g.DrawLine(PenS45, Point5123y, 253, Point5432y, 177)
-            g.DrawLine(PenS45, Point5432y, 177, Point5321y, DutyMax)
-            g.DrawLine(PenS45, Point5321y, DutyMax, PointToptoBrk0, 27)
+            g.DrawLine(PenS45, Point5432y, 177, Point5321y, 100)
+            g.DrawLine(PenS45, Point5321y, 100, PointToptoBrk0, 27)
             g.DrawLine(PenS45, PointToptoBrk0, 27, PointToptoBrk0, 10) '4-5
             g45.DrawLine(PenS45, 2, 10, 35, 10) 'one throttle
             PenS45.Dispose()
@@ -245,8 +244,8 @@ Partial Public Class frmMain
             PenS56.Width = 2
             g.DrawLine(PenS56, Point1toBrk0, 270, Point1toBrk0, 253)
             g.DrawLine(PenS56, Point1toBrk0, 253, Point2toBrk0, 177)
-            g.DrawLine(PenS56, Point2toBrk0, 177, Point3toBrk0, DutyMax)
-            g.DrawLine(PenS56, Point3toBrk0, DutyMax, Point4toBrk0, 27)
+            g.DrawLine(PenS56, Point2toBrk0, 177, Point3toBrk0, 100)
+            g.DrawLine(PenS56, Point3toBrk0, 100, Point4toBrk0, 27)
             g.DrawLine(PenS56, Point4toBrk0, 27, Point4toBrk0, 10) '5-6
             g56.DrawLine(PenS56, 2, 10, 35, 10) 'one throttle
             PenS56.Dispose()
@@ -283,8 +282,8 @@ Partial Public Class frmMain
         PenS12D.Width = 2
         g.DrawLine(PenS12D, Point1y, 270, Point1y, 253)
         g.DrawLine(PenS12D, Point1y, 253, Point2y, 177)
-        g.DrawLine(PenS12D, Point2y, 177, Point3y, DutyMax)
-        g.DrawLine(PenS12D, Point3y, DutyMax, Point4y, 27)
+        g.DrawLine(PenS12D, Point2y, 177, Point3y, 100)
+        g.DrawLine(PenS12D, Point3y, 100, Point4y, 27)
         g.DrawLine(PenS12D, Point4y, 27, Point4y, 10) '1-2
         ' Dashed legend strokes go into the reversed-name bitmaps (S21, S32 and so on) and run to
         ' x 36 rather than 35.
@@ -297,8 +296,8 @@ Partial Public Class frmMain
         PenS23D.Width = 2
         g.DrawLine(PenS23D, Point5y, 270, Point5y, 253)
         g.DrawLine(PenS23D, Point5y, 253, Point6y, 177)
-        g.DrawLine(PenS23D, Point6y, 177, Point7y, DutyMax)
-        g.DrawLine(PenS23D, Point7y, DutyMax, Point8y, 27)
+        g.DrawLine(PenS23D, Point6y, 177, Point7y, 100)
+        g.DrawLine(PenS23D, Point7y, 100, Point8y, 27)
         g.DrawLine(PenS23D, Point8y, 27, Point8y, 10) '2-3
         g32.DrawLine(PenS23D, 2, 10, 36, 10) 'one throttle
         PenS23D.Dispose()
@@ -309,8 +308,8 @@ Partial Public Class frmMain
             PenS34D.Width = 2
             g.DrawLine(PenS34D, Point9y, 270, Point9y, 253)
             g.DrawLine(PenS34D, Point9y, 253, Point10y, 177)
-            g.DrawLine(PenS34D, Point10y, 177, Point11y, DutyMax)
-            g.DrawLine(PenS34D, Point11y, DutyMax, Point12y, 27)
+            g.DrawLine(PenS34D, Point10y, 177, Point11y, 100)
+            g.DrawLine(PenS34D, Point11y, 100, Point12y, 27)
             g.DrawLine(PenS34D, Point12y, 27, Point12y, 10) '3-4
             g43.DrawLine(PenS34D, 2, 10, 36, 10) 'one throttle
             PenS34D.Dispose()
@@ -323,8 +322,8 @@ Partial Public Class frmMain
             PenS45D.Width = 2
             g.DrawLine(PenS45D, Point5123y, 270, Point5123y, 253)
             g.DrawLine(PenS45D, Point5123y, 253, Point5432y, 177)
-            g.DrawLine(PenS45D, Point5432y, 177, Point5321y, DutyMax)
-            g.DrawLine(PenS45D, Point5321y, DutyMax, PointToptoBrk0, 27)
+            g.DrawLine(PenS45D, Point5432y, 177, Point5321y, 100)
+            g.DrawLine(PenS45D, Point5321y, 100, PointToptoBrk0, 27)
             g.DrawLine(PenS45D, PointToptoBrk0, 27, PointToptoBrk0, 10) '4-5
             g54.DrawLine(PenS45D, 2, 10, 36, 10) 'one throttle
             PenS45D.Dispose()
@@ -336,8 +335,8 @@ Partial Public Class frmMain
             PenS56D.Width = 2
             g.DrawLine(PenS56D, Point1toBrk0, 270, Point1toBrk0, 253)
             g.DrawLine(PenS56D, Point1toBrk0, 253, Point2toBrk0, 177)
-            g.DrawLine(PenS56D, Point2toBrk0, 177, Point3toBrk0, DutyMax)
-            g.DrawLine(PenS56D, Point3toBrk0, DutyMax, Point4toBrk0, 27)
+            g.DrawLine(PenS56D, Point2toBrk0, 177, Point3toBrk0, 100)
+            g.DrawLine(PenS56D, Point3toBrk0, 100, Point4toBrk0, 27)
             g.DrawLine(PenS56D, Point4toBrk0, 27, Point4toBrk0, 10) '5-6
             g65.DrawLine(PenS56D, 2, 10, 36, 10) 'one throttle
             PenS56D.Dispose()

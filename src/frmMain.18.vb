@@ -11,12 +11,6 @@ Partial Public Class frmMain
 	'----------------------------------------------------------------------------------------------------
 
 
-	' New Trans on Codes
-	Private Const DutyMax As Integer = 100
-	Private Const DurMax As Integer = 255
-	' End of New Trans on Codes
-
-
 	''' <summary>
 	''' The cells form a grid four wide, where Up and Down move by four indices and Left and Right
 	''' by one. This cell starts its row, so Left does nothing.

@@ -823,7 +823,7 @@ Partial Public Class frmMain
         GroupBoxCalibrateTPS.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GroupBoxCalibrateTPS.Location = New System.Drawing.Point(220, 120)
         GroupBoxCalibrateTPS.Name = "GroupBoxCalibrateTPS"
-        GroupBoxCalibrateTPS.Size = New System.Drawing.Size(200, DutyMax)
+        GroupBoxCalibrateTPS.Size = New System.Drawing.Size(200, 100)
         GroupBoxCalibrateTPS.TabIndex = 116
         GroupBoxCalibrateTPS.TabStop = False
         GroupBoxCalibrateTPS.Text = "Throttle Position Sensor"
@@ -1123,7 +1123,7 @@ Partial Public Class frmMain
         GroupBoxPPM.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GroupBoxPPM.Location = New System.Drawing.Point(10, 120)
         GroupBoxPPM.Name = "GroupBoxPPM"
-        GroupBoxPPM.Size = New System.Drawing.Size(200, DutyMax)
+        GroupBoxPPM.Size = New System.Drawing.Size(200, 100)
         GroupBoxPPM.TabIndex = 17
         GroupBoxPPM.TabStop = False
         GroupBoxPPM.Text = "Vehicle Speed"
@@ -1204,7 +1204,7 @@ Partial Public Class frmMain
         GroupBoxUnit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GroupBoxUnit.Location = New System.Drawing.Point(430, 120)
         GroupBoxUnit.Name = "GroupBoxUnit"
-        GroupBoxUnit.Size = New System.Drawing.Size(200, DutyMax)
+        GroupBoxUnit.Size = New System.Drawing.Size(200, 100)
         GroupBoxUnit.TabIndex = 82
         GroupBoxUnit.TabStop = False
         GroupBoxUnit.Text = "Unit of Measure"
@@ -1234,7 +1234,7 @@ Partial Public Class frmMain
         GroupBoxPPR.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GroupBoxPPR.Location = New System.Drawing.Point(10, 10)
         GroupBoxPPR.Name = "GroupBoxPPR"
-        GroupBoxPPR.Size = New System.Drawing.Size(200, DutyMax)
+        GroupBoxPPR.Size = New System.Drawing.Size(200, 100)
         GroupBoxPPR.TabIndex = 4
         GroupBoxPPR.TabStop = False
         GroupBoxPPR.Text = "Engine Speed"

@@ -42,7 +42,7 @@ Partial Public Class frmMain
         Me.GroupBoxGear.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxGear.Location = New System.Drawing.Point(220, 10)
         Me.GroupBoxGear.Name = "GroupBoxGear"
-        Me.GroupBoxGear.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxGear.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxGear.TabIndex = 15
         Me.GroupBoxGear.TabStop = False
         Me.GroupBoxGear.Text = "Current Gear"
@@ -98,7 +98,7 @@ Partial Public Class frmMain
         Me.GroupBoxNumGears.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxNumGears.Location = New System.Drawing.Point(430, 230)
         Me.GroupBoxNumGears.Name = "GroupBoxNumGears"
-        Me.GroupBoxNumGears.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxNumGears.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxNumGears.TabIndex = 5
         Me.GroupBoxNumGears.TabStop = False
         Me.GroupBoxNumGears.Text = "Transmission Config"
@@ -169,7 +169,7 @@ Partial Public Class frmMain
         Me.GroupBoxSlip.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSlip.Location = New System.Drawing.Point(220, 340)
         Me.GroupBoxSlip.Name = "GroupBoxSlip"
-        Me.GroupBoxSlip.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxSlip.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxSlip.TabIndex = 124
         Me.GroupBoxSlip.TabStop = False
         Me.GroupBoxSlip.Text = "Converter slip"
@@ -217,7 +217,7 @@ Partial Public Class frmMain
         Me.GroupBoxAdaptive.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxAdaptive.Location = New System.Drawing.Point(430, 10)
         Me.GroupBoxAdaptive.Name = "GroupBoxAdaptive"
-        Me.GroupBoxAdaptive.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxAdaptive.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxAdaptive.TabIndex = 76
         Me.GroupBoxAdaptive.TabStop = False
         Me.GroupBoxAdaptive.Text = "Adaptive"
@@ -289,7 +289,7 @@ Partial Public Class frmMain
         Me.GroupBoxPG.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxPG.Location = New System.Drawing.Point(846, 172)
         Me.GroupBoxPG.Name = "GroupBoxPG"
-        Me.GroupBoxPG.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxPG.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxPG.TabIndex = 80
         Me.GroupBoxPG.TabStop = False
         Me.GroupBoxPG.Text = "Trans shaft speed sensors"
@@ -326,7 +326,7 @@ Partial Public Class frmMain
         Me.GroupBoxDefaults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxDefaults.Location = New System.Drawing.Point(430, 340)
         Me.GroupBoxDefaults.Name = "GroupBoxDefaults"
-        Me.GroupBoxDefaults.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxDefaults.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxDefaults.TabIndex = 11
         Me.GroupBoxDefaults.TabStop = False
         Me.GroupBoxDefaults.Text = "Restore Factory Defaults"
@@ -362,7 +362,7 @@ Partial Public Class frmMain
         Me.GroupBoxRatio.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxRatio.Location = New System.Drawing.Point(220, 230)
         Me.GroupBoxRatio.Name = "GroupBoxRatio"
-        Me.GroupBoxRatio.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxRatio.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxRatio.TabIndex = 123
         Me.GroupBoxRatio.TabStop = False
         Me.GroupBoxRatio.Text = "Transmission ratio"
@@ -412,7 +412,7 @@ Partial Public Class frmMain
         Me.GroupBoxOutputRPM.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxOutputRPM.Location = New System.Drawing.Point(10, 340)
         Me.GroupBoxOutputRPM.Name = "GroupBoxOutputRPM"
-        Me.GroupBoxOutputRPM.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxOutputRPM.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxOutputRPM.TabIndex = 122
         Me.GroupBoxOutputRPM.TabStop = False
         Me.GroupBoxOutputRPM.Text = "Output shaft Speed"
@@ -502,7 +502,7 @@ Partial Public Class frmMain
         Me.GroupBoxInputRPM.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxInputRPM.Location = New System.Drawing.Point(10, 230)
         Me.GroupBoxInputRPM.Name = "GroupBoxInputRPM"
-        Me.GroupBoxInputRPM.Size = New System.Drawing.Size(200, DutyMax)
+        Me.GroupBoxInputRPM.Size = New System.Drawing.Size(200, 100)
         Me.GroupBoxInputRPM.TabIndex = 121
         Me.GroupBoxInputRPM.TabStop = False
         Me.GroupBoxInputRPM.Text = "Input shaft Speed"
@@ -635,7 +635,7 @@ Partial Public Class frmMain
         Me.LabelCodes.AutoSize = True
         Me.LabelCodes.Location = New System.Drawing.Point(6, 17)
         Me.LabelCodes.Name = "LabelCodes"
-        Me.LabelCodes.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.LabelCodes.Size = New System.Drawing.Size(100, 15)
         Me.LabelCodes.TabIndex = 2
         Me.LabelCodes.Text = "Codes Found = 0"
         '

@@ -30,7 +30,7 @@ Partial Class frmMain
         Me.AuxDevices.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AuxDevices.Location = New System.Drawing.Point(323, 148)
         Me.AuxDevices.Name = "AuxDevices"
-        Me.AuxDevices.Size = New System.Drawing.Size(300, DurMax)
+        Me.AuxDevices.Size = New System.Drawing.Size(300, 255)
         Me.AuxDevices.TabIndex = 83
         Me.AuxDevices.TabStop = False
         Me.AuxDevices.Text = "CONNECTED SMART2 DEVICES"
@@ -517,7 +517,7 @@ Partial Class frmMain
         Me.Label40.Location = New System.Drawing.Point(14, 162)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(132, 26)
-        Me.Label40.TabIndex = DutyMax
+        Me.Label40.TabIndex = 100
         Me.Label40.Text = "On = connected to ground" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Off = connected to 12V"
         '
         'PanelDO4
@@ -696,7 +696,7 @@ Partial Class frmMain
         Me.Label26.Location = New System.Drawing.Point(14, 162)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(132, 26)
-        Me.Label26.TabIndex = DutyMax
+        Me.Label26.TabIndex = 100
         Me.Label26.Text = "On = connected to ground" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Off = connected to 5V"
         '
         'PanelAI4

@@ -16,7 +16,7 @@ Partial Public Class frmMain
         Me.GroupBoxSol4th.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSol4th.Location = New System.Drawing.Point(115, 6)
         Me.GroupBoxSol4th.Name = "GroupBoxSol4th"
-        Me.GroupBoxSol4th.Size = New System.Drawing.Size(Me.DutyMax, 155)
+        Me.GroupBoxSol4th.Size = New System.Drawing.Size(100, 155)
         Me.GroupBoxSol4th.TabIndex = 10
         Me.GroupBoxSol4th.TabStop = False
         Me.GroupBoxSol4th.Text = "Fourth Gear"
@@ -146,7 +146,7 @@ Partial Public Class frmMain
         Me.GroupBoxDO4pwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxDO4pwm.Location = New System.Drawing.Point(610, 337)
         Me.GroupBoxDO4pwm.Name = "GroupBoxDO4pwm"
-        Me.GroupBoxDO4pwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxDO4pwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxDO4pwm.TabIndex = 36
         Me.GroupBoxDO4pwm.TabStop = False
         Me.GroupBoxDO4pwm.Text = "DO-4 PWM Control"
@@ -210,7 +210,7 @@ Partial Public Class frmMain
         Me.GroupBoxDO3pwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxDO3pwm.Location = New System.Drawing.Point(610, 231)
         Me.GroupBoxDO3pwm.Name = "GroupBoxDO3pwm"
-        Me.GroupBoxDO3pwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxDO3pwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxDO3pwm.TabIndex = 35
         Me.GroupBoxDO3pwm.TabStop = False
         Me.GroupBoxDO3pwm.Text = "DO-3 PWM Control"
@@ -278,7 +278,7 @@ Partial Public Class frmMain
         Me.GroupBoxSOLXpwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSOLXpwm.Location = New System.Drawing.Point(899, 12)
         Me.GroupBoxSOLXpwm.Name = "GroupBoxSOLXpwm"
-        Me.GroupBoxSOLXpwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSOLXpwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSOLXpwm.TabIndex = 34
         Me.GroupBoxSOLXpwm.TabStop = False
         Me.GroupBoxSOLXpwm.Text = "SOL X PWM Control"
@@ -376,7 +376,7 @@ Partial Public Class frmMain
         Me.GroupBoxDO2pwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxDO2pwm.Location = New System.Drawing.Point(610, 120)
         Me.GroupBoxDO2pwm.Name = "GroupBoxDO2pwm"
-        Me.GroupBoxDO2pwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxDO2pwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxDO2pwm.TabIndex = 33
         Me.GroupBoxDO2pwm.TabStop = False
         Me.GroupBoxDO2pwm.Text = "DO-2 PWM Control"
@@ -440,7 +440,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolGPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolGPwm.Location = New System.Drawing.Point(338, 231)
         Me.GroupBoxSolGPwm.Name = "GroupBoxSolGPwm"
-        Me.GroupBoxSolGPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolGPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolGPwm.TabIndex = 32
         Me.GroupBoxSolGPwm.TabStop = False
         Me.GroupBoxSolGPwm.Text = "SOL G PWM Control"
@@ -504,7 +504,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolFPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolFPwm.Location = New System.Drawing.Point(338, 120)
         Me.GroupBoxSolFPwm.Name = "GroupBoxSolFPwm"
-        Me.GroupBoxSolFPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolFPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolFPwm.TabIndex = 31
         Me.GroupBoxSolFPwm.TabStop = False
         Me.GroupBoxSolFPwm.Text = "SOL F PWM Control"
@@ -568,7 +568,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolEPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolEPwm.Location = New System.Drawing.Point(338, 12)
         Me.GroupBoxSolEPwm.Name = "GroupBoxSolEPwm"
-        Me.GroupBoxSolEPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolEPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolEPwm.TabIndex = 30
         Me.GroupBoxSolEPwm.TabStop = False
         Me.GroupBoxSolEPwm.Text = "SOL E PWM Control"
@@ -632,7 +632,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolHPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolHPwm.Location = New System.Drawing.Point(338, 337)
         Me.GroupBoxSolHPwm.Name = "GroupBoxSolHPwm"
-        Me.GroupBoxSolHPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolHPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolHPwm.TabIndex = 29
         Me.GroupBoxSolHPwm.TabStop = False
         Me.GroupBoxSolHPwm.Text = "SOL H PWM Control"
@@ -696,7 +696,7 @@ Partial Public Class frmMain
         Me.GroupBoxDO1pwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxDO1pwm.Location = New System.Drawing.Point(610, 12)
         Me.GroupBoxDO1pwm.Name = "GroupBoxDO1pwm"
-        Me.GroupBoxDO1pwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxDO1pwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxDO1pwm.TabIndex = 28
         Me.GroupBoxDO1pwm.TabStop = False
         Me.GroupBoxDO1pwm.Text = "DO-1 PWM Control"
@@ -760,7 +760,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolCPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolCPwm.Location = New System.Drawing.Point(15, 231)
         Me.GroupBoxSolCPwm.Name = "GroupBoxSolCPwm"
-        Me.GroupBoxSolCPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolCPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolCPwm.TabIndex = 27
         Me.GroupBoxSolCPwm.TabStop = False
         Me.GroupBoxSolCPwm.Text = "SOL C PWM Control"
@@ -824,7 +824,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolBPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolBPwm.Location = New System.Drawing.Point(15, 120)
         Me.GroupBoxSolBPwm.Name = "GroupBoxSolBPwm"
-        Me.GroupBoxSolBPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolBPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolBPwm.TabIndex = 26
         Me.GroupBoxSolBPwm.TabStop = False
         Me.GroupBoxSolBPwm.Text = "SOL B PWM Control"
@@ -888,7 +888,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolAPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolAPwm.Location = New System.Drawing.Point(15, 12)
         Me.GroupBoxSolAPwm.Name = "GroupBoxSolAPwm"
-        Me.GroupBoxSolAPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolAPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolAPwm.TabIndex = 25
         Me.GroupBoxSolAPwm.TabStop = False
         Me.GroupBoxSolAPwm.Text = "SOL A PWM Control"
@@ -952,7 +952,7 @@ Partial Public Class frmMain
         Me.GroupBoxSolDPwm.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBoxSolDPwm.Location = New System.Drawing.Point(15, 337)
         Me.GroupBoxSolDPwm.Name = "GroupBoxSolDPwm"
-        Me.GroupBoxSolDPwm.Size = New System.Drawing.Size(266, Me.DutyMax)
+        Me.GroupBoxSolDPwm.Size = New System.Drawing.Size(266, 100)
         Me.GroupBoxSolDPwm.TabIndex = 24
         Me.GroupBoxSolDPwm.TabStop = False
         Me.GroupBoxSolDPwm.Text = "SOL D PWM Control"

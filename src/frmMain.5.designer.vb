@@ -21,7 +21,7 @@ Partial Class frmMain
         'TBAI4
         '
         Me.TBAI4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBAI4.Location = New System.Drawing.Point(DutyMax, 90)
+        Me.TBAI4.Location = New System.Drawing.Point(100, 90)
         Me.TBAI4.Name = "TBAI4"
         Me.TBAI4.ReadOnly = True
         Me.TBAI4.Size = New System.Drawing.Size(77, 23)
@@ -50,7 +50,7 @@ Partial Class frmMain
         'TBAI3
         '
         Me.TBAI3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBAI3.Location = New System.Drawing.Point(DutyMax, 66)
+        Me.TBAI3.Location = New System.Drawing.Point(100, 66)
         Me.TBAI3.Name = "TBAI3"
         Me.TBAI3.ReadOnly = True
         Me.TBAI3.Size = New System.Drawing.Size(77, 23)
@@ -62,7 +62,7 @@ Partial Class frmMain
         '
         Me.TBBatt.BackColor = System.Drawing.SystemColors.Control
         Me.TBBatt.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBBatt.Location = New System.Drawing.Point(DutyMax, 134)
+        Me.TBBatt.Location = New System.Drawing.Point(100, 134)
         Me.TBBatt.Name = "TBBatt"
         Me.TBBatt.ReadOnly = True
         Me.TBBatt.Size = New System.Drawing.Size(77, 23)
@@ -73,7 +73,7 @@ Partial Class frmMain
         'TBAI2
         '
         Me.TBAI2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBAI2.Location = New System.Drawing.Point(DutyMax, 42)
+        Me.TBAI2.Location = New System.Drawing.Point(100, 42)
         Me.TBAI2.Name = "TBAI2"
         Me.TBAI2.ReadOnly = True
         Me.TBAI2.Size = New System.Drawing.Size(77, 23)
@@ -112,7 +112,7 @@ Partial Class frmMain
         'TBAI1
         '
         Me.TBAI1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBAI1.Location = New System.Drawing.Point(DutyMax, 18)
+        Me.TBAI1.Location = New System.Drawing.Point(100, 18)
         Me.TBAI1.Name = "TBAI1"
         Me.TBAI1.ReadOnly = True
         Me.TBAI1.Size = New System.Drawing.Size(77, 23)
@@ -191,7 +191,7 @@ Partial Class frmMain
         'TBFreq4
         '
         Me.TBFreq4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBFreq4.Location = New System.Drawing.Point(DutyMax, 90)
+        Me.TBFreq4.Location = New System.Drawing.Point(100, 90)
         Me.TBFreq4.Name = "TBFreq4"
         Me.TBFreq4.ReadOnly = True
         Me.TBFreq4.Size = New System.Drawing.Size(77, 23)
@@ -211,7 +211,7 @@ Partial Class frmMain
         'TBFreq3
         '
         Me.TBFreq3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBFreq3.Location = New System.Drawing.Point(DutyMax, 66)
+        Me.TBFreq3.Location = New System.Drawing.Point(100, 66)
         Me.TBFreq3.Name = "TBFreq3"
         Me.TBFreq3.ReadOnly = True
         Me.TBFreq3.Size = New System.Drawing.Size(77, 23)
@@ -231,7 +231,7 @@ Partial Class frmMain
         'TBFreq2
         '
         Me.TBFreq2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBFreq2.Location = New System.Drawing.Point(DutyMax, 42)
+        Me.TBFreq2.Location = New System.Drawing.Point(100, 42)
         Me.TBFreq2.Name = "TBFreq2"
         Me.TBFreq2.ReadOnly = True
         Me.TBFreq2.Size = New System.Drawing.Size(77, 23)
@@ -251,7 +251,7 @@ Partial Class frmMain
         'TBFreq1
         '
         Me.TBFreq1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBFreq1.Location = New System.Drawing.Point(DutyMax, 18)
+        Me.TBFreq1.Location = New System.Drawing.Point(100, 18)
         Me.TBFreq1.Name = "TBFreq1"
         Me.TBFreq1.ReadOnly = True
         Me.TBFreq1.Size = New System.Drawing.Size(77, 23)
@@ -873,7 +873,7 @@ Partial Class frmMain
         Me.PanelTCU.Margin = New System.Windows.Forms.Padding(2)
         Me.PanelTCU.Name = "PanelTCU"
         Me.PanelTCU.Size = New System.Drawing.Size(171, 36)
-        Me.PanelTCU.TabIndex = DutyMax
+        Me.PanelTCU.TabIndex = 100
         '
         'TcuActiveLed
         '
@@ -898,7 +898,7 @@ Partial Class frmMain
         Me.Label102.AutoSize = True
         Me.Label102.Location = New System.Drawing.Point(42, 9)
         Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.Label102.Size = New System.Drawing.Size(100, 15)
         Me.Label102.TabIndex = 64
         Me.Label102.Text = "TCU Mode Active"
         '

@@ -510,7 +510,7 @@ Partial Class frmMain
         'TBBaseDutyPRND4
         '
         Me.TBBaseDutyPRND4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TBBaseDutyPRND4.Location = New System.Drawing.Point(DurMax, 68)
+        Me.TBBaseDutyPRND4.Location = New System.Drawing.Point(255, 68)
         Me.TBBaseDutyPRND4.MaxLength = 3
         Me.TBBaseDutyPRND4.Name = "TBBaseDutyPRND4"
         Me.TBBaseDutyPRND4.Size = New System.Drawing.Size(50, 23)
@@ -522,7 +522,7 @@ Partial Class frmMain
         Me.Label451.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.Label451.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Label451.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label451.Location = New System.Drawing.Point(DurMax, 45)
+        Me.Label451.Location = New System.Drawing.Point(255, 45)
         Me.Label451.Name = "Label451"
         Me.Label451.Size = New System.Drawing.Size(50, 22)
         Me.Label451.TabIndex = 598
@@ -1166,7 +1166,7 @@ Partial Class frmMain
         Me.Label417.AutoSize = True
         Me.Label417.Location = New System.Drawing.Point(517, 31)
         Me.Label417.Name = "Label417"
-        Me.Label417.Size = New System.Drawing.Size(DurMax, 15)
+        Me.Label417.Size = New System.Drawing.Size(255, 15)
         Me.Label417.TabIndex = 592
         Me.Label417.Text = "Down-Shift Duty Cycle [%] (GEARxTPS)"
         Me.ToolTip1.SetToolTip(Me.Label417, "This is the duty cycle used while actively down-shifting, based on throttle posit" & _

@@ -28,7 +28,7 @@ Partial Public Class frmMain
         Me.GroupBox51.Controls.Add(Me.CheckBox107)
         Me.GroupBox51.Location = New System.Drawing.Point(170, 23)
         Me.GroupBox51.Name = "GroupBox51"
-        Me.GroupBox51.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox51.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox51.TabIndex = 31
         Me.GroupBox51.TabStop = False
         Me.GroupBox51.Text = "Fourth Gear"
@@ -105,7 +105,7 @@ Partial Public Class frmMain
         Me.GroupBox52.Controls.Add(Me.CheckBox114)
         Me.GroupBox52.Location = New System.Drawing.Point(61, 290)
         Me.GroupBox52.Name = "GroupBox52"
-        Me.GroupBox52.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox52.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox52.TabIndex = 30
         Me.GroupBox52.TabStop = False
         Me.GroupBox52.Text = "Third Gear"
@@ -182,7 +182,7 @@ Partial Public Class frmMain
         Me.GroupBox53.Controls.Add(Me.CheckBox121)
         Me.GroupBox53.Location = New System.Drawing.Point(61, 157)
         Me.GroupBox53.Name = "GroupBox53"
-        Me.GroupBox53.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox53.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox53.TabIndex = 29
         Me.GroupBox53.TabStop = False
         Me.GroupBox53.Text = "Second Gear"
@@ -259,7 +259,7 @@ Partial Public Class frmMain
         Me.GroupBox55.Controls.Add(Me.CheckBox128)
         Me.GroupBox55.Location = New System.Drawing.Point(61, 23)
         Me.GroupBox55.Name = "GroupBox55"
-        Me.GroupBox55.Size = New System.Drawing.Size(DutyMax, 130)
+        Me.GroupBox55.Size = New System.Drawing.Size(100, 130)
         Me.GroupBox55.TabIndex = 28
         Me.GroupBox55.TabStop = False
         Me.GroupBox55.Text = "First Gear"
@@ -677,7 +677,7 @@ Partial Public Class frmMain
         Me.rtbReceived.TabIndex = 0
         Me.rtbReceived.Text = ""
         'RichTextBox6
-        Me.RichTextBox6.Location = New System.Drawing.Point(320, DutyMax)
+        Me.RichTextBox6.Location = New System.Drawing.Point(320, 100)
         Me.RichTextBox6.Name = "RichTextBox6"
         Me.RichTextBox6.Size = New System.Drawing.Size(189, 39)
         Me.RichTextBox6.TabIndex = 99
@@ -687,10 +687,10 @@ Partial Public Class frmMain
         Me.LabelInput.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelInput.Location = New System.Drawing.Point(215, 287)
         Me.LabelInput.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.LabelInput.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.LabelInput.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.LabelInput.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.LabelInput.MinimumSize = New System.Drawing.Size(100, 0)
         Me.LabelInput.Name = "LabelInput"
-        Me.LabelInput.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.LabelInput.Size = New System.Drawing.Size(100, 15)
         Me.LabelInput.TabIndex = 109
         Me.LabelInput.Text = "0 RPM"
         Me.LabelInput.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -715,10 +715,10 @@ Partial Public Class frmMain
         Me.LabelSlip.AutoSize = True
         Me.LabelSlip.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelSlip.Location = New System.Drawing.Point(215, 148)
-        Me.LabelSlip.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.LabelSlip.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.LabelSlip.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.LabelSlip.MinimumSize = New System.Drawing.Size(100, 0)
         Me.LabelSlip.Name = "LabelSlip"
-        Me.LabelSlip.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.LabelSlip.Size = New System.Drawing.Size(100, 15)
         Me.LabelSlip.TabIndex = 106
         Me.LabelSlip.Text = "0%"
         Me.LabelSlip.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -742,10 +742,10 @@ Partial Public Class frmMain
         Me.LabelRPM2.AutoSize = True
         Me.LabelRPM2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelRPM2.Location = New System.Drawing.Point(212, 245)
-        Me.LabelRPM2.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.LabelRPM2.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.LabelRPM2.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.LabelRPM2.MinimumSize = New System.Drawing.Size(100, 0)
         Me.LabelRPM2.Name = "LabelRPM2"
-        Me.LabelRPM2.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.LabelRPM2.Size = New System.Drawing.Size(100, 15)
         Me.LabelRPM2.TabIndex = 103
         Me.LabelRPM2.Text = "0 RPM"
         Me.LabelRPM2.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -753,10 +753,10 @@ Partial Public Class frmMain
         Me.LabelVolts.AutoSize = True
         Me.LabelVolts.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelVolts.Location = New System.Drawing.Point(212, 198)
-        Me.LabelVolts.MaximumSize = New System.Drawing.Size(DutyMax, 0)
-        Me.LabelVolts.MinimumSize = New System.Drawing.Size(DutyMax, 0)
+        Me.LabelVolts.MaximumSize = New System.Drawing.Size(100, 0)
+        Me.LabelVolts.MinimumSize = New System.Drawing.Size(100, 0)
         Me.LabelVolts.Name = "LabelVolts"
-        Me.LabelVolts.Size = New System.Drawing.Size(DutyMax, 15)
+        Me.LabelVolts.Size = New System.Drawing.Size(100, 15)
         Me.LabelVolts.TabIndex = 102
         Me.LabelVolts.Text = "0.50VDC"
         Me.LabelVolts.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -766,7 +766,7 @@ Partial Public Class frmMain
         Me.Label7.Location = New System.Drawing.Point(40, 245)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(138, 15)
-        Me.Label7.TabIndex = DutyMax
+        Me.Label7.TabIndex = 100
         Me.Label7.Text = "Engine Crankshaft RPM"
         'ProgressBar1
         Me.ProgressBar1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -798,7 +798,7 @@ Partial Public Class frmMain
         Me.Panel12.Location = New System.Drawing.Point(32, 412)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(590, 26)
-        Me.Panel12.TabIndex = DutyMax
+        Me.Panel12.TabIndex = 100
         'TextBox5
         Me.TextBox5.Location = New System.Drawing.Point(469, 5)
         Me.TextBox5.Name = "TextBox5"

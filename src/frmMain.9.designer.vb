@@ -210,7 +210,7 @@ Partial Class frmMain
         Me.TextBoxPcsTmpDnPost.TabIndex = 38
         Me.TextBoxPcsTmpDnPost.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBoxPcsTmpDnPost.WordWrap = False
-        Me.TextBoxPcsTmpDnPre.Location = New System.Drawing.Point(DutyMax, 136)
+        Me.TextBoxPcsTmpDnPre.Location = New System.Drawing.Point(100, 136)
         Me.TextBoxPcsTmpDnPre.Name = "TextBoxPcsTmpDnPre"
         Me.TextBoxPcsTmpDnPre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsTmpDnPre.TabIndex = 37
@@ -228,7 +228,7 @@ Partial Class frmMain
         Me.TextBoxPcsTpsDnPost.TabIndex = 35
         Me.TextBoxPcsTpsDnPost.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBoxPcsTpsDnPost.WordWrap = False
-        Me.TextBoxPcsTpsDnPre.Location = New System.Drawing.Point(DutyMax, 107)
+        Me.TextBoxPcsTpsDnPre.Location = New System.Drawing.Point(100, 107)
         Me.TextBoxPcsTpsDnPre.Name = "TextBoxPcsTpsDnPre"
         Me.TextBoxPcsTpsDnPre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsTpsDnPre.TabIndex = 34
@@ -286,13 +286,13 @@ Partial Class frmMain
         Me.Label198.Size = New System.Drawing.Size(98, 15)
         Me.Label198.TabIndex = 22
         Me.Label198.Text = "Down-Shift 4-3 ="
-        Me.TextBoxPcs43Pre.Location = New System.Drawing.Point(DutyMax, 6)
+        Me.TextBoxPcs43Pre.Location = New System.Drawing.Point(100, 6)
         Me.TextBoxPcs43Pre.Name = "TextBoxPcs43Pre"
         Me.TextBoxPcs43Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs43Pre.TabIndex = 20
         Me.TextBoxPcs43Pre.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBoxPcs43Pre.WordWrap = False
-        Me.TextBoxPcs21Pre.Location = New System.Drawing.Point(DutyMax, 165)
+        Me.TextBoxPcs21Pre.Location = New System.Drawing.Point(100, 165)
         Me.TextBoxPcs21Pre.Name = "TextBoxPcs21Pre"
         Me.TextBoxPcs21Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs21Pre.TabIndex = 25
@@ -317,7 +317,7 @@ Partial Class frmMain
         Me.Label196.Size = New System.Drawing.Size(98, 15)
         Me.Label196.TabIndex = 16
         Me.Label196.Text = "Down-Shift 6-5 ="
-        Me.TextBoxPcs65Pre.Location = New System.Drawing.Point(DutyMax, 4)
+        Me.TextBoxPcs65Pre.Location = New System.Drawing.Point(100, 4)
         Me.TextBoxPcs65Pre.Name = "TextBoxPcs65Pre"
         Me.TextBoxPcs65Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs65Pre.TabIndex = 12
@@ -342,7 +342,7 @@ Partial Class frmMain
         Me.Label197.Size = New System.Drawing.Size(98, 15)
         Me.Label197.TabIndex = 15
         Me.Label197.Text = "Down-Shift 5-4 ="
-        Me.TextBoxPcs54Pre.Location = New System.Drawing.Point(DutyMax, 6)
+        Me.TextBoxPcs54Pre.Location = New System.Drawing.Point(100, 6)
         Me.TextBoxPcs54Pre.Name = "TextBoxPcs54Pre"
         Me.TextBoxPcs54Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs54Pre.TabIndex = 11
@@ -354,7 +354,7 @@ Partial Class frmMain
         Me.Label200.Size = New System.Drawing.Size(98, 15)
         Me.Label200.TabIndex = 21
         Me.Label200.Text = "Down-Shift 3-2 ="
-        Me.TextBoxPcs32Pre.Location = New System.Drawing.Point(DutyMax, 195)
+        Me.TextBoxPcs32Pre.Location = New System.Drawing.Point(100, 195)
         Me.TextBoxPcs32Pre.Name = "TextBoxPcs32Pre"
         Me.TextBoxPcs32Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs32Pre.TabIndex = 19
@@ -386,7 +386,7 @@ Partial Class frmMain
         Me.Label15.Size = New System.Drawing.Size(67, 15)
         Me.Label15.TabIndex = 2
         Me.Label15.Text = "Max TPS ="
-        Me.TextBoxPcsDownTps.Location = New System.Drawing.Point(DutyMax, 65)
+        Me.TextBoxPcsDownTps.Location = New System.Drawing.Point(100, 65)
         Me.TextBoxPcsDownTps.Name = "TextBoxPcsDownTps"
         Me.TextBoxPcsDownTps.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsDownTps.TabIndex = 1
@@ -475,7 +475,7 @@ Partial Class frmMain
         Me.TextBoxPcsTmpUpPost.TabIndex = 30
         Me.TextBoxPcsTmpUpPost.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBoxPcsTmpUpPost.WordWrap = False
-        Me.TextBoxPcsTmpUpPre.Location = New System.Drawing.Point(DutyMax, 136)
+        Me.TextBoxPcsTmpUpPre.Location = New System.Drawing.Point(100, 136)
         Me.TextBoxPcsTmpUpPre.Name = "TextBoxPcsTmpUpPre"
         Me.TextBoxPcsTmpUpPre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsTmpUpPre.TabIndex = 29
@@ -493,7 +493,7 @@ Partial Class frmMain
         Me.TextBoxPcsTpsUpPost.TabIndex = 27
         Me.TextBoxPcsTpsUpPost.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBoxPcsTpsUpPost.WordWrap = False
-        Me.TextBoxPcsTpsUpPre.Location = New System.Drawing.Point(DutyMax, 107)
+        Me.TextBoxPcsTpsUpPre.Location = New System.Drawing.Point(100, 107)
         Me.TextBoxPcsTpsUpPre.Name = "TextBoxPcsTpsUpPre"
         Me.TextBoxPcsTpsUpPre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsTpsUpPre.TabIndex = 26
@@ -551,7 +551,7 @@ Partial Class frmMain
         Me.Label126.Size = New System.Drawing.Size(82, 15)
         Me.Label126.TabIndex = 14
         Me.Label126.Text = "Up-Shift 3-4 ="
-        Me.TextBoxPcs34Pre.Location = New System.Drawing.Point(DutyMax, 9)
+        Me.TextBoxPcs34Pre.Location = New System.Drawing.Point(100, 9)
         Me.TextBoxPcs34Pre.Name = "TextBoxPcs34Pre"
         Me.TextBoxPcs34Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs34Pre.TabIndex = 10
@@ -576,7 +576,7 @@ Partial Class frmMain
         Me.Label128.Size = New System.Drawing.Size(82, 15)
         Me.Label128.TabIndex = 16
         Me.Label128.Text = "Up-Shift 5-6 ="
-        Me.TextBoxPcs56Pre.Location = New System.Drawing.Point(DutyMax, 4)
+        Me.TextBoxPcs56Pre.Location = New System.Drawing.Point(100, 4)
         Me.TextBoxPcs56Pre.Name = "TextBoxPcs56Pre"
         Me.TextBoxPcs56Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs56Pre.TabIndex = 12
@@ -601,7 +601,7 @@ Partial Class frmMain
         Me.Label127.Size = New System.Drawing.Size(82, 15)
         Me.Label127.TabIndex = 15
         Me.Label127.Text = "Up-Shift 4-5 ="
-        Me.TextBoxPcs45Pre.Location = New System.Drawing.Point(DutyMax, 6)
+        Me.TextBoxPcs45Pre.Location = New System.Drawing.Point(100, 6)
         Me.TextBoxPcs45Pre.Name = "TextBoxPcs45Pre"
         Me.TextBoxPcs45Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs45Pre.TabIndex = 11
@@ -613,7 +613,7 @@ Partial Class frmMain
         Me.Label125.Size = New System.Drawing.Size(82, 15)
         Me.Label125.TabIndex = 13
         Me.Label125.Text = "Up-Shift 2-3 ="
-        Me.TextBoxPcs23Pre.Location = New System.Drawing.Point(DutyMax, 196)
+        Me.TextBoxPcs23Pre.Location = New System.Drawing.Point(100, 196)
         Me.TextBoxPcs23Pre.Name = "TextBoxPcs23Pre"
         Me.TextBoxPcs23Pre.Size = New System.Drawing.Size(65, 21)
         Me.TextBoxPcs23Pre.TabIndex = 9
@@ -626,7 +626,7 @@ Partial Class frmMain
         Me.CheckBox45.TabIndex = 6
         Me.CheckBox45.Text = "Enable Soft Shift on manual upshifts"
         Me.CheckBox45.UseVisualStyleBackColor = True
-        Me.TextBoxPcs12Pre.Location = New System.Drawing.Point(DutyMax, 165)
+        Me.TextBoxPcs12Pre.Location = New System.Drawing.Point(100, 165)
         Me.TextBoxPcs12Pre.Name = "TextBoxPcs12Pre"
         Me.TextBoxPcs12Pre.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcs12Pre.TabIndex = 5
@@ -651,7 +651,7 @@ Partial Class frmMain
         Me.Label57.Size = New System.Drawing.Size(67, 15)
         Me.Label57.TabIndex = 2
         Me.Label57.Text = "Max TPS ="
-        Me.TextBoxPcsUpTps.Location = New System.Drawing.Point(DutyMax, 65)
+        Me.TextBoxPcsUpTps.Location = New System.Drawing.Point(100, 65)
         Me.TextBoxPcsUpTps.Name = "TextBoxPcsUpTps"
         Me.TextBoxPcsUpTps.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxPcsUpTps.TabIndex = 1

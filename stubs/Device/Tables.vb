@@ -162,7 +162,7 @@ Public NotInheritable Class Tables
             Next
         Next
 
-        ' Row 100 (DutyMax), general settings.
+        ' Row 100, general settings.
         Item(100, 1) = 2      ' transmission type: Toyota A340E
         Item(100, 2) = 4      ' forward gears
         Item(100, 3) = 1      ' entry gear
