@@ -58,10 +58,10 @@ Partial Public Class frmMain
                 Dim send As Byte() = New Byte() {95, 2}
                 ' Each write checks IsOpen on its own. With the port closed nothing goes out, yet
                 ' LocalData, the status line, AutoSave and UpdateShiftMapS below still run.
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 ' The shade index is half the displayed value, so 1..250 gives 0..125. CInt rounds
                 ' halves to even, so 1 gives 0 and 3 gives 2.
                 colors = CInt(CDbl(TBShiftMapSD2.Text) / 2)
@@ -129,10 +129,10 @@ Partial Public Class frmMain
                 LocalData(95, 3) = x
                 Dim bytes As Byte() = BitConverter.GetBytes(x)
                 Dim send As Byte() = New Byte() {95, 3}
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 colors = CInt(CDbl(TBShiftMapSD3.Text) / 2)
                 TextBoxColor()
                 TBShiftMapSD3.BackColor = Color.FromArgb(color1, color2, color3)
@@ -192,10 +192,10 @@ Partial Public Class frmMain
                 LocalData(95, 4) = x
                 Dim bytes As Byte() = BitConverter.GetBytes(x)
                 Dim send As Byte() = New Byte() {95, 4}
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 colors = CInt(CDbl(TBShiftMapSD4.Text) / 2)
                 TextBoxColor()
                 TBShiftMapSD4.BackColor = Color.FromArgb(color1, color2, color3)
@@ -257,10 +257,10 @@ Partial Public Class frmMain
                 LocalData(95, 5) = x
                 Dim bytes As Byte() = BitConverter.GetBytes(x)
                 Dim send As Byte() = New Byte() {95, 5}
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 colors = CInt(CDbl(TBShiftMapSD5.Text) / 2)
                 TextBoxColor()
                 TBShiftMapSD5.BackColor = Color.FromArgb(color1, color2, color3)
@@ -319,10 +319,10 @@ Partial Public Class frmMain
                 LocalData(95, 6) = x
                 Dim bytes As Byte() = BitConverter.GetBytes(x)
                 Dim send As Byte() = New Byte() {95, 6}
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 colors = CInt(CDbl(TBShiftMapSD6.Text) / 2)
                 TextBoxColor()
                 TBShiftMapSD6.BackColor = Color.FromArgb(color1, color2, color3)
@@ -380,10 +380,10 @@ Partial Public Class frmMain
                 LocalData(95, 7) = x
                 Dim bytes As Byte() = BitConverter.GetBytes(x)
                 Dim send As Byte() = New Byte() {95, 7}
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr("<"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write("<")
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(send, 0, send.Length) 'command
                 If SerialPort1.IsOpen = True Then SerialPort1.Write(bytes, 0, bytes.Length) 'data
-                If SerialPort1.IsOpen = True Then SerialPort1.Write(CStr(">"))
+                If SerialPort1.IsOpen = True Then SerialPort1.Write(">")
                 colors = CInt(CDbl(TBShiftMapSD7.Text) / 2)
                 TextBoxColor()
                 TBShiftMapSD7.BackColor = Color.FromArgb(color1, color2, color3)

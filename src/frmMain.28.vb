@@ -54,7 +54,7 @@ Partial Public Class frmMain
                 ' Non-numeric text is replaced with 12. Empty text is left alone and then fails
                 ' the TryParse below.
                 If TBShiftMapSD8.Text <> "" Then
-                    TBShiftMapSD8.Text = CInt(12)
+                    TBShiftMapSD8.Text = 12
                 End If
             End If
             ' Text that IsNumeric accepts but that is not a whole number, such as "12.5", fails
@@ -176,7 +176,7 @@ Partial Public Class frmMain
                 End If
             Else
                 If TBShiftMapSD9.Text <> "" Then
-                    TBShiftMapSD9.Text = CInt(12)
+                    TBShiftMapSD9.Text = 12
                 End If
             End If
             Dim parsed As Integer
@@ -272,7 +272,7 @@ Partial Public Class frmMain
                 End If
             Else
                 If TBShiftMapSD10.Text <> "" Then
-                    TBShiftMapSD10.Text = CInt(12)
+                    TBShiftMapSD10.Text = 12
                 End If
             End If
             Dim parsed As Integer
@@ -364,7 +364,7 @@ Partial Public Class frmMain
             Else
                 If TBShiftMapSD11.Text <> "" Then
                     ' The fallback for this box is 140 rather than 12.
-                    TBShiftMapSD11.Text = CInt(140)
+                    TBShiftMapSD11.Text = 140
                 End If
             End If
             Dim parsed As Integer
@@ -458,7 +458,7 @@ Partial Public Class frmMain
                 End If
             Else
                 If TBShiftMapSD12.Text <> "" Then
-                    TBShiftMapSD12.Text = CInt(12)
+                    TBShiftMapSD12.Text = 12
                 End If
             End If
             ' As with SD8, a failed parse leaves ShiftMapSD(12) at 0 and sends nothing.
@@ -552,7 +552,7 @@ Partial Public Class frmMain
                 End If
             Else
                 If TBShiftMapSD13.Text <> "" Then
-                    TBShiftMapSD13.Text = CInt(12)
+                    TBShiftMapSD13.Text = 12
                 End If
             End If
             Dim parsed As Integer
